@@ -1,0 +1,4 @@
+Partial Public Class frmModello
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class
