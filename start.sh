@@ -1,0 +1,11 @@
+#!/usr/bin/env bash
+# Builds CU2024 if needed and starts it on Mono (under Xvfb when there is no display).
+set -e
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+exe=001_CU2024/src/bin/Debug/CU2024.exe
+[ -f "$exe" ] || dotnet build 001_CU2024/src/CU2024.vbproj -c Debug -nologo -v q -clp:ErrorsOnly
+if [ -z "$DISPLAY" ]; then
+  exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "$exe" "$@"
+fi
+exec mono "$exe" "$@"
