@@ -3,6 +3,9 @@
 set -e
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+# The code builds its temporary files from %TEMP% and saves prints on the Desktop.
+export TEMP="${TEMP:-/tmp}"
+mkdir -p "$HOME/Desktop"
 exe=001_CU2024/src/bin/Debug/CU2024.exe
 [ -f "$exe" ] || dotnet build 001_CU2024/src/CU2024.vbproj -c Debug -nologo -v q -clp:ErrorsOnly
 if [ -z "$DISPLAY" ]; then

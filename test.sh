@@ -3,7 +3,10 @@
 set -e -o pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
-dotnet build tests/CU2024.Tests/CU2024.Tests.vbproj -c Debug -nologo -v q -clp:ErrorsOnly
+# The code builds its temporary files from %TEMP% and saves prints on the Desktop.
+export TEMP="${TEMP:-/tmp}"
+mkdir -p "$HOME/Desktop"
+dotnet build CU2024.sln -c Debug -nologo -v q -clp:ErrorsOnly
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 dll=tests/CU2024.Tests/bin/Debug/CU2024.Tests.dll
 mkdir -p out

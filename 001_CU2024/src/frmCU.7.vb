@@ -93,7 +93,7 @@ Partial Public Class frmCU
         End If
 
 
-        Dato(32) = chkENORESLANTETOR.Checked
+        Dato(32) = chkENORESSHUMAKER.Checked
 
         'Trasmissione Quadri
         Dato(22) = chkQuadroG.Checked

@@ -1,6 +1,13 @@
 Partial Class frmImportaCSV
     Inherits DevExpress.XtraEditors.XtraForm
 
+    ' Inside a form the bare name Left is the Control.Left property. ImportaH, ImportaL and
+    ' ImportaG call Left(...) and Left$(...) as the string function, so the name is pointed back
+    ' to Strings.Left for this class.
+    Private Shadows Function Left(ByVal Testo As String, ByVal Lunghezza As Integer) As String
+        Return Strings.Left(Testo, Lunghezza)
+    End Function
+
     Private Sub cmdSpecifiche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSpecifiche.Click
         Dim CartellaModelli As String
 

@@ -137,6 +137,9 @@ Partial Public Class frmImportaFile
             Rs1.Fields("NMODULIG").Value = Rs2.Fields("NMODULIG").Value
             Rs1.Fields("NMODULIH").Value = Rs2.Fields("NMODULIH").Value
             Rs1.Fields("NMODULIL").Value = Rs2.Fields("NMODULIL").Value
+            Rs1.Fields("TIPOINVIO").Value = Rs2.Fields("TIPOINVIO").Value
+            Rs1.Fields("PROTOCOLLO_SOST_ANN").Value = Rs2.Fields("PROTOCOLLO_SOST_ANN").Value
+            Rs1.Fields("PROTOCOLLO").Value = Rs2.Fields("PROTOCOLLO").Value
 
 
             ' Update writes the D row at once, before any of its child rows. Nothing in this

@@ -168,10 +168,11 @@ errRichiamaModelli:
     End Sub
 
     Private Sub optIntermediario_Click(sender As Object,
-                                       e As EventArgs) Handles optIntermediario2.Click,
-                                       optIntermediario1.Click
-        ' The sender role decides which tax codes the combo offers.
-        CompilaComboCF()
+                                       e As EventArgs) Handles optIntermediario2.CheckedChanged,
+                                       optIntermediario1.CheckedChanged
+        ' The sender role decides which tax codes the combo offers. Only a change the user makes
+        ' counts: Load sets the option itself and then fills the combo.
+        If CType(sender, RadioButton).Checked AndAlso CType(sender, RadioButton).Focused Then CompilaComboCF()
     End Sub
 
 End Class ' Frm_InvioTelematico

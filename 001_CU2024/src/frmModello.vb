@@ -145,8 +145,6 @@ Partial Public Class frmModello
     ''' calling a String method on it before assignment throws NullReferenceException.
     ''' </summary>
     Private TipoModello As String
-    Private InviaFile As Boolean
-    Private ControlloFormaleScrittoLog As Boolean
 
     ''' <summary>
     ''' In VB.NET the As clause covers every name in the list, so QH, QG and QL are all Boolean and

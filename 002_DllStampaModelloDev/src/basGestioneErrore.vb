@@ -1,4 +1,4 @@
-Module basGestioneErrore
+Public Module basGestioneErrore
     Public Function GestioneERRORE(ByVal Numero As Int32, ByVal Descrizione As String, ByVal Dadove As String, Optional ByVal SenzaMessaggio As Boolean = False) As String
 
         ' "Y" is returned only when the reporting service answers something other than "N".

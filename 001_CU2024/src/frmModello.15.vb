@@ -1,0 +1,189 @@
+Partial Public Class frmModello
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    ''' <summary>
+    ''' The next free payee number of the open model: one more than the highest PROGRESSIVO among
+    ''' the live rows of D, so 1 for an empty list. Rows marked deleted are passed over, like Salva
+    ''' does, and their sections are deleted with them.
+    ''' </summary>
+    Public Function ProgressivoLibero() As Long
+        Dim Massimo As Long = 0
+        For Each R As DataRow In dsD.Tables("D").Rows
+            If R.RowState <> DataRowState.Deleted AndAlso Not IsDBNull(R("PROGRESSIVO")) Then
+                If R("PROGRESSIVO") > Massimo Then Massimo = R("PROGRESSIVO")
+            End If
+        Next
+        Return Massimo + 1
+    End Function
+
+    ''' <summary>
+    ''' Lights the red status item with the number of live payees marked DatoAnomalo, or clears it
+    ''' when there are none.
+    ''' </summary>
+    Public Sub AccendiLBLAnomalie()
+        Dim Anomali As Integer = 0
+        For Each R As DataRow In dsD.Tables("D").Rows
+            If R.RowState <> DataRowState.Deleted AndAlso Not IsDBNull(R("DatoAnomalo")) AndAlso CBool(R("DatoAnomalo")) Then Anomali += 1
+        Next
+        If Anomali > 0 Then
+            stbPanelLeftAnamalieDettagli.Caption = "Certificazioni con anomalie: " & Anomali
+        Else
+            stbPanelLeftAnamalieDettagli.Caption = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds to the open model the payees of the company's ordinary model in last year's archive,
+    ''' the database whose connection string is the setting CU2024\Costanti\Connessione (same
+    ''' schema). Only their personal and residence data are taken: each becomes a new D row with
+    ''' no section, through AggiungiRiga. The database is written at the next save.
+    ''' </summary>
+    Private Sub ImportD_DaCU2023()
+        Dim Importati As Integer = 0
+        Try
+            Cursor.Current = Cursors.WaitCursor
+            tabModello.SelectedPage = UiTabPageD
+
+            Dim Cn As New ADODB.Connection
+            Cn.ConnectionString = GetSetting("CU2024", "Costanti", "Connessione", "")
+            Cn.Open()
+
+            Dim Cmd As New ADODB.Command
+            Cmd.ActiveConnection = Cn
+            Cmd.CommandText = "SELECT * FROM D WHERE ID IN (SELECT ID FROM AB_FRONTESPIZIO WHERE CodiceAz=? AND TIPOINVIO='0') ORDER BY ID, PROGRESSIVO"
+            Cmd.Parameters.Append(Cmd.CreateParameter("CodiceAZ", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, 255, CodAnaAzienda))
+            Dim Rs As New ADODB.Recordset
+            Rs.Open(Cmd, , ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockReadOnly)
+
+            Do While Not Rs.EOF
+                ' The Dato indexes follow AggiungiRiga's mapping.
+                Dato(1) = Rs("CF").Value & ""
+                Dato(2) = Rs("COGNOME").Value & ""
+                Dato(3) = Rs("NOME").Value & ""
+                Dato(4) = Rs("SESSO").Value & ""
+                Dato(5) = Rs("DATANASCITA").Value & ""
+                Dato(6) = Rs("COMUNENASCITA").Value & ""
+                Dato(7) = Rs("PRNASCITA").Value & ""
+                Dato(8) = Rs("CATECORIEPARTICOLARI").Value & ""
+                Dato(9) = Rs("EVENTIECCEZ").Value & ""
+                Dato(10) = Rs("CASIDIESCLUSIONE").Value & ""
+                Dato(37) = Rs("STATOESTERO").Value & ""
+                Dato(11) = Rs("COMUNE2023").Value & ""
+                Dato(12) = Rs("PR2023").Value & ""
+                Dato(13) = Rs("CODICECOMUNE2023").Value & ""
+                Dato(14) = Rs("COMUNE2024").Value & ""
+                Dato(15) = Rs("PR2024").Value & ""
+                Dato(16) = Rs("CODICECOMUNE2024").Value & ""
+                Dato(17) = Rs("RCF").Value & ""
+                Dato(18) = Rs("ECF").Value & ""
+                Dato(19) = Rs("ELOCALITA").Value & ""
+                Dato(20) = Rs("EINDIRIZZO").Value & ""
+                Dato(21) = Rs("ECODICESTATO").Value & ""
+                Dato(32) = Not IsDBNull(Rs("ENORESSHUMAKER").Value) AndAlso Rs("ENORESSHUMAKER").Value
+                Dato(33) = Rs("FUSIONECOMUNI2024").Value & ""
+                Dato(34) = Rs("FUSIONECOMUNI2023").Value & ""
+                Dato(25) = Rs("ORDINEINTERNO").Value & ""
+
+                ' No section comes over: the certification is filled in this year.
+                Dato(22) = False
+                Dato(23) = False
+                Dato(35) = False
+                Dato(24) = False
+                Dato(26) = 0
+                Dato(27) = 0
+                Dato(36) = 0
+                Dato(28) = "0"
+                ' As NuovoRigo does, a replacement or cancellation model gets send type "1".
+                If lblTIPOINVIO_1_2.Text <> "" Then Dato(28) = "1"
+                Dato(29) = "0"
+                Dato(30) = "000000"
+                Dato(38) = False
+
+                AggiungiRiga(False, 0, 0, 0, True, 0)
+                Importati += 1
+                Rs.MoveNext()
+            Loop
+            Rs.Close()
+            Cn.Close()
+
+            AccendiLBLAnomalie()
+            Cursor.Current = Cursors.Default
+            MsgBox("Percipienti importati: " & Importati & ".", MsgBoxStyle.Information, Me.Text)
+        Catch ex As Exception
+            Cursor.Current = Cursors.Default
+            GestioneERRORE(Err.Number, Err.Description, Me.Text & " - ImportD_DaCU2023", False)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Saves the H section just filled from Abaco (the field globals and Dato) under payee
+    ''' Progressivo as module Riga, as frmCU's SalvaH does. The first module (Aggiungi False)
+    ''' also adds the payee's D row; a further module (True) only raises the row's H module count.
+    ''' </summary>
+    Private Sub SalvaH_Da_Abaco(ByVal Progressivo As Long, ByVal Riga As Integer, ByVal Aggiungi As Boolean)
+        On Error GoTo errHandler
+
+        If Aggiungi Then
+            For Each R As DataRow In dsD.Tables("D").Select("PROGRESSIVO=" & Progressivo)
+                R("NMODULIH") = Riga
+            Next
+        Else
+            Dim R As DataRow = dsD.Tables("D").NewRow
+            dsD.Tables("D").Rows.Add(R)
+            With R
+                .BeginEdit()
+                .Item("PROGRESSIVO") = Progressivo
+                .Item("CF") = Dato(1)
+                .Item("COGNOME") = Dato(2)
+                .Item("NOME") = Dato(3)
+                .Item("SESSO") = Dato(4)
+                .Item("DATANASCITA") = Dato(5)
+                .Item("COMUNENASCITA") = Dato(6)
+                .Item("PRNASCITA") = Dato(7)
+                .Item("CATECORIEPARTICOLARI") = Dato(8)
+                .Item("EVENTIECCEZ") = Dato(9)
+                .Item("CASIDIESCLUSIONE") = Dato(10)
+                .Item("STATOESTERO") = Dato(37)
+
+                .Item("COMUNE2023") = Dato(11)
+                .Item("PR2023") = Dato(12)
+                .Item("CODICECOMUNE2023") = Dato(13)
+                .Item("COMUNE2024") = Dato(14)
+                .Item("PR2024") = Dato(15)
+                .Item("CODICECOMUNE2024") = Dato(16)
+
+                .Item("RCF") = Dato(17)
+                .Item("ECF") = Dato(18)
+                .Item("ELOCALITA") = Dato(19)
+                .Item("EINDIRIZZO") = Dato(20)
+                .Item("ECODICESTATO") = Dato(21)
+                .Item("ENORESSHUMAKER") = Dato(32)
+
+                .Item("QUADROG") = Dato(22)
+                .Item("QUADROH") = Dato(23)
+                .Item("QUADROL") = Dato(35)
+                .Item("DatoAnomalo") = Dato(24)
+                .Item("ORDINEINTERNO") = Dato(25)
+                .Item("NMODULIG") = Dato(26)
+                .Item("NMODULIH") = Dato(27)
+                .Item("NMODULIL") = Dato(36)
+                .Item("TIPOINVIO") = Dato(28)
+                .Item("PROTOCOLLO_SOST_ANN") = Dato(29)
+                .Item("PROTOCOLLO") = Dato(30)
+                .Item("FUSIONECOMUNI2024") = Dato(33)
+                .Item("FUSIONECOMUNI2023") = Dato(34)
+                .Item("FLAGCONFERMA") = Dato(38)
+
+                .Item("CHEK") = False
+                .EndEdit()
+            End With
+        End If
+
+        CreaRecordH(Progressivo, Riga)
+        Exit Sub
+
+errHandler:
+        If GestioneERRORE(Err.Number, Err.Description, Me.Text & " - SalvaH_Da_Abaco", False) <> "N" Then Resume Next
+    End Sub
+
+End Class

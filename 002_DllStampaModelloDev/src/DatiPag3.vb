@@ -1,0 +1,99 @@
+''' <summary>
+''' Indexes of the page 3 array of the summary layout (clsStampaModelloSintetico.CreaFoglio3): each
+''' value is the DB001nnn field number that IniziaStampa copies into that slot. Read off the caller
+''' (the 73 slots it fills, in page order) and checked against the ordinary layout's pages 6 and 7,
+''' which print the same fields: zero-blanked raw values, the date, the two check boxes and the row
+''' groupings fall on the same numbers.
+''' </summary>
+Friend Enum DatiPag3
+    ' Row at y 77
+    PeriodoRifProg = 411
+    MesiLegaleRappProg = 412
+    ContrattoTempoIndeterminatoProg = 413
+    DataCessazioneRapporto = 415
+    ' y 125
+    ComandoTotUtilizzi = 416
+    ComandoTotUtilizziRetribuiti = 417
+    ComandoTotUtilizziNonRetrib = 418
+    ComandoTotNETTOTTENUTO = 419
+    ComandoanzianitaEffettiva = 420
+    ' y 160
+    ComandoTotScoperto = 421
+    ComandoTotNonUtilizzatiIndennizzati = 422
+    ComandoTotNettoRimborsato = 423
+    ' y 198
+    AnzianitaContDisocc = 431
+    GGDisocc = 432
+    ImponibileDisocc = 433
+    ImpResidAnniPrecDisocc = 434
+    ImpUtilizzatoDisocc = 435
+    ImpPagatoTramCassaEdileDisocc = 436
+    SaldoDisocc = 437
+    ' y 232
+    CIGnutilizzatoDisocc = 440
+    RestoCIGDisocc = 441
+    CoeffDisocc = 442
+    codFineDisocc = 443
+    RispDisocc = 444
+    ' y 270
+    ImponibileCorrisp = 455
+    ImpRatei = 456
+    TotImponibileCorrisp = 457
+    ImpResidAnniPrecCorrisp = 462
+    TotImpnEroCorrisp = 463
+    ImpVersamentoTramCassaEdileCorrisp = 464
+    TotErogatoCorrisp = 465
+    SaldoNettoDopoRatei = 469
+    ' y 305
+    ImponibileFerie = 471
+    RispFeriePermessoNontratt = 472
+    CodAnticipoTFR = 473
+    ImponibileTFR = 474
+    ImpTFRIppica = 475
+    ImpAsseg540 = 476
+    SaldoNettFinale = 479
+    ' y 342
+    GiorniMalattiaGettito = 481
+    ImpMalattiaGettito = 482
+    ImpMensilitaAggiuntiveGettito = 483
+    ' y 378
+    ImponibileSanatoriaGettito = 496
+    ContributoSanatoriaGettito = 497
+    ImponibileRecupero = 498
+    ContributoRecupero = 499
+    ' y 401
+    ImponibileConguaglio = 500
+    ContributoConguaglio = 501
+    ' y 437
+    ImponibileTrasferimento = 511
+    ImpAsseg100Trasferimento = 512
+    ImpAsseg80Trasferimento = 513
+    ContributoTrasferimento = 514
+    ' y 473
+    ImpSanzioneLavorazioneIrreg = 515
+    ImpSanzioneMancataRegolarizzazione = 516
+    ' y 510
+    FaidaDaVersareAssicurazione = 531
+    ImponibilePrevidenza = 532
+    ALRIMPONIBILI = 533
+    Imponibile_x_FIS = 534
+    Imponibile_x_Conguaglio = 535
+    ' y 533
+    NumeroRecupero = 536
+    ERRATOREFISC = 538
+    ERRATO_x_CONG = 539
+    ' y 557
+    ImponibileFiscRecup = 540
+    TotInps2 = 541
+    SaldoNetto = 542
+    ImponibilePrevidenzaRecup = 543
+    ' y 582
+    AlriImponibiliPrevRecup = 544
+    ImponibiliRecup_X_FIS = 545
+    ImponibiliRecup_X_Conguaglio = 546
+    ' y 617
+    SanzioneArticolo14LotiFiche = 561
+    RitardoVersamentoLicenziamento = 562
+    ImpSanzioneEvasioneFiscale = 563
+    Interessi69 = 564
+End Enum
