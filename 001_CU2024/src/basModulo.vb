@@ -247,7 +247,13 @@ Public Module basModulo
     ''' </summary>
     Public Sub ApriLink(ByVal Percorso As String)
         Try
-            Process.Start(Percorso.Replace("\"c, IO.Path.DirectorySeparatorChar))
+            Percorso = Percorso.Replace("\"c, IO.Path.DirectorySeparatorChar)
+            ' Mono's shell open never reaches the desktop's opener, so on Linux xdg-open is called by name.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                Process.Start(New ProcessStartInfo("xdg-open", """" & Percorso & """") With {.UseShellExecute = False})
+            Else
+                Process.Start(Percorso)
+            End If
         Catch ex As Exception
             GestioneERRORE(0, ex.Message, "ApriLink", False)
         End Try

@@ -139,8 +139,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsSelection As New OptionsSelection
         Public ReadOnly Property OptionsView As New OptionsView
 
+        ''' <summary>The selected rows; without multiple selection, the focused row (the first one until another is clicked).</summary>
         Public Function GetSelectedRows() As Integer()
             If GridControl Is Nothing Then Return New Integer() {}
+            If Not OptionsSelection.MultiSelect AndAlso GridControl.SelectedRows.Count = 0 AndAlso GridControl.Rows.Count > 0 Then
+                Return New Integer() {If(GridControl.CurrentRow Is Nothing, 0, GridControl.CurrentRow.Index)}
+            End If
             Return GridControl.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).OrderBy(Function(i) i).ToArray()
         End Function
         ''' <summary>The bound object of the row (a DataRowView for a DataTable), or Nothing.</summary>
