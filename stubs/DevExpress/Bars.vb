@@ -8,16 +8,11 @@ Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraBars
     Public Enum BarItemLinkAlignment
         [Default]
-        Left
         Right
     End Enum
 
     Public Class ItemClickEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Item As BarItem
-        Public Sub New(item As BarItem)
-            Me.Item = item
-        End Sub
     End Class
 
     Public Class BarItemAppearance
@@ -71,7 +66,7 @@ Namespace DevExpress.XtraBars
         Public Property RibbonStyle As Ribbon.RibbonItemStyles
         Protected Overrides Function NewLink() As ToolStripItem
             Dim b As New ToolStripButton With {.TextImageRelation = TextImageRelation.ImageAboveText}
-            AddHandler b.Click, Sub() RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
+            AddHandler b.Click, Sub() RaiseEvent ItemClick(Me, New ItemClickEventArgs())
             Return b
         End Function
     End Class
@@ -121,25 +116,16 @@ End Namespace
 Namespace DevExpress.XtraBars.Ribbon
     Public Enum RibbonControlStyle
         [Default]
-        Office2007
-        Office2010
-        Office2013
         Office2019
     End Enum
 
-    <Flags>
     Public Enum RibbonItemStyles
-        [Default] = 0
-        Large = 1
-        SmallWithText = 2
-        SmallWithoutText = 4
-        All = 7
+        [Default]
+        Large
     End Enum
 
     Public Enum ShowPageHeadersMode
         [Default]
-        Show
-        Hide
         ShowOnMultiplePages
     End Enum
 

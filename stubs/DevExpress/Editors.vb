@@ -10,7 +10,6 @@ Namespace DevExpress.XtraEditors
     Public Enum FindMode
         [Default]
         Always
-        FindClick
     End Enum
 
     Public Class TextEdit
@@ -70,9 +69,10 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
             For Each eb In Properties.Buttons
-                Dim b As New Button With {.Dock = DockStyle.Right, .Width = 22, .Cursor = Cursors.Default,
+                Dim b As New Button With {.Dock = DockStyle.Right, .Width = 22, .Cursor = Cursors.Default, .FlatStyle = FlatStyle.Flat,
+                    .Padding = Padding.Empty, .Font = New Font(Font.FontFamily, 6.0F), .BackColor = SystemColors.Control,
                     .Text = If(eb.Kind = ButtonPredefines.Combo, "v", If(eb.Kind = ButtonPredefines.Delete, "x", "..."))}
-                AddHandler b.Click, Sub() RaiseEvent ButtonClick(Me, New ButtonPressedEventArgs(eb))
+                AddHandler b.Click, Sub() RaiseEvent ButtonClick(Me, New ButtonPressedEventArgs())
                 Controls.Add(b)
             Next
         End Sub
@@ -131,7 +131,6 @@ End Namespace
 
 Namespace DevExpress.XtraEditors.Controls
     Public Enum ButtonPredefines
-        Glyph
         Ellipsis
         Combo
         Delete
@@ -148,19 +147,14 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Class ButtonPressedEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Button As EditorButton
-        Public Sub New(button As EditorButton)
-            Me.Button = button
-        End Sub
     End Class
 
     ''' <summary>An entry of a value/description combo: shows Description, stands for Value.</summary>
     Public Class ImageComboBoxItem
         Public ReadOnly Property Description As String
         Public ReadOnly Property Value As Object
-        Public ReadOnly Property ImageIndex As Integer
-        Public Sub New(description As String, value As Object, imageIndex As Integer)
-            Me.Description = description : Me.Value = value : Me.ImageIndex = imageIndex
+        Public Sub New(description As String, value As Object)
+            Me.Description = description : Me.Value = value
         End Sub
         Public Overrides Function ToString() As String
             Return Description
@@ -174,7 +168,7 @@ Namespace DevExpress.XtraEditors.Controls
             Me.combo = combo
         End Sub
         Public Sub Add(description As String, value As Object, Optional imageIndex As Integer = -1)
-            combo.Items.Add(New ImageComboBoxItem(description, value, imageIndex))
+            combo.Items.Add(New ImageComboBoxItem(description, value))
         End Sub
         Public Sub Clear()
             combo.Items.Clear()

@@ -41,6 +41,13 @@ Namespace DevExpress.XtraGrid
             Next
         End Sub
 
+        ''' <summary>Raised once the mouse message is over, so that a handler may close and dispose the form.</summary>
+        Public Shadows Event DoubleClick As EventHandler
+        Protected Overrides Sub OnDoubleClick(e As EventArgs)
+            MyBase.OnDoubleClick(e)
+            BeginInvoke(New Action(Sub() RaiseEvent DoubleClick(Me, e)))
+        End Sub
+
         ''' <summary>A click on the check column flips the Boolean in the bound row.</summary>
         Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
             MyBase.OnCellContentClick(e)
@@ -94,13 +101,11 @@ End Namespace
 Namespace DevExpress.XtraGrid.Views.Grid
     Public Enum GridMultiSelectMode
         RowSelect
-        CellSelect
         CheckBoxRowSelect
     End Enum
 
     Public Enum GridBestFitMode
         [Default]
-        Fast
         Full
     End Enum
 

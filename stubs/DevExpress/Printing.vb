@@ -6,8 +6,6 @@ Imports System.Drawing.Printing
 Namespace DevExpress.XtraPrinting
     Public Class XtraPageSettings
         Public Property Landscape As Boolean
-        Public Property PaperKind As PaperKind = PaperKind.A4
-        Public Property Margins As New Margins(40, 40, 40, 40)
     End Class
 
     ''' <summary>Page setup of a list print, filled in by the PrintInitialize handlers.</summary>
@@ -27,26 +25,17 @@ Namespace DevExpress.XtraPrinting
             Me.ps = ps
         End Sub
 
-        ''' <summary>Page size in hundredths of an inch (A4 unless the paper kind is Letter or A3).</summary>
-        Private ReadOnly Property PageSize As Size
-            Get
-                Dim s = If(ps.PageSettings.PaperKind = PaperKind.Letter, New Size(850, 1100),
-                         If(ps.PageSettings.PaperKind = PaperKind.A3, New Size(1169, 1654), New Size(827, 1169)))
-                Return If(ps.PageSettings.Landscape, New Size(s.Height, s.Width), s)
-            End Get
-        End Property
-
-        ''' <summary>The pages drawn on bitmaps at 100 dpi.</summary>
+        ''' <summary>The pages drawn on A4 bitmaps at 100 dpi, with margins of 0.4 inch.</summary>
         Public Function RenderPages() As List(Of Bitmap)
             Dim pages As New List(Of Bitmap)
-            Dim m = ps.PageSettings.Margins, sz = PageSize
+            Dim sz = If(ps.PageSettings.Landscape, New Size(1169, 827), New Size(827, 1169))
             row = 0 : page = 0
             Do
                 Dim bmp As New Bitmap(sz.Width, sz.Height)
                 bmp.SetResolution(100, 100)
                 Using g = Graphics.FromImage(bmp)
                     g.Clear(Color.White)
-                    DrawPage(g, New Rectangle(m.Left, m.Top, sz.Width - m.Left - m.Right, sz.Height - m.Top - m.Bottom))
+                    DrawPage(g, New Rectangle(40, 40, sz.Width - 80, sz.Height - 80))
                 End Using
                 pages.Add(bmp)
             Loop While row < grid.Rows.Count
@@ -61,7 +50,7 @@ Namespace DevExpress.XtraPrinting
         Protected Overrides Sub OnQueryPageSettings(e As QueryPageSettingsEventArgs)
             MyBase.OnQueryPageSettings(e)
             e.PageSettings.Landscape = ps.PageSettings.Landscape
-            e.PageSettings.Margins = ps.PageSettings.Margins
+            e.PageSettings.Margins = New Margins(40, 40, 40, 40)
         End Sub
 
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)

@@ -84,10 +84,6 @@ Namespace DevExpress.XtraBars.Navigation
 
     Public Class SelectedPageChangedEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Page As NavigationPageBase
-        Public Sub New(page As NavigationPageBase)
-            Me.Page = page
-        End Sub
     End Class
 
     ''' <summary>The pages of a TabPane: adding a page already in the pane does nothing.</summary>
@@ -129,7 +125,7 @@ Namespace DevExpress.XtraBars.Navigation
         End Property
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            If Not initializing Then RaiseEvent SelectedPageChanged(Me, New SelectedPageChangedEventArgs(SelectedPage))
+            If Not initializing Then RaiseEvent SelectedPageChanged(Me, New SelectedPageChangedEventArgs())
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             initializing = True

@@ -11,7 +11,6 @@ Namespace DevExpress.Utils
 
     Public Enum HorzAlignment
         [Default]
-        Near
         Center
         Far
     End Enum
@@ -20,7 +19,6 @@ Namespace DevExpress.Utils
         [Default]
         Title
         Light
-        Card
     End Enum
 
     Public Class AppearanceOptions
@@ -74,7 +72,6 @@ End Namespace
 Namespace DevExpress.Data.Mask
     Public Class NumericMaskManager
         Public Enum ValueAfterDelete
-            [Default]
             Null
             Zero
             ZeroThenNull
@@ -101,8 +98,5 @@ Namespace DevExpress.XtraEditors.Mask
         None
         Numeric
         Simple
-        Regular
-        RegEx
-        DateTime
     End Enum
 End Namespace
