@@ -117,68 +117,20 @@ Partial Public Class frmModello
 
     ''' <summary>
     ''' Saves the H section just filled from Abaco (the field globals and Dato) under payee
-    ''' Progressivo as module Riga, as frmCU's SalvaH does. The first module (Aggiungi False)
-    ''' also adds the payee's D row; a further module (True) only raises the row's H module count.
+    ''' Progressivo as module Riga. The first module (Aggiungi False) adds the payee's D row through
+    ''' AggiungiRiga, which numbers it ProgressivoLibero(), the number the caller has just taken; a
+    ''' further module (True) only raises the row's H module count.
     ''' </summary>
     Private Sub SalvaH_Da_Abaco(ByVal Progressivo As Long, ByVal Riga As Integer, ByVal Aggiungi As Boolean)
         On Error GoTo errHandler
 
-        If Aggiungi Then
-            For Each R As DataRow In dsD.Tables("D").Select("PROGRESSIVO=" & Progressivo)
-                R("NMODULIH") = Riga
-            Next
-        Else
-            Dim R As DataRow = dsD.Tables("D").NewRow
-            dsD.Tables("D").Rows.Add(R)
-            With R
-                .BeginEdit()
-                .Item("PROGRESSIVO") = Progressivo
-                .Item("CF") = Dato(1)
-                .Item("COGNOME") = Dato(2)
-                .Item("NOME") = Dato(3)
-                .Item("SESSO") = Dato(4)
-                .Item("DATANASCITA") = Dato(5)
-                .Item("COMUNENASCITA") = Dato(6)
-                .Item("PRNASCITA") = Dato(7)
-                .Item("CATECORIEPARTICOLARI") = Dato(8)
-                .Item("EVENTIECCEZ") = Dato(9)
-                .Item("CASIDIESCLUSIONE") = Dato(10)
-                .Item("STATOESTERO") = Dato(37)
-
-                .Item("COMUNE2023") = Dato(11)
-                .Item("PR2023") = Dato(12)
-                .Item("CODICECOMUNE2023") = Dato(13)
-                .Item("COMUNE2024") = Dato(14)
-                .Item("PR2024") = Dato(15)
-                .Item("CODICECOMUNE2024") = Dato(16)
-
-                .Item("RCF") = Dato(17)
-                .Item("ECF") = Dato(18)
-                .Item("ELOCALITA") = Dato(19)
-                .Item("EINDIRIZZO") = Dato(20)
-                .Item("ECODICESTATO") = Dato(21)
-                .Item("ENORESSHUMAKER") = Dato(32)
-
-                .Item("QUADROG") = Dato(22)
-                .Item("QUADROH") = Dato(23)
-                .Item("QUADROL") = Dato(35)
-                .Item("DatoAnomalo") = Dato(24)
-                .Item("ORDINEINTERNO") = Dato(25)
-                .Item("NMODULIG") = Dato(26)
-                .Item("NMODULIH") = Dato(27)
-                .Item("NMODULIL") = Dato(36)
-                .Item("TIPOINVIO") = Dato(28)
-                .Item("PROTOCOLLO_SOST_ANN") = Dato(29)
-                .Item("PROTOCOLLO") = Dato(30)
-                .Item("FUSIONECOMUNI2024") = Dato(33)
-                .Item("FUSIONECOMUNI2023") = Dato(34)
-                .Item("FLAGCONFERMA") = Dato(38)
-
-                .Item("CHEK") = False
-                .EndEdit()
-            End With
+        If Not Aggiungi Then
+            AggiungiRiga(False, Riga, 0, 0, True, Progressivo)
+            Exit Sub
         End If
-
+        For Each R As DataRow In dsD.Tables("D").Select("PROGRESSIVO=" & Progressivo)
+            R("NMODULIH") = Riga
+        Next
         CreaRecordH(Progressivo, Riga)
         Exit Sub
 
