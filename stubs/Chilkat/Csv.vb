@@ -40,6 +40,8 @@ Namespace Chilkat
                     Dim primaRiga As Boolean = True
                     While Not p.EndOfData
                         Dim campi As String() = p.ReadFields()
+                        ' A delimiter at the end of a line closes its last field (as on every line of CU2024's sample file).
+                        If campi.Length > 1 AndAlso campi(campi.Length - 1) = "" Then Array.Resize(campi, campi.Length - 1)
                         If primaRiga Then Colonne = campi.Length
                         If Not (primaRiga And HasColumnNames) Then Righe.Add(campi)
                         primaRiga = False
