@@ -112,10 +112,9 @@ Errore:
         Rec.AddNew()
         Rec.Fields("CodiceAz").Value = CodAnaAzienda
         Rec.Fields("TIPOINVIO").Value = TipoInvio
-        ' NG, NH and NL all take the same count from BDato(24).
-        Rec.Fields("NG").Value = csLong(BDato(24))
+        Rec.Fields("NG").Value = csLong(BDato(23))
         Rec.Fields("NH").Value = csLong(BDato(24))
-        Rec.Fields("NL").Value = csLong(BDato(24))
+        Rec.Fields("NL").Value = csLong(BDato(26))
         Rec.Fields("CT").Value = (csLong(BDato(25)) <> 0)
         Rec.Fields("TIPO_IMPEGNO").Value = BDato(28)
         Rec.Fields("DATAIMPEGNO").Value = csData(BDato(29))

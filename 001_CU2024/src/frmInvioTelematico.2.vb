@@ -171,8 +171,9 @@ errRichiamaModelli:
                                        e As EventArgs) Handles optIntermediario2.CheckedChanged,
                                        optIntermediario1.CheckedChanged
         ' The sender role decides which tax codes the combo offers. Only a change the user makes
-        ' counts: Load sets the option itself and then fills the combo.
-        If CType(sender, RadioButton).Checked AndAlso CType(sender, RadioButton).Focused Then CompilaComboCF()
+        ' counts: Load sets the option itself and then fills the combo. The option is the active
+        ' control already when the keyboard checks it (before it has the focus) and when it is clicked.
+        If CType(sender, RadioButton).Checked AndAlso ActiveControl Is sender Then CompilaComboCF()
     End Sub
 
 End Class ' Frm_InvioTelematico

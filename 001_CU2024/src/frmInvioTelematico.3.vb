@@ -214,6 +214,8 @@ errori:
         ElseIf TypeOf Valore Is String Then
             Testo = Trim(Valore)
             If Testo Like "##/##/####" Then Testo = Replace(Testo, "/", "")
+            ' Text of zeros only (a code left at "0", an empty masked field) is no value either.
+            If Replace(Testo, "0", "") = "" Then Exit Sub
             Do While Testo <> ""
                 n = Math.Min(16 - Len(Segno), Len(Testo))
                 Do While n > 1 And n < Len(Testo) And Mid(Testo, n, 1) = " "

@@ -169,6 +169,8 @@ Public Class TelematicoTests
         Assert.Contains("DB001010" & "1".PadLeft(16), D1)
         Assert.Contains("DA001001ALFA SERVIZI SRL", D1)
         Assert.DoesNotContain(D1, Function(s) s.StartsWith("DB001002") OrElse s.StartsWith("DA002030") OrElse s.StartsWith("DA002043"))
+        ' So is text of zeros only: EVENTIECCEZ is "0".
+        Assert.DoesNotContain(D1, Function(s) s.StartsWith("DA002009"))
         ' Codes in ascending order, at most 75 to a record: G module 2 fills one D record and goes on in the next.
         Assert.Equal(D1.OrderBy(Function(s) s.Substring(0, 8), StringComparer.Ordinal), D1)
         Assert.Equal(75, Slot(Rec(3)).Count)
@@ -194,7 +196,7 @@ Public Class TelematicoTests
 
         Confronta(AzSorgente, Righe("SELECT * FROM AB_AZIENDE").Single())
         Dim Fr = Righe("SELECT * FROM AB_FRONTESPIZIO").Single()
-        For Each Colonna As String In {"TIPOINVIO", "CT", "TIPO_IMPEGNO", "DATAIMPEGNO", "DATAFIRMA", "FIRMA", "EVENTIECCEZIONALI"}
+        For Each Colonna As String In {"TIPOINVIO", "NG", "NH", "NL", "CT", "TIPO_IMPEGNO", "DATAIMPEGNO", "DATAFIRMA", "FIRMA", "EVENTIECCEZIONALI"}
             Assert.Equal(Valore(FrSorgente(Colonna)), Valore(Fr(Colonna)))
         Next
         Confronta(CTSorgente, Righe("SELECT * FROM CT").Single(), "ID")
@@ -208,6 +210,33 @@ Public Class TelematicoTests
         Confronta(HSorgente.Single(), Righe("SELECT * FROM H").Single(), "ID")
         Confronta(LSorgente.Single(), Righe("SELECT * FROM L").Single(), "ID")
         basModulo.Base.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SceltaContribuente_RiempieMittentiEModelli()
+        Apri(TestDb.CreateDatabase())
+        Aggiungi("AB_AZIENDE", "CodiceAz", "CU00001", "CF", CFSostituto, "Persona", False, "RS", "ALFA SERVIZI SRL", "INTCF", "BNCGNN70A01F205X")
+        Aggiungi("AB_AZIENDE", "CodiceAz", "CU00002", "CF", "12345678903", "Persona", False, "RS", "BETA SNC", "INTCF", "")
+        For Each Codice As String In {"CU00001", "CU00002"}
+            Aggiungi("AB_FRONTESPIZIO", "CodiceAz", Codice, "TIPOINVIO", "0", "INVIATO", False, "DATACREAZIONEMOD", Date.Today)
+        Next
+        Dim Form As New frmInvioTelematico
+        Try
+            Form.Show()
+            Windows.Forms.Application.DoEvents()
+            Dim Lista As DataTable = CType(Membro(Form, "DataSetListaModelli"), DataSet).Tables("ListaModelli")
+            Assert.Equal(CFSostituto, Lista.Rows.Cast(Of DataRow).Single()("CF"))
+            ' Choosing "Contribuente" (the option becomes the active control as it is clicked) lists
+            ' the companies that send their own file; the only one is chosen and its model listed.
+            Dim Contribuente As Windows.Forms.RadioButton = Membro(Form, "optIntermediario2")
+            Form.ActiveControl = Contribuente
+            Contribuente.Checked = True
+            Assert.Equal("12345678903", CStr(Membro(Form, "cmbCF").EditValue))
+            Assert.Equal("12345678903", Lista.Rows.Cast(Of DataRow).Single()("CF"))
+        Finally
+            Form.Dispose()
+            basModulo.Base.Close()
+        End Try
     End Sub
 
     <Fact>
