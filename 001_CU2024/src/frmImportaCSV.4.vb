@@ -112,9 +112,10 @@ Partial Public Class frmImportaCSV
             Dato(35) = True
             Dato(25) = "" 'Prog univoco
             Dato(26) = 0 'Check responsabile
-            Dato(27) = 1 'data controllabile
+            ' The row has one L module and no H module (NMODULIH is Dato(27), NMODULIL Dato(36)).
+            Dato(27) = 0 'data controllabile
 
-            Dato(36) = 0 'KMsg
+            Dato(36) = 1 'KMsg
             'Campi automi
             Dato(28) = "0"
             Dato(29) = "0"
