@@ -21,9 +21,10 @@ Public Module basModulo
     ' Answers of frmSceltaModello and frmRicerca.
     Public ModelloNuovo As Boolean
     Public RisultatoRicerca As String = ""
-    ' The payee's D-row data by index (1 CF ... 38 FLAGCONFERMA, see frmModello.AggiungiRiga) and
-    ' the module being written of each section.
-    Public Dato(38) As String
+    ' The payee's D-row data by index (1 CF ... 38 FLAGCONFERMA, see frmModello.AggiungiRiga), texts,
+    ' flags and counts as the callers store them (the Abaco import gives FLAGCONFERMA 0), and the
+    ' module being written of each section.
+    Public Dato(38) As Object
     Public NModuloQG, NModuloQH, NModuloQL As Long
     Public ANNOTAZIONI As String = ""
 
@@ -187,6 +188,11 @@ Public Module basModulo
             For i As Integer = 0 To UBound(Dato)
                 Dato(i) = ""
             Next
+            ' The flags (sections, anomaly, Schumacker, confirmation) and module counts are read as values.
+            For Each i As Integer In {22, 23, 24, 32, 35, 38}
+                Dato(i) = False
+            Next
+            Dato(26) = 0 : Dato(27) = 0 : Dato(36) = 0
         End If
     End Sub
 

@@ -186,4 +186,37 @@ errHandler:
         If GestioneERRORE(Err.Number, Err.Description, Me.Text & " - SalvaH_Da_Abaco", False) <> "N" Then Resume Next
     End Sub
 
+    ''' <summary>
+    ''' Shows the anomalous payees (DatoAnomalo, those AccendiLBLAnomalie counts in the red status
+    ''' item) in red.
+    ''' </summary>
+    Private Sub GridViewPercipienti_RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles GridViewPercipienti.RowStyle
+        If e.RowHandle < 0 Then Exit Sub
+        Dim Riga As DataRowView = GridViewPercipienti.GetRow(e.RowHandle)
+        If Riga IsNot Nothing AndAlso Not IsDBNull(Riga("DatoAnomalo")) AndAlso CBool(Riga("DatoAnomalo")) Then e.Appearance.ForeColor = Color.Red
+    End Sub
+
+    ''' <summary>
+    ''' A minute after a change, saves the model as "Salva" does; not while frmCU is open on one of
+    ''' its payees (CUAperta) nor while the form is disabled (a save, a print or a clear running),
+    ''' when it tries again at the next tick.
+    ''' </summary>
+    Private Sub TimerAutoSalvataggio_Tick(sender As Object, e As EventArgs) Handles TimerAutoSalvataggio.Tick
+        If GetSetting("CU2024", "Run", "CUAperta", "") = "Si" OrElse Not Enabled Then Exit Sub
+        TimerAutoSalvataggio.Enabled = False
+        If ControllaDati() Then Salva()
+    End Sub
+
+    ''' <summary>
+    ''' While the print library runs: once its error handling has set CU2024\Run\ChiudiXErrore to
+    ''' "SI" (the report answered "N"), clears the flag and ends the program, as the handlers here
+    ''' do after an "N".
+    ''' </summary>
+    Private Sub TimerErroreiClassi_Tick(sender As Object, e As EventArgs) Handles TimerErroreiClassi.Tick
+        If GetSetting("CU2024", "Run", "ChiudiXErrore", "") <> "SI" Then Exit Sub
+        TimerErroreiClassi.Enabled = False
+        SaveSetting("CU2024", "Run", "ChiudiXErrore", "")
+        End
+    End Sub
+
 End Class

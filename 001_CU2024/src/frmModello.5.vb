@@ -212,9 +212,8 @@ errHandler:
                 txtINTEMAIL.Text = rs("INTEMAIL").Value
             End If
 
-            ' This runs after the AB_FRONTESPIZIO read, so whenever a CT row exists its
-            ' FIRMASOSTITUTO value replaces the FIRMA value set earlier.
-            chkFIRMA.Checked = rs("FIRMASOSTITUTO").Value
+            ' The CT section's own "FIRMA DEL SOSTITUTO" box, which Salva writes to FIRMASOSTITUTO.
+            chkFIRMASOSTITUTO.Checked = rs("FIRMASOSTITUTO").Value
             lblCT.Text = "X"
         End If
         rs.Close()
@@ -340,6 +339,8 @@ errHandler:
                 Base.Execute(strDELETE("SQL") & "D WHERE ID=" & CLng(lblID.Text))
                 Base.Execute(strDELETE("SQL") & "G1 WHERE ID=" & CLng(lblID.Text))
                 Base.Execute(strDELETE("SQL") & "G2 WHERE ID=" & CLng(lblID.Text))
+                Base.Execute(strDELETE("SQL") & "G3 WHERE ID=" & CLng(lblID.Text))
+                Base.Execute(strDELETE("SQL") & "G4 WHERE ID=" & CLng(lblID.Text))
                 Base.Execute(strDELETE("SQL") & "H WHERE ID=" & CLng(lblID.Text))
                 Base.Execute(strDELETE("SQL") & "L WHERE ID=" & CLng(lblID.Text))
 

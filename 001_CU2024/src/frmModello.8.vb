@@ -27,7 +27,7 @@ Partial Public Class frmModello
 
 
     ''' <summary>
-    ''' With aModifica True it rewrites the selected grid row and rebuilds its H, G and L sections
+    ''' With aModifica True it rewrites the D row of aProgressivoInModifica and rebuilds its H, G and L sections
     ''' under aProgressivoInModifica. Otherwise it adds a new D row with a new progressive and
     ''' creates its sections.
     ''' </summary>
@@ -35,11 +35,11 @@ Partial Public Class frmModello
         On Error GoTo gesError
 
         If aModifica Then                                   ' Modifica
-            Dim Sel = GridViewPercipienti.GetSelectedRows
-            ' In edit mode with no selection nothing changes, and the anomaly refresh and autosave
-            ' are skipped too.
+            ' The payee being edited is the row of aProgressivoInModifica: frmCU may have added it
+            ' itself (a new payee's first module), and the grid's selection need not be on it.
+            Dim Sel() As DataRow = dsD.Tables("D").Select("PROGRESSIVO=" & aProgressivoInModifica)
             If Sel.Length = 0 Then Exit Sub
-            Dim drv As DataRowView = GridViewPercipienti.GetRow(Sel(0))
+            Dim drv As DataRow = Sel(0)
 
             With drv
                 .BeginEdit()

@@ -1,6 +1,7 @@
 ' Stand-in for DevExpress.XtraGrid (GridControl, GridView, GridColumn), built on the WinForms DataGridView:
 ' the GridControl is a read-only, row-selecting DataGridView bound to DataSource/DataMember; its GridView lists the
-' columns to show and a check column (OptionsSelection.CheckBoxSelectorField) whose ticks are written to the table.
+' columns to show and a check column (OptionsSelection.CheckBoxSelectorField) whose ticks are written to the table;
+' RowStyle handlers colour its rows.
 Imports System.ComponentModel
 Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Columns
@@ -61,6 +62,16 @@ Namespace DevExpress.XtraGrid
                 dlg.ShowDialog(FindForm())
             End Using
         End Sub
+
+        ''' <summary>Each cell of a data row takes the colours its view's RowStyle handlers give the row.</summary>
+        Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
+            MyBase.OnCellFormatting(e)
+            Dim view = TryCast(MainView, GridView)
+            If view Is Nothing OrElse e.RowIndex < 0 Then Return
+            Dim a = view.OnRowStyle(e.RowIndex)
+            If a.BackColor <> Color.Empty Then e.CellStyle.BackColor = a.BackColor
+            If a.ForeColor <> Color.Empty Then e.CellStyle.ForeColor = a.ForeColor
+        End Sub
     End Class
 End Namespace
 
@@ -92,6 +103,16 @@ Namespace DevExpress.XtraGrid.Views.Base
 End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Grid
+    ''' <summary>The row being drawn and the appearance a RowStyle handler sets for it.</summary>
+    Public Class RowStyleEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Appearance As New AppearanceObject
+        Public Sub New(rowHandle As Integer)
+            Me.RowHandle = rowHandle
+        End Sub
+    End Class
+
     Public Enum GridMultiSelectMode
         RowSelect
         CellSelect
@@ -154,6 +175,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Sub OnPrintInitialize(ps As XtraPrinting.PrintingSystemBase)
             RaiseEvent PrintInitialize(Me, New PrintInitializeEventArgs(ps))
         End Sub
+        Public Event RowStyle As EventHandler(Of RowStyleEventArgs)
+        Friend Function OnRowStyle(rowHandle As Integer) As AppearanceObject
+            Dim e As New RowStyleEventArgs(rowHandle)
+            RaiseEvent RowStyle(Me, e)
+            Return e.Appearance
+        End Function
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
