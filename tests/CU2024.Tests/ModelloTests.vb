@@ -1,0 +1,628 @@
+' The model editor (frmModello, its default instance as the program uses it) and the payee editor frmCU: load,
+' save, payees, deletes, the grid's row colours, the two timers, list print, recall of earlier certificates, the
+' Abaco and last-year imports, the print path and leaving the model. Dialogs are answered by a timer on the
+' test's thread.
+Imports System.Drawing
+Imports System.Globalization
+Imports System.IO
+Imports System.Reflection
+Imports System.Text.RegularExpressions
+Imports System.Threading
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class ModelloTests
+    Implements IClassFixture(Of ArchivioDiProva), IDisposable
+
+    Private Const CFAzienda As String = "RSSMRA80A01H501U"
+    Private ReadOnly CulturaPrima As CultureInfo = Thread.CurrentThread.CurrentCulture
+
+    Public Sub New()
+        ' The program runs on Italian settings.
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("it-IT")
+        ' The declarant, saved (or found again) as the company screen saves it.
+        basModulo.CodAnaAzienda = ""
+        basModulo.SalvaAB_AZIENDE(CFAzienda, True, "ROSSI", "MARIO", "", "ROMA", "RM", "00100", "VIA ROMA 1", "", "", "", "001", "", "", "", "", "", "", False, "", False, "")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Chiudi()
+        Thread.CurrentThread.CurrentCulture = CulturaPrima
+    End Sub
+
+    ' ---- helpers ----
+
+    ' The program's default instances (My.Forms).
+    Private Shared Function Forms() As Object
+        Return GetType(frmModello).Assembly.GetType("CU2024.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+    End Function
+
+    Private Shared ReadOnly Property Modello As frmModello
+        Get
+            Return Forms().GetType().GetProperty("frmModello").GetValue(Forms())
+        End Get
+    End Property
+
+    ' Disposes the default frmModello (without its save prompt) and the screens the model opens.
+    Private Shared Sub Chiudi()
+        Dim Campo As FieldInfo = Forms().GetType().GetField("m_frmModello", BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        If Campo IsNot Nothing AndAlso Campo.GetValue(Forms()) IsNot Nothing Then Imposta(Modello, "ControllaUscita", False)
+        For Each Nome In {"frmModello", "frmGestioneModello", "frmInvioTelematico"}
+            Forms().GetType().GetProperty(Nome).SetValue(Forms(), Nothing)
+        Next
+    End Sub
+
+    ' Opens model id (0 = new) of type tipo as frmGestioneModello does, and shows it.
+    Private Shared Function ApriModello(id As Long, Optional tipo As String = "0") As frmModello
+        Chiudi()
+        Modello.CreaColonne(tipo, 0)
+        Modello.RichiamaModelloEsistente(id)
+        Modello.Show()
+        Application.DoEvents()
+        Return Modello
+    End Function
+
+    Private Shared Function Ctl(Oggetto As Object, Nome As String) As Object
+        Return Oggetto.GetType().GetProperty(Nome, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Oggetto)
+    End Function
+
+    Private Shared Sub Imposta(Oggetto As Object, Campo As String, Valore As Object)
+        Oggetto.GetType().GetField(Campo, BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(Oggetto, Valore)
+    End Sub
+
+    Private Shared Function Invoca(Oggetto As Object, Nome As String, ParamArray Argomenti() As Object) As Object
+        Return Oggetto.GetType().GetMethod(Nome, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(Oggetto, Argomenti)
+    End Function
+
+    Private Shared Sub Aggiungi(Cn As ADODB.Connection, Tabella As String, ParamArray Valori() As Object)
+        Dim Rs As New ADODB.Recordset
+        Rs.Open("SELECT * FROM " & Tabella, Cn, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
+        Rs.AddNew()
+        For i As Integer = 0 To UBound(Valori) Step 2
+            Rs.Fields(CStr(Valori(i))).Value = Valori(i + 1)
+        Next
+        Rs.Update()
+        Rs.Close()
+    End Sub
+
+    ' The first column of a query on Base, as text, one value a row.
+    Private Shared Function Valori(Sql As String) As List(Of String)
+        Dim Rs As New ADODB.Recordset
+        Valori = New List(Of String)
+        Rs.Open(Sql, basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+        Do While Not Rs.EOF
+            For Each Campo As ADODB.Field In Rs.Fields
+                Valori.Add(Campo.Value & "")
+                Exit For
+            Next
+            Rs.MoveNext()
+        Loop
+        Rs.Close()
+    End Function
+
+    ' Adds a payee to the open model as frmCU's OK does: Dato and the section fields, then AggiungiRiga.
+    Private Shared Sub Percipiente(CF As String, Cognome As String, Optional H As Decimal = 0, Optional G As Decimal = 0, Optional Anomalo As Boolean = False)
+        basModulo.SvuotaDati(True, True, True, True)
+        basModulo.Dato(1) = CF : basModulo.Dato(2) = Cognome : basModulo.Dato(3) = "NOME" : basModulo.Dato(4) = "M"
+        basModulo.Dato(28) = "0" : basModulo.Dato(29) = "0" : basModulo.Dato(30) = "000000"
+        basModulo.Dato(24) = Anomalo
+        basModulo.Dato(23) = H <> 0 : basModulo.Dato(27) = If(H <> 0, 1, 0)
+        basModulo.Dato(22) = G <> 0 : basModulo.Dato(26) = If(G <> 0, 1, 0)
+        basModulo.AU001001 = "A" : basModulo.AU001006 = "0" : basModulo.AU001004 = H : basModulo.AU001008 = H
+        basModulo.DB001001 = G
+        Modello.AggiungiRiga(False, basModulo.Dato(27), basModulo.Dato(26), 0, False, 0)
+    End Sub
+
+    Private Shared Function Salva() As Long
+        Invoca(Modello, "Salva")
+        Return CLng(Ctl(Modello, "lblID").Text)
+    End Function
+
+    Private Shared Function Vive(ds As DataSet) As DataRow()
+        Return ds.Tables(0).Select("", If(ds.Tables(0).Columns.Contains("MODULO"), "PROGRESSIVO, MODULO", "PROGRESSIVO"))
+    End Function
+
+    ' ---- jobs ----
+
+    <Fact>
+    Public Sub ProgressivoLibero_UnoOltreIlPiuAltoDelleRigheVive()
+        Dim m As New frmModello
+        Dim t As DataTable = m.dsD.Tables.Add("D")
+        t.Columns.Add("PROGRESSIVO", GetType(Long))
+        Assert.Equal(1L, m.ProgressivoLibero())
+        For Each p In {3L, 7L}
+            t.Rows.Add(p)
+        Next
+        t.Rows.Add(DBNull.Value)
+        t.AcceptChanges()
+        Assert.Equal(8L, m.ProgressivoLibero())
+        t.Rows(1).Delete()
+        Assert.Equal(4L, m.ProgressivoLibero())
+        m.Dispose()
+    End Sub
+
+    ' J8 load, J9 save, J13 delete of a payee: the save deletes the model's rows by ID and writes the live ones
+    ' again, so saving twice does not double them and another model's rows are left alone.
+    <Fact>
+    Public Sub Salva_RiscriveLeRigheDelModelloPerID_ERichiamaLeRilegge()
+        ApriModello(0)
+        Percipiente("BNCLCU75M10F205P", "ALTRO", H:=100)
+        Dim Altro As Long = Salva()
+
+        Dim m As frmModello = ApriModello(0)
+        Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
+        Percipiente("BNCGNN90T10Z404H", "BIANCHI", G:=30000, Anomalo:=True)
+        Ctl(m, "chkFIRMA").Checked = True
+        Ctl(m, "txtDATAFIRMA").Text = "28/02/2024"
+        Ctl(m, "txtCTCF").Text = CFAzienda
+        Ctl(m, "txtCELLULARE").Text = "3331234567"
+        Ctl(m, "chkFIRMASOSTITUTO").Checked = True
+        Dim ID As Long = Salva()
+        Assert.NotEqual(Altro, ID)
+
+        m = ApriModello(ID)
+        Assert.Equal({"VERDI", "BIANCHI"}, Vive(m.dsD).Select(Function(r) CStr(r("COGNOME"))))
+        Assert.Equal(1000D, CDec(Vive(m.dsH).Single()("AU001004")))
+        Assert.Equal(30000D, CDec(Vive(m.dsG1).Single()("DB001001")))
+        Assert.Single(Vive(m.dsG4))
+        Assert.Equal("1", Ctl(m, "lblNH").Text)
+        Assert.Equal("X", Ctl(m, "lblCT").Text)
+        Assert.Equal("3331234567", Ctl(m, "txtCELLULARE").Text)
+        Assert.True(Ctl(m, "chkFIRMA").Checked)
+        Assert.True(Ctl(m, "chkFIRMASOSTITUTO").Checked)
+        Assert.Equal("Certificazioni con anomalie: 1", Ctl(m, "stbPanelLeftAnamalieDettagli").Caption)
+        Assert.Equal(2, Ctl(m, "GridControlPercipienti").Rows.Count)
+
+        ' VERDI goes with its H module; two saves leave one row each.
+        Invoca(m, "EliminaRiga", m.dsD.Tables("D").DefaultView(0))
+        Salva()
+        Salva()
+        Assert.Equal({"BIANCHI"}, Valori("SELECT COGNOME FROM D WHERE ID=" & ID))
+        Assert.Empty(Valori("SELECT ID FROM H WHERE ID=" & ID))
+        Assert.Single(Valori("SELECT ID FROM G3 WHERE ID=" & ID))
+        Assert.Equal({"ALTRO"}, Valori("SELECT COGNOME FROM D WHERE ID=" & Altro))
+        Assert.Single(Valori("SELECT ID FROM H WHERE ID=" & Altro))
+    End Sub
+
+    ' J9: "Salva" checks the dates and section CT first.
+    <Fact>
+    Public Sub Salva_DataFirmaOCTErrati_MessaggioENienteSalvato()
+        Dim m As frmModello = ApriModello(0)
+        Dim Prima As Integer = Valori("SELECT ID FROM AB_FRONTESPIZIO").Count
+        Ctl(m, "chkFIRMA").Checked = True
+        Ctl(m, "txtDATAFIRMA").Text = "31/02/2024"
+        Using d As New Dialoghi
+            Invoca(m, "BarButtonItemSalva_ItemClick", m, Nothing)
+            Ctl(m, "txtDATAFIRMA").Text = "28/02/2024"
+            Ctl(m, "chkFISCONLINE").Checked = True
+            Ctl(m, "txtCTCF").Text = "BNCLCU75M10F205P"
+            Invoca(m, "BarButtonItemSalva_ItemClick", m, Nothing)
+            Assert.Equal({"Controllo: Data firma sostituto non valida.", "Controllo: Il codice fiscale del sostituto richiedente non è uguale al dichiarante."}, d.Messaggi)
+            Assert.Equal(Prima, Valori("SELECT ID FROM AB_FRONTESPIZIO").Count)
+            Ctl(m, "txtCTCF").Text = CFAzienda
+            Invoca(m, "BarButtonItemSalva_ItemClick", m, Nothing)
+            Assert.Equal(2, d.Messaggi.Count)
+        End Using
+        Assert.Equal({"True"}, Valori("SELECT FISCONLINE FROM CT WHERE ID=" & Ctl(m, "lblID").Text))
+    End Sub
+
+    ' frmCU: leaving the tax code fills sex, birth date and place (comune with its province, or foreign
+    ' state); leaving a comune fills its province and code; an unknown Tabella C code is refused.
+    <Fact>
+    Public Sub FrmCU_CodiceFiscaleEComuneCompilanoICampi()
+        ApriModello(0)
+        For Each Caso As String() In New String()() {New String() {"VRDLGU85C55D704A", "F", "15/03/1985", "FORLI'", "FC"},
+                                                     New String() {"BNCGNN90T10Z404H", "M", "10/12/1990", "STATI UNITI D'AMERICA", ""}}
+            Using cu As New frmCU
+                cu.Rigo(False, False, False, False, 0, "0")
+                Ctl(cu, "txtCF").Text = Caso(0)
+                Invoca(cu, "txtCF_LostFocus", cu, EventArgs.Empty)
+                Assert.Equal(Caso(1), Ctl(cu, "cmbSESSO").EditValue)
+                Assert.Equal(Caso(2), Ctl(cu, "txtDATANASCITA").Text)
+                Assert.Equal(Caso(3), Ctl(cu, "txtCOMUNENASCITA").Text)
+                Assert.Equal(Caso(4), Ctl(cu, "txtPRNASCITA").Text)
+            End Using
+        Next
+        Using cu As New frmCU, d As New Dialoghi
+            cu.Rigo(False, False, False, False, 0, "0")
+            Ctl(cu, "txtCOMUNE2024").Text = "Milano"
+            Invoca(cu, "txtComune_LostFocus", Ctl(cu, "txtCOMUNE2024"), EventArgs.Empty)
+            Assert.Equal("MI", Ctl(cu, "txtPR2024").Text)
+            Assert.Equal("F205", Ctl(cu, "txtCODICECOMUNE2024").Text)
+            Ctl(cu, "txtDN001001").Text = "AA"
+            Invoca(cu, "txtDN0010XX_DoubleClick", Ctl(cu, "txtDN001001"), EventArgs.Empty)
+            Assert.Equal({"Controllo: Codice assente in Tabella C annotazioni"}, d.Messaggi)
+        End Using
+    End Sub
+
+    ' J10-J12: a new payee in frmCU with two H modules, added while another payee is selected; the wrong tax
+    ' code is first refused ("No"), then accepted, which marks the payee anomalous.
+    <Fact>
+    Public Sub FrmCU_NuovoPercipienteConDueModuliH_EntraNelModello()
+        Dim m As frmModello = ApriModello(0)
+        Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
+        Ctl(m, "GridControlPercipienti").Rows(0).Selected = True
+        basModulo.SvuotaDati(True, True, True, True)
+        Using cu As New frmCU, d As New Dialoghi
+            cu.Rigo(False, False, False, False, 0, "0")
+            cu.Show()
+            Ctl(cu, "txtCF").Text = "RSSMRA80A01H501X"
+            Invoca(cu, "txtCF_LostFocus", cu, EventArgs.Empty)
+            Ctl(cu, "txtCOGNOME").Text = "ROSSI"
+            Ctl(cu, "txtNOME").Text = "MARIO"
+            Ctl(cu, "txtCOMUNE2024").Text = "ROMA"
+            Ctl(cu, "txtPR2024").Text = "RM"
+            Ctl(cu, "txtCODICECOMUNE2024").Text = "H501"
+            Ctl(cu, "chkQuadroH").Checked = True
+            Ctl(cu, "cmbAU001001").EditValue = "A"
+            Ctl(cu, "txtAU001004").Text = "2000"
+            Ctl(cu, "txtAU001008").Text = "2000"
+            Ctl(cu, "txtAU001009").Text = "400"
+            d.Risposta = Function(Testo) "No"
+            Invoca(cu, "cmdOk_ItemClick", cu, Nothing)
+            Assert.Equal({"Controllo: Campo 1 - Codice fiscale formalmente errato. Continuare?"}, d.Messaggi)
+            Assert.Single(Vive(m.dsD))
+            d.Risposta = Function(Testo) "Yes"
+            Invoca(cu, "cmdNuovoModuloH_Click", cu, EventArgs.Empty)
+            Assert.Equal(2D, Ctl(cu, "udNModuliH").Value)
+            Ctl(cu, "cmbAU001001").EditValue = "A"
+            Ctl(cu, "txtAU001004").Text = "500"
+            Ctl(cu, "txtAU001008").Text = "500"
+            Ctl(cu, "txtAU001009").Text = "100"
+            Invoca(cu, "cmdOk_ItemClick", cu, Nothing)
+        End Using
+        Dim Righe() As DataRow = Vive(m.dsD)
+        Assert.Equal({"VERDI", "ROSSI"}, Righe.Select(Function(r) CStr(r("COGNOME"))))
+        Assert.Equal(2, CInt(Righe(1)("NMODULIH")))
+        Assert.True(CBool(Righe(1)("DatoAnomalo")))
+        Assert.Equal(1, CInt(Righe(0)("NMODULIH")))
+        Assert.Equal({1000D, 2000D, 500D}, Vive(m.dsH).Select(Function(r) CDec(r("AU001004"))))
+        Assert.Equal({1, 1, 2}, Vive(m.dsH).Select(Function(r) CInt(r("MODULO"))))
+    End Sub
+
+    ' J13 clear the list, J14 delete the model: every table of the model, G3 and G4 too, loses its rows.
+    <Fact>
+    Public Sub CancellaElencoEdEliminaModello()
+        Dim m As frmModello = ApriModello(0)
+        Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
+        Percipiente("BNCGNN90T10Z404H", "BIANCHI", G:=30000)
+        Dim ID As Long = Salva()
+        Invoca(m, "EliminaQuadro")
+        For Each ds In {m.dsD, m.dsH, m.dsG1, m.dsG2, m.dsG3, m.dsG4}
+            Assert.Empty(Vive(ds))
+        Next
+        Using d As New Dialoghi
+            Invoca(m, "BarButtonItemElimina_ItemClick", m, Nothing)
+            Assert.Equal({"Certificazione Unica 2024: Confermi eliminazione modello corrente?"}, d.Messaggi)
+        End Using
+        For Each Tabella In {"AB_FRONTESPIZIO", "CT", "D", "G1", "G2", "G3", "G4", "H", "L"}
+            Assert.Empty(Valori("SELECT ID FROM " & Tabella & " WHERE ID=" & ID))
+        Next
+        Assert.True(Application.OpenForms.OfType(Of frmGestioneModello).Any(Function(f) f.Visible))
+    End Sub
+
+    ' GridViewPercipienti.RowStyle: the anomalous payees' rows are red.
+    <Fact>
+    Public Sub RigheAnomaleInRosso()
+        Dim m As frmModello = ApriModello(0)
+        Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
+        Percipiente("BNCGNN90T10Z404H", "BIANCHI", H:=1000, Anomalo:=True)
+        Dim Colori As New List(Of Color)
+        For Riga As Integer = 0 To 1
+            Dim e As New DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs(Riga)
+            Invoca(m, "GridViewPercipienti_RowStyle", Ctl(m, "GridViewPercipienti"), e)
+            Colori.Add(e.Appearance.ForeColor)
+        Next
+        Assert.Equal({Color.Empty, Color.Red}, Colori)
+    End Sub
+
+    ' TimerAutoSalvataggio: a tick saves as "Salva" does, but not while frmCU is open or the form is disabled.
+    <Fact>
+    Public Sub AutoSalvataggio_NonConFrmCUAperta()
+        Dim m As frmModello = ApriModello(0)
+        Ctl(m, "txtDATAFIRMA").Text = "28/02/2024"
+        Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
+        Dim Orologio As Windows.Forms.Timer = Ctl(m, "TimerAutoSalvataggio")
+        Assert.True(Orologio.Enabled)
+        Try
+            SaveSetting("CU2024", "Run", "CUAperta", "Si")
+            Invoca(m, "TimerAutoSalvataggio_Tick", Orologio, EventArgs.Empty)
+            SaveSetting("CU2024", "Run", "CUAperta", "")
+            m.Enabled = False
+            Invoca(m, "TimerAutoSalvataggio_Tick", Orologio, EventArgs.Empty)
+            Assert.Equal("0", Ctl(m, "lblID").Text)
+            m.Enabled = True
+            Invoca(m, "TimerAutoSalvataggio_Tick", Orologio, EventArgs.Empty)
+        Finally
+            SaveSetting("CU2024", "Run", "CUAperta", "")
+        End Try
+        Assert.False(Orologio.Enabled)
+        Assert.Equal({"VERDI"}, Valori("SELECT COGNOME FROM D WHERE ID=" & Ctl(m, "lblID").Text))
+    End Sub
+
+    ' TimerErroreiClassi: once the print library's error handling has set ChiudiXErrore to "SI", a tick clears
+    ' it and ends the program. The ending is watched from outside: this test runs itself again in a child
+    ' runner, which must stop at the tick (exit code 0, no summary), not go on to the failure after it.
+    <Fact>
+    Public Sub ErroreNellaLibreriaDiStampa_TerminaIlProgramma()
+        Dim m As New frmModello
+        If Environment.GetEnvironmentVariable("CU2024_FIGLIO") = "1" Then
+            SaveSetting("CU2024", "Run", "ChiudiXErrore", "SI")
+            Invoca(m, "TimerErroreiClassi_Tick", m, EventArgs.Empty)
+            Assert.Fail("Il programma non è terminato.")
+        End If
+        SaveSetting("CU2024", "Run", "ChiudiXErrore", "")
+        Invoca(m, "TimerErroreiClassi_Tick", m, EventArgs.Empty)
+        m.Dispose()
+
+        Dim Test As MethodBase = MethodBase.GetCurrentMethod()
+        Dim Avvio As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" -noappdomain -method ""{2}.{3}""",
+            Assembly.GetEntryAssembly().Location, GetType(ModelloTests).Assembly.Location, GetType(ModelloTests).FullName, Test.Name)) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        Avvio.EnvironmentVariables("CU2024_FIGLIO") = "1"
+        Using p As Process = Process.Start(Avvio)
+            Dim Uscita As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Assert.Equal(0, p.ExitCode)
+            Assert.Contains("Starting:", Uscita)
+            Assert.DoesNotContain("Finished:", Uscita)
+        End Using
+        Assert.DoesNotContain(">SI<", File.ReadAllText(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile),
+            ".mono/registry/CurrentUser/software/vb and vba program settings/cu2024/run/values.xml")))
+    End Sub
+
+    ' J17: "Stampa elenco percipienti" shows a landscape preview of the rows.
+    <Fact>
+    Public Sub StampaLista_AnteprimaOrizzontale()
+        Dim m As frmModello = ApriModello(0)
+        Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
+        Dim Pagine As New List(Of Size)
+        Using d As New Dialoghi
+            d.Altre = Sub(f)
+                          If f.Text <> "Anteprima di stampa" Then Exit Sub
+                          Pagine.AddRange(Dialoghi.Controlli(f).OfType(Of PictureBox)().Select(Function(p) p.Image.Size))
+                          f.Close()
+                      End Sub
+            Invoca(m, "BarButtonItemStampaLista_ItemClick", m, Nothing)
+        End Using
+        Assert.Single(Pagine)
+        Assert.True(Pagine(0).Width > Pagine(0).Height)
+    End Sub
+
+    ' J18: the ticked payees of the ordinary models come into a replacement model as type "1", anomalous,
+    ' with their modules; the list prints too.
+    <Fact>
+    Public Sub RichiamaCertificazioni_CopianeIlTipo1Anomalo()
+        ApriModello(0)
+        Percipiente("GLLMRC82D15G273P", "GALLO", G:=25000)
+        Percipiente("NREPLA70A41L219V", "NERI", H:=700)
+        Salva()
+        Dim m As frmModello = ApriModello(0, "1")
+        Using r As New frmRicercaCU, d As New Dialoghi
+            r.Show()
+            Dim Elenco As DataTable = Ctl(r, "DataSetModelli").Tables("Modelli")
+            Dim Gallo As DataRow = Elenco.Select("COGNOME='GALLO'").Last()
+            Gallo("CHEK") = True
+            Dim Pagine As Integer = 0
+            d.Altre = Sub(f)
+                          If f.Text = "Anteprima di stampa" Then Pagine += 1 : f.Close()
+                      End Sub
+            Invoca(r, "BarButtonItemStampa_ItemClick", r, Nothing)
+            Assert.Equal(1, Pagine)
+            Invoca(r, "cmdOk_ItemClick", r, Nothing)
+        End Using
+        Dim Copia As DataRow = Vive(m.dsD).Single()
+        Assert.Equal("GALLO", Copia("COGNOME"))
+        Assert.Equal("1", Copia("TIPOINVIO"))
+        Assert.True(CBool(Copia("DatoAnomalo")))
+        Assert.Equal(25000D, CDec(Vive(m.dsG1).Single()("DB001001")))
+    End Sub
+
+    ' J20: section H from the accounting archive: the 2023 'R' movements that have their 'G' twin, per payee;
+    ' two codes of sums not subject to withholding give two modules. Without the archive, a message.
+    <Fact>
+    Public Sub ImportaQuadroHDaAbaco_ModuliPerPercipiente()
+        Dim Cartella As String = Path.Combine(Path.GetTempPath(), "CU2024_Abaco_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Cartella)
+        Dim Abaco As New ADODB.Connection With {.ConnectionString = "Data Source=" & Path.Combine(Cartella, "Abaco.db")}
+        Abaco.Open()
+        For Each Istruzione In Regex.Split(File.ReadAllText(Path.Combine(TestDb.RepoRoot(), "stubs", "Abaco", "Abaco.sql")), ";[ \t\r]*$", RegexOptions.Multiline)
+            If Istruzione.Trim() <> "" Then Abaco.Execute(Istruzione)
+        Next
+        Aggiungi(Abaco, "Anagrafiche", "CodiceAna", "F1", "CodiceFiscale", "BNCLCU75M10F205P", "RagioneSociale", "BIANCO", "Nome", "LUCA", "Persona", True)
+        Aggiungi(Abaco, "Anagrafiche", "CodiceAna", "F2", "CodiceFiscale", "NREPLA70A41L219V", "RagioneSociale", "NERI", "Nome", "PAOLA", "Persona", True)
+        For Each Mov In {({"F1", "1", 2023, 1000D, "", 0D}), ({"F1", "2", 2022, 777D, "", 0D}), ({"F2", "3", 2023, 3000D, "5", 300D})}
+            For Each Azione In {"R", "G"}
+                Aggiungi(Abaco, "MovRA", "CODICEAZ", basModulo.CodAnaAzienda, "CodiceAna", Mov(0), "TipoTributo", "A", "DataOperazione", New Date(CInt(Mov(2)), 6, 15),
+                         "AzioneSuRitenuta", Azione, "NumeroFattura", Mov(1), "DataFattura", New Date(CInt(Mov(2)), 6, 1), "TotaleCorrisposto", Mov(3),
+                         "TipoSommaNonSoggetta", Mov(4), "SommaNonSoggetta", Mov(5), "TipoSommaNonSoggettaForfettari", If(Mov(0) = "F2", "7", ""),
+                         "SommaNonSoggettaForfettari", If(Mov(0) = "F2", 700D, 0D), "Imponibile", Mov(3), "ImportoRitenuta", CDec(Mov(3)) / 5)
+            Next
+        Next
+        ' An 'R' movement without its 'G' twin does not count.
+        Aggiungi(Abaco, "MovRA", "CODICEAZ", basModulo.CodAnaAzienda, "CodiceAna", "F1", "TipoTributo", "A", "DataOperazione", New Date(2023, 9, 1), "AzioneSuRitenuta", "R",
+                 "NumeroFattura", "9", "DataFattura", New Date(2023, 9, 1), "TotaleCorrisposto", 50D)
+        Abaco.Close()
+
+        Dim Prima As String = GetSetting("AbacoUI", "Costanti", "CartellaProgramma", "")
+        Dim m As frmModello = ApriModello(0)
+        Try
+            Using d As New Dialoghi
+                SaveSetting("AbacoUI", "Costanti", "CartellaProgramma", Path.Combine(Cartella, "manca"))
+                Invoca(m, "ImportQuadroH_Da_Abaco")
+                Assert.Equal({"Controllo archivio Abaco Enterprise: Non è stato trovato l'archivio di Abaco Enterprise oppure non è più in linea."}, d.Messaggi)
+                SaveSetting("AbacoUI", "Costanti", "CartellaProgramma", Cartella)
+                Invoca(m, "ImportQuadroH_Da_Abaco")
+                Assert.Single(d.Messaggi)
+            End Using
+        Finally
+            SaveSetting("AbacoUI", "Costanti", "CartellaProgramma", Prima)
+        End Try
+        Assert.Equal({"BIANCO", "NERI"}, Vive(m.dsD).Select(Function(r) CStr(r("COGNOME"))))
+        Assert.Equal({1, 2}, Vive(m.dsD).Select(Function(r) CInt(r("NMODULIH"))))
+        Dim H() As DataRow = Vive(m.dsH)
+        Assert.Equal({1000D, 3000D, 0D}, H.Select(Function(r) CDec(r("AU001004"))))
+        Assert.Equal({"0", "5", "7"}, H.Select(Function(r) CStr(r("AU001006"))))
+        Assert.Equal({0D, 300D, 700D}, H.Select(Function(r) CDec(r("AU001007"))))
+    End Sub
+
+    ' J21: the payees of the company's ordinary model in last year's archive (setting Connessione) are added.
+    <Fact>
+    Public Sub ImportaAnagraficheDalCU2023()
+        Dim Archivio As String = TestDb.CreateDatabase()
+        Dim Cn As New ADODB.Connection With {.ConnectionString = TestDb.ConnectionString(Archivio)}
+        Cn.Open()
+        For Each Modello2023 In {({5, basModulo.CodAnaAzienda, "0"}), ({6, "ALTRA", "0"}), ({7, basModulo.CodAnaAzienda, "1"})}
+            Aggiungi(Cn, "AB_FRONTESPIZIO", "ID", Modello2023(0), "CodiceAz", Modello2023(1), "TIPOINVIO", Modello2023(2))
+            Aggiungi(Cn, "D", "ID", Modello2023(0), "CodiceAz", Modello2023(1), "PROGRESSIVO", 1, "CF", "GLLMRC82D15G273P", "COGNOME", "GALLO" & Modello2023(0),
+                     "NOME", "MARCO", "COMUNE2024", "PALERMO", "PR2024", "PA", "CODICECOMUNE2024", "G273", "ENORESSHUMAKER", False)
+        Next
+        Cn.Close()
+        Dim Prima As String = GetSetting("CU2024", "Costanti", "Connessione", "")
+        Dim m As frmModello = ApriModello(0)
+        Try
+            SaveSetting("CU2024", "Costanti", "Connessione", TestDb.ConnectionString(Archivio))
+            Using d As New Dialoghi
+                Invoca(m, "ImportD_DaCU2023")
+                Assert.Equal({"Certificazione Unica 2024: Percipienti importati: 1."}, d.Messaggi)
+            End Using
+        Finally
+            SaveSetting("CU2024", "Costanti", "Connessione", Prima)
+        End Try
+        Dim Riga As DataRow = Vive(m.dsD).Single()
+        Assert.Equal("GALLO5", Riga("COGNOME"))
+        Assert.Equal("G273", Riga("CODICECOMUNE2024"))
+    End Sub
+
+    ' J15/J16: both prints check and save the model, then stop at VersioneDemo (the licence refuses). What
+    ' follows is tried as frmModello.6 does it: the filter dialog, then the print library on the saved model.
+    <Fact>
+    Public Sub Stampe_SiFermanoAllaLicenza_DopoControlliESalvataggio()
+        Dim m As frmModello = ApriModello(0)
+        Ctl(m, "txtDATAFIRMA").Text = ""
+        Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
+        Ctl(m, "GridControlPercipienti").Rows(0).Selected = True
+        Using d As New Dialoghi
+            d.Altre = Sub(f) d.Messaggi.Add("Form: " & f.Text)
+            Invoca(m, "BarButtonItemStampaModello_ItemClick", m, Nothing)
+            Assert.Equal({"Controllo: Data firma sostituto obbligatoria in presenza della firma."}, d.Messaggi)
+            Ctl(m, "txtDATAFIRMA").Text = "28/02/2024"
+            Invoca(m, "BarButtonItemStampaModello_ItemClick", m, Nothing)
+            Invoca(m, "BarButtonItemStampaSingoloModello_ItemClick", m, Nothing)
+            Assert.Single(d.Messaggi)
+        End Using
+        Dim ID As String = Ctl(m, "lblID").Text
+        Assert.Equal({"VERDI"}, Valori("SELECT COGNOME FROM D WHERE ID=" & ID))
+
+        basModulo.CampoDOrdinamentoStampa = ""
+        Using d As New Dialoghi
+            d.Altre = Sub(f)
+                          If TypeOf f Is frmFitroStampa Then CType(Ctl(f, "OK_Button"), Button).PerformClick()
+                      End Sub
+            Using Filtro As New frmFitroStampa
+                Filtro.ShowDialog()
+            End Using
+        End Using
+        Assert.Equal("CF", basModulo.CampoDOrdinamentoStampa)
+        Assert.True(basModulo.StampaOrdinario)
+
+        Dim Desktop As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        Dim Pdf As String = Path.Combine(Desktop, "Modello_CU_2024.pdf")
+        Dim Esisteva As Boolean = File.Exists(Pdf)
+        If Esisteva Then Pdf = Path.Combine(Desktop, "Modello_CU_2024- Copia(1).pdf")
+        basModulo.CartellaDtb = Path.Combine(TestDb.RepoRoot(), "001_CU2024", "src", "CU2024.db")
+        basModulo.StringaConnessioneDB = basModulo.Base.ConnectionString
+        Dim TempPrima As String = Environment.GetEnvironmentVariable("TEMP")
+        Environment.SetEnvironmentVariable("TEMP", Path.GetTempPath())
+        Try
+            Using d As New Dialoghi
+                Dim Stampa As New DllStampaModelloDev.clsStampaModelloOrdinario
+                Assert.True(Stampa.IniziaStampa(Path.GetDirectoryName(basModulo.CartellaDtb) & "\Modelli\Pagine\Ordinario", ID, basModulo.StringaConnessioneDB, basModulo.CodAnaAzienda, 0, basModulo.CampoDOrdinamentoStampa, basModulo.CampoOrdinamentoDaStampare))
+                Stampa.StampaDefinitivamente("", "", False)
+                Assert.StartsWith("Creazione file ultimata: Il file PDF è stato salvato nella cartella ", d.Messaggi.Single())
+                Assert.EndsWith(Path.GetFileName(Pdf) & ".", d.Messaggi.Single())
+            End Using
+            Assert.True(File.Exists(Pdf))
+        Finally
+            Environment.SetEnvironmentVariable("TEMP", TempPrima)
+            If File.Exists(Pdf) Then File.Delete(Pdf)
+        End Try
+    End Sub
+
+    ' J22/J23: the About box; "Torna alla scelta modello" asks to save and goes back to the model choice;
+    ' "Crea file" goes on to the telematic file.
+    <Fact>
+    Public Sub InformazioniETornaAllaSceltaOCreaFile()
+        Dim m As frmModello = ApriModello(0)
+        Invoca(m, "BarButtonItemInfo_ItemClick", m, Nothing)
+        Dim About As frmAbout = Application.OpenForms.OfType(Of frmAbout).Single()
+        Assert.StartsWith("Versione ", CStr(Ctl(About, "lblVersione").Text))
+        About.Close()
+
+        Ctl(m, "txtDATAFIRMA").Text = "28/02/2024"
+        Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
+        Using d As New Dialoghi
+            Invoca(m, "BarButtonItemCambiaModello_ItemClick", m, Nothing)
+            Assert.Equal({"Certificazione Unica 2024: Salvo le modifiche?"}, d.Messaggi)
+        End Using
+        Assert.True(m.IsDisposed)
+        Assert.True(Application.OpenForms.OfType(Of frmGestioneModello).Any(Function(f) f.Visible))
+        Assert.Single(Valori("SELECT ID FROM D WHERE COGNOME='VERDI' AND ID=(SELECT MAX(ID) FROM AB_FRONTESPIZIO)"))
+
+        m = ApriModello(0)
+        Using d As New Dialoghi
+            d.Risposta = Function(Testo) "No"
+            Invoca(m, "BarButtonItemInviaFiile_ItemClick", m, Nothing)
+        End Using
+        Assert.True(m.IsDisposed)
+        Assert.True(Application.OpenForms.OfType(Of frmInvioTelematico).Any(Function(f) f.Visible))
+    End Sub
+
+    ''' <summary>
+    ''' Answers the dialogs the code opens while a test runs: each message box is noted ("title: text") and
+    ''' answered with the button Risposta gives for its text (Yes, or OK where there is none); any other form
+    ''' shown goes to Altre.
+    ''' </summary>
+    Private Class Dialoghi
+        Implements IDisposable
+        Public ReadOnly Messaggi As New List(Of String)
+        Public Risposta As Func(Of String, String) = Function(Testo) "Yes"
+        Public Altre As Action(Of Form)
+        Private ReadOnly Visti As New HashSet(Of Form)
+        Private WithEvents Orologio As New Windows.Forms.Timer With {.Interval = 50}
+
+        Public Sub New()
+            Orologio.Start()
+        End Sub
+
+        Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                If Not f.Visible Then Continue For
+                Dim Testo As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                If Testo IsNot Nothing Then
+                    Messaggi.Add(f.Text & ": " & CStr(Testo.GetValue(f)))
+                    Dim Pulsanti As List(Of Button) = Controlli(f).OfType(Of Button)().ToList()
+                    Dim Scelta As String = Risposta(CStr(Testo.GetValue(f)))
+                    Dim b As Button = Pulsanti.FirstOrDefault(Function(x) x.Text.Replace("&", "") = Scelta)
+                    If b Is Nothing Then b = Pulsanti(0)
+                    b.PerformClick()
+                ElseIf Altre IsNot Nothing AndAlso f.Modal AndAlso Visti.Add(f) Then
+                    Altre(f)
+                End If
+            Next
+        End Sub
+
+        Public Shared Iterator Function Controlli(c As Control) As IEnumerable(Of Control)
+            For Each Figlio As Control In c.Controls
+                Yield Figlio
+                For Each n In Controlli(Figlio)
+                    Yield n
+                Next
+            Next
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Orologio.Dispose()
+        End Sub
+    End Class
+End Class
