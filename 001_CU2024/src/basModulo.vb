@@ -252,42 +252,36 @@ Public Module basModulo
     ''' Opens a file or a web address with the program the desktop associates with it.
     ''' </summary>
     Public Sub ApriLink(ByVal Percorso As String)
-        Try
-            Percorso = Percorso.Replace("\"c, IO.Path.DirectorySeparatorChar)
-            ' Mono's shell open never reaches the desktop's opener, so on Linux xdg-open is called by name.
-            If Environment.OSVersion.Platform = PlatformID.Unix Then
-                Process.Start(New ProcessStartInfo("xdg-open", """" & Percorso & """") With {.UseShellExecute = False})
-            Else
-                Process.Start(Percorso)
-            End If
-        Catch ex As Exception
-            GestioneERRORE(0, ex.Message, "ApriLink", False)
-        End Try
+        On Error GoTo Errore
+        Percorso = Percorso.Replace("\"c, IO.Path.DirectorySeparatorChar)
+        ' Mono's shell open never reaches the desktop's opener, so on Linux xdg-open is called by name.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start(New ProcessStartInfo("xdg-open", """" & Percorso & """") With {.UseShellExecute = False})
+        Else
+            Process.Start(Percorso)
+        End If
+        Exit Sub
+Errore:
+        GestioneERRORE(Err.Number, Err.Description, "ApriLink", False)
     End Sub
 
     ''' <summary>
     ''' Opens BaseAbaco on the Abaco archive: the file Abaco.db in the program folder of AbacoUI or,
-    ''' when AbacoUI is not installed, of AbaAziendale (setting Costanti\CartellaProgramma; its
-    ''' TipoServer chooses the cursor side as for the CU2024 archive). False when there is none.
+    ''' when AbacoUI is not installed, of AbaAziendale (setting Costanti\CartellaProgramma). False
+    ''' when there is none or it does not open.
     ''' </summary>
     Public Function ApriDBAbaco() As Boolean
+        On Error GoTo Errore
         Dim Programma As String = "AbaAziendale"
         If GetSetting("AbacoUI", "Costanti", "CartellaProgramma", "") <> "" Then Programma = "AbacoUI"
         Dim Cartella As String = GetSetting(Programma, "Costanti", "CartellaProgramma", "")
         If Cartella = "" OrElse Not IO.File.Exists(IO.Path.Combine(Cartella, "Abaco.db")) Then Return False
-        Try
-            BaseAbaco = New ADODB.Connection
-            BaseAbaco.ConnectionString = "Data Source=" & IO.Path.Combine(Cartella, "Abaco.db")
-            If GetSetting(Programma, "Costanti", "TipoServer", "ACCESS") = "SQL" Then
-                BaseAbaco.CursorLocation = ADODB.CursorLocationEnum.adUseClient
-            Else
-                BaseAbaco.CursorLocation = ADODB.CursorLocationEnum.adUseServer
-            End If
-            BaseAbaco.Open()
-            Return True
-        Catch ex As Exception
-            Return False
-        End Try
+        BaseAbaco = New ADODB.Connection
+        BaseAbaco.ConnectionString = "Data Source=" & IO.Path.Combine(Cartella, "Abaco.db")
+        BaseAbaco.Open()
+        Return True
+Errore:
+        Return False
     End Function
 
     ' Places 7, 8, 10, 11, 13, 14 and 15 of a tax code may hold these letters for the digits 0 to 9
@@ -408,15 +402,29 @@ Public Module basModulo
     ''' Campo of the first row of the comuni table (_COMUNI in Base) whose Chiave is Valore.
     ''' </summary>
     Private Function CercaComune(ByVal Campo As String, ByVal Chiave As String, ByVal Valore As String) As String
-        Dim cmd As New ADODB.Command
-        Dim rs As New ADODB.Recordset
+        Dim rs As ADODB.Recordset = ApriTabella("SELECT " & Campo & " FROM _COMUNI WHERE " & Chiave & "=?", Valore)
         CercaComune = ""
-        cmd.ActiveConnection = Base
-        cmd.CommandText = "SELECT " & Campo & " FROM _COMUNI WHERE " & Chiave & "=?"
-        cmd.Parameters.Append(cmd.CreateParameter(Chiave, ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(Valore)), Valore))
-        rs.Open(cmd, , ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
         If Not rs.EOF Then CercaComune = rs.Fields(Campo).Value
         rs.Close()
+    End Function
+
+    ''' <summary>
+    ''' A command on Base with Valori as its ? parameters in order.
+    ''' </summary>
+    Public Function Comando(ByVal Sql As String, ParamArray Valori() As Object) As ADODB.Command
+        Dim cmd As New ADODB.Command
+        cmd.ActiveConnection = Base
+        cmd.CommandText = Sql
+        For Each Valore As Object In Valori
+            cmd.Parameters.Append(cmd.CreateParameter("p", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(CStr(Valore))), Valore))
+        Next
+        Return cmd
+    End Function
+
+    Public Function ApriTabella(ByVal Sql As String, ParamArray Valori() As Object) As ADODB.Recordset
+        Dim Rs As New ADODB.Recordset
+        Rs.Open(Comando(Sql, Valori), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
+        Return Rs
     End Function
 
     ''' <summary>
@@ -436,22 +444,15 @@ Public Module basModulo
                                  "CODICESEDE", "RCF", "RCODICECARICA", "RCOGNOME", "RNOME", "RCFRS", "INTCF", "RCASIPARTICOLARI", "CFSOSTSUBENTR", "ABACO"}
         Dim Valori() As Object = {CF, Persona, COGNOME, NOME, RS, COMUNE, PR, CAP, INDIRIZZO, TEL_FAX, EMAIL, CODICEATTIVITA,
                                   CODICESEDE, RCF, RCODICECARICA, RCOGNOME, RNOME, RCFRS, INTCF, RCASIPARTICOLARI, CFSOSTSUBENTR, ABACO}
-        Dim cmd As New ADODB.Command
         Dim rsAz As New ADODB.Recordset
         Dim CodiceAz As String = CodAnaAzienda
-        Dim Chiave As String
 
         If CodiceAz = "" AndAlso ABACO Then CodiceAz = CodiceAbaco
-        cmd.ActiveConnection = Base
         If CodiceAz = "" AndAlso Trim(CF) <> "" Then
-            cmd.CommandText = "SELECT * FROM AB_AZIENDE WHERE CF=? AND ABACO=0"
-            Chiave = CF
+            rsAz.Open(Comando("SELECT * FROM AB_AZIENDE WHERE CF=? AND ABACO=0", CF), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
         Else
-            cmd.CommandText = "SELECT * FROM AB_AZIENDE WHERE CodiceAz=?"
-            Chiave = CodiceAz
+            rsAz.Open(Comando("SELECT * FROM AB_AZIENDE WHERE CodiceAz=?", CodiceAz), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
         End If
-        cmd.Parameters.Append(cmd.CreateParameter("Chiave", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(Chiave)), Chiave))
-        rsAz.Open(cmd, , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
         If rsAz.EOF Then
             If CodiceAz = "" Then CodiceAz = NuovoCodiceAz()
             rsAz.AddNew()
@@ -496,17 +497,17 @@ Public Module basModulo
     ''' there is none.
     ''' </summary>
     Public Sub ControlloAggiornamentoSito(ByVal SoloSeNuova As Boolean)
-        Try
-            Dim Rel As String = GetSetting("CU2024", "Costanti", "Rel", "1.0.0")
-            Dim Ultima As String = New ZallaFenAggiornamento.clsAggiornamento().UltimaRelease("CU2024", Rel)
-            If New Version(Ultima) > New Version(Rel) Then
-                MsgBox("È disponibile la release " & Ultima & " di CU2024 (installata: " & Rel & ").", MsgBoxStyle.Information, "Aggiornamento")
-            ElseIf Not SoloSeNuova Then
-                MsgBox("CU2024 è aggiornato: release " & Rel & ".", MsgBoxStyle.Information, "Aggiornamento")
-            End If
-        Catch ex As Exception
-            GestioneERRORE(0, ex.Message, "ControlloAggiornamentoSito", False)
-        End Try
+        On Error GoTo Errore
+        Dim Rel As String = GetSetting("CU2024", "Costanti", "Rel", "1.0.0")
+        Dim Ultima As String = New ZallaFenAggiornamento.clsAggiornamento().UltimaRelease("CU2024", Rel)
+        If New Version(Ultima) > New Version(Rel) Then
+            MsgBox("È disponibile la release " & Ultima & " di CU2024 (installata: " & Rel & ").", MsgBoxStyle.Information, "Aggiornamento")
+        ElseIf Not SoloSeNuova Then
+            MsgBox("CU2024 è aggiornato: release " & Rel & ".", MsgBoxStyle.Information, "Aggiornamento")
+        End If
+        Exit Sub
+Errore:
+        GestioneERRORE(Err.Number, Err.Description, "ControlloAggiornamentoSito", False)
     End Sub
 
     ''' <summary>

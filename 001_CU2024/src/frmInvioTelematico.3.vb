@@ -184,7 +184,7 @@ errori:
     ''' a record. P(3), the module number, goes up by one after each record.
     ''' </summary>
     Private Shared Sub AggiungiRecord(ByVal Records As List(Of String), ByVal P() As String, ByVal Slot As List(Of String))
-        Dim Ordinati As List(Of String) = Slot.OrderBy(AddressOf CodiceSlot, StringComparer.Ordinal).ToList()
+        Dim Ordinati As List(Of String) = Slot.OrderBy(Function(s) Strings.Left(s, 8), StringComparer.Ordinal).ToList()
         Dim i As Integer = 0
         Do
             Records.Add(Chiudi(Posizionale(frmImportaFile.LunghezzeD, P) & String.Join("", Ordinati.Skip(i).Take(frmImportaFile.SlotD))))
@@ -192,10 +192,6 @@ errori:
             P(3) = Format(Val(P(3)) + 1, "00000000")
         Loop While i < Ordinati.Count
     End Sub
-
-    Private Shared Function CodiceSlot(ByVal Slot As String) As String
-        Return Strings.Left(Slot, 8)
-    End Function
 
     ''' <summary>
     ''' Adds the 24-character slots of one field (code, then a 16-character value). An empty, zero
@@ -274,25 +270,6 @@ errori:
         Return "0"
     End Function
 
-    ''' <summary>
-    ''' A command on Base with Valori as its ? parameters in order.
-    ''' </summary>
-    Friend Shared Function Comando(ByVal Sql As String, ParamArray Valori() As Object) As ADODB.Command
-        Dim cmd As New ADODB.Command
-        cmd.ActiveConnection = Base
-        cmd.CommandText = Sql
-        For Each Valore As Object In Valori
-            cmd.Parameters.Append(cmd.CreateParameter("p", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(CStr(Valore))), Valore))
-        Next
-        Return cmd
-    End Function
-
-    Friend Shared Function ApriTabella(ByVal Sql As String, ParamArray Valori() As Object) As ADODB.Recordset
-        Dim Rs As New ADODB.Recordset
-        Rs.Open(Comando(Sql, Valori), , ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
-        Return Rs
-    End Function
-
     Private Sub cmdStampa_Click(sender As Object, e As EventArgs) Handles cmdStampa.Click
         ' The preview raises PrintInitialize, handled below.
         GridControlListaModelli.ShowRibbonPrintPreview()
@@ -305,10 +282,6 @@ errori:
     Private Sub cmdCambioAzienda_Click(sender As Object, e As EventArgs) Handles cmdCambioAzienda.Click
         ' FormClosing shows the company list again.
         Me.Close()
-    End Sub
-
-    Private Sub chkModelliInviati_CheckedChanged(sender As Object, e As EventArgs) Handles chkModelliInviati.CheckedChanged
-        If Visible AndAlso Trim(cmbCF.EditValue) <> "" Then RichiamaModelli()
     End Sub
 
     Private Sub tsmiAggiornaControlliTel_Click(sender As Object, e As EventArgs) Handles tsmiAggiornaControlliTel.Click

@@ -9,9 +9,7 @@ Partial Public Class frmModello
     Public Function ProgressivoLibero() As Long
         Dim Massimo As Long = 0
         For Each R As DataRow In dsD.Tables("D").Rows
-            If R.RowState <> DataRowState.Deleted AndAlso Not IsDBNull(R("PROGRESSIVO")) Then
-                If R("PROGRESSIVO") > Massimo Then Massimo = R("PROGRESSIVO")
-            End If
+            If R.RowState <> DataRowState.Deleted AndAlso Not IsDBNull(R("PROGRESSIVO")) AndAlso R("PROGRESSIVO") > Massimo Then Massimo = R("PROGRESSIVO")
         Next
         Return Massimo + 1
     End Function
@@ -25,11 +23,7 @@ Partial Public Class frmModello
         For Each R As DataRow In dsD.Tables("D").Rows
             If R.RowState <> DataRowState.Deleted AndAlso Not IsDBNull(R("DatoAnomalo")) AndAlso CBool(R("DatoAnomalo")) Then Anomali += 1
         Next
-        If Anomali > 0 Then
-            stbPanelLeftAnamalieDettagli.Caption = "Certificazioni con anomalie: " & Anomali
-        Else
-            stbPanelLeftAnamalieDettagli.Caption = ""
-        End If
+        stbPanelLeftAnamalieDettagli.Caption = If(Anomali > 0, "Certificazioni con anomalie: " & Anomali, "")
     End Sub
 
     ''' <summary>
@@ -39,80 +33,44 @@ Partial Public Class frmModello
     ''' no section, through AggiungiRiga. The database is written at the next save.
     ''' </summary>
     Private Sub ImportD_DaCU2023()
-        Dim Importati As Integer = 0
-        Try
-            Cursor.Current = Cursors.WaitCursor
-            tabModello.SelectedPage = UiTabPageD
+        On Error GoTo errHandler
+        Dim Cn As New ADODB.Connection
+        Dim Cmd As New ADODB.Command
+        Dim Rs As New ADODB.Recordset
+        Dim Anno2023 As New DataSet
 
-            Dim Cn As New ADODB.Connection
-            Cn.ConnectionString = GetSetting("CU2024", "Costanti", "Connessione", "")
-            Cn.Open()
+        Cursor.Current = Cursors.WaitCursor
+        tabModello.SelectedPage = UiTabPageD
 
-            Dim Cmd As New ADODB.Command
-            Cmd.ActiveConnection = Cn
-            Cmd.CommandText = "SELECT * FROM D WHERE ID IN (SELECT ID FROM AB_FRONTESPIZIO WHERE CodiceAz=? AND TIPOINVIO='0') ORDER BY ID, PROGRESSIVO"
-            Cmd.Parameters.Append(Cmd.CreateParameter("CodiceAZ", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, 255, CodAnaAzienda))
-            Dim Rs As New ADODB.Recordset
-            Rs.Open(Cmd, , ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockReadOnly)
+        Cn.ConnectionString = GetSetting("CU2024", "Costanti", "Connessione", "")
+        Cn.Open()
+        Cmd.ActiveConnection = Cn
+        Cmd.CommandText = "SELECT * FROM D WHERE ID IN (SELECT ID FROM AB_FRONTESPIZIO WHERE CodiceAz=? AND TIPOINVIO='0') ORDER BY ID, PROGRESSIVO"
+        Cmd.Parameters.Append(Cmd.CreateParameter("CodiceAZ", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, 255, CodAnaAzienda))
+        Rs.Open(Cmd, , ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockReadOnly)
+        Call New OleDbDataAdapter().Fill(Anno2023, Rs, "D")
+        Cn.Close()
 
-            Do While Not Rs.EOF
-                ' The Dato indexes follow AggiungiRiga's mapping.
-                Dato(1) = Rs("CF").Value & ""
-                Dato(2) = Rs("COGNOME").Value & ""
-                Dato(3) = Rs("NOME").Value & ""
-                Dato(4) = Rs("SESSO").Value & ""
-                Dato(5) = Rs("DATANASCITA").Value & ""
-                Dato(6) = Rs("COMUNENASCITA").Value & ""
-                Dato(7) = Rs("PRNASCITA").Value & ""
-                Dato(8) = Rs("CATECORIEPARTICOLARI").Value & ""
-                Dato(9) = Rs("EVENTIECCEZ").Value & ""
-                Dato(10) = Rs("CASIDIESCLUSIONE").Value & ""
-                Dato(37) = Rs("STATOESTERO").Value & ""
-                Dato(11) = Rs("COMUNE2023").Value & ""
-                Dato(12) = Rs("PR2023").Value & ""
-                Dato(13) = Rs("CODICECOMUNE2023").Value & ""
-                Dato(14) = Rs("COMUNE2024").Value & ""
-                Dato(15) = Rs("PR2024").Value & ""
-                Dato(16) = Rs("CODICECOMUNE2024").Value & ""
-                Dato(17) = Rs("RCF").Value & ""
-                Dato(18) = Rs("ECF").Value & ""
-                Dato(19) = Rs("ELOCALITA").Value & ""
-                Dato(20) = Rs("EINDIRIZZO").Value & ""
-                Dato(21) = Rs("ECODICESTATO").Value & ""
-                Dato(32) = Not IsDBNull(Rs("ENORESSHUMAKER").Value) AndAlso Rs("ENORESSHUMAKER").Value
-                Dato(33) = Rs("FUSIONECOMUNI2024").Value & ""
-                Dato(34) = Rs("FUSIONECOMUNI2023").Value & ""
-                Dato(25) = Rs("ORDINEINTERNO").Value & ""
+        For Each Riga As DataRowView In Anno2023.Tables("D").DefaultView
+            ' The row's data as RiempiDati loads a payee of the list; no section comes over: the
+            ' certification is filled in this year.
+            RiempiDati(Riga)
+            Dato(22) = False : Dato(23) = False : Dato(35) = False : Dato(24) = False
+            Dato(26) = 0 : Dato(27) = 0 : Dato(36) = 0
+            ' As NuovoRigo does, a replacement or cancellation model gets send type "1".
+            Dato(28) = If(lblTIPOINVIO_1_2.Text <> "", "1", "0")
+            Dato(29) = "0" : Dato(30) = "000000" : Dato(38) = False
+            AggiungiRiga(False, 0, 0, 0, True, 0)
+        Next
 
-                ' No section comes over: the certification is filled in this year.
-                Dato(22) = False
-                Dato(23) = False
-                Dato(35) = False
-                Dato(24) = False
-                Dato(26) = 0
-                Dato(27) = 0
-                Dato(36) = 0
-                Dato(28) = "0"
-                ' As NuovoRigo does, a replacement or cancellation model gets send type "1".
-                If lblTIPOINVIO_1_2.Text <> "" Then Dato(28) = "1"
-                Dato(29) = "0"
-                Dato(30) = "000000"
-                Dato(38) = False
+        AccendiLBLAnomalie()
+        Cursor.Current = Cursors.Default
+        MsgBox("Percipienti importati: " & Anno2023.Tables("D").Rows.Count & ".", MsgBoxStyle.Information, Me.Text)
+        Exit Sub
 
-                AggiungiRiga(False, 0, 0, 0, True, 0)
-                Importati += 1
-                Rs.MoveNext()
-            Loop
-            Rs.Close()
-            Cn.Close()
-
-            AccendiLBLAnomalie()
-            Cursor.Current = Cursors.Default
-            MsgBox("Percipienti importati: " & Importati & ".", MsgBoxStyle.Information, Me.Text)
-        Catch ex As Exception
-            Cursor.Current = Cursors.Default
-            GestioneERRORE(Err.Number, Err.Description, Me.Text & " - ImportD_DaCU2023", False)
-        End Try
+errHandler:
+        Cursor.Current = Cursors.Default
+        If GestioneERRORE(Err.Number, Err.Description, Me.Text & " - ImportD_DaCU2023", False) <> "N" Then Resume Next
     End Sub
 
     ''' <summary>

@@ -14,8 +14,6 @@ Partial Class frmRicerca
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.lblCerca = New System.Windows.Forms.Label()
-        Me.txtCerca = New System.Windows.Forms.TextBox()
         Me.grdElenco = New System.Windows.Forms.DataGridView()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.OK_Button = New System.Windows.Forms.Button()
@@ -23,24 +21,6 @@ Partial Class frmRicerca
         CType(Me.grdElenco, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'lblCerca
-        '
-        Me.lblCerca.AutoSize = True
-        Me.lblCerca.Location = New System.Drawing.Point(12, 15)
-        Me.lblCerca.Name = "lblCerca"
-        Me.lblCerca.Size = New System.Drawing.Size(35, 13)
-        Me.lblCerca.TabIndex = 0
-        Me.lblCerca.Text = "Cerca"
-        '
-        'txtCerca
-        '
-        Me.txtCerca.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
-            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.txtCerca.Location = New System.Drawing.Point(60, 12)
-        Me.txtCerca.Name = "txtCerca"
-        Me.txtCerca.Size = New System.Drawing.Size(512, 20)
-        Me.txtCerca.TabIndex = 1
         '
         'grdElenco
         '
@@ -50,14 +30,14 @@ Partial Class frmRicerca
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.grdElenco.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
-        Me.grdElenco.Location = New System.Drawing.Point(12, 38)
+        Me.grdElenco.Location = New System.Drawing.Point(12, 12)
         Me.grdElenco.MultiSelect = False
         Me.grdElenco.Name = "grdElenco"
         Me.grdElenco.ReadOnly = True
         Me.grdElenco.RowHeadersVisible = False
         Me.grdElenco.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.grdElenco.Size = New System.Drawing.Size(560, 276)
-        Me.grdElenco.TabIndex = 2
+        Me.grdElenco.Size = New System.Drawing.Size(560, 302)
+        Me.grdElenco.TabIndex = 0
         '
         'TableLayoutPanel1
         '
@@ -72,7 +52,7 @@ Partial Class frmRicerca
         Me.TableLayoutPanel1.RowCount = 1
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel1.Size = New System.Drawing.Size(146, 29)
-        Me.TableLayoutPanel1.TabIndex = 3
+        Me.TableLayoutPanel1.TabIndex = 1
         '
         'OK_Button
         '
@@ -102,8 +82,6 @@ Partial Class frmRicerca
         Me.ClientSize = New System.Drawing.Size(584, 361)
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Controls.Add(Me.grdElenco)
-        Me.Controls.Add(Me.txtCerca)
-        Me.Controls.Add(Me.lblCerca)
         Me.IconOptions.Image = My.Resources.Resources.CU2024
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -117,8 +95,6 @@ Partial Class frmRicerca
 
     End Sub
 
-    Friend WithEvents lblCerca As System.Windows.Forms.Label
-    Friend WithEvents txtCerca As System.Windows.Forms.TextBox
     Friend WithEvents grdElenco As System.Windows.Forms.DataGridView
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents OK_Button As System.Windows.Forms.Button

@@ -1,5 +1,3 @@
-Imports System.Text.RegularExpressions
-
 Public Class frmRicerca
 
     ' The rows shown; the first column is the value handed back in RisultatoRicerca.
@@ -17,28 +15,23 @@ Public Class frmRicerca
         RisultatoRicerca = ""
 
         Dim Campi(), Titoli() As String
-        Dim Cmd As New ADODB.Command
-        Cmd.ActiveConnection = Base
+        Dim Rs As ADODB.Recordset
         If Tabella = "Modelli" Then
             Campi = {"ID", "DATACREAZIONEMOD", "NH", "NG", "NL"}
             Titoli = {"ID", "Data creazione", "Quadri H", "Quadri G", "Quadri L"}
-            Cmd.CommandText = "SELECT ID, DATACREAZIONEMOD, NH, NG, NL FROM AB_FRONTESPIZIO WHERE CodiceAz=? AND TIPOINVIO" & If(Filtro = "0", "=", "<>") & "? ORDER BY ID"
-            Cmd.Parameters.Append(Cmd.CreateParameter("CodiceAZ", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, 255, CodAnaAzienda))
-            Cmd.Parameters.Append(Cmd.CreateParameter("TIPOINVIO", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, 1, "0"))
+            Rs = ApriTabella("SELECT ID, DATACREAZIONEMOD, NH, NG, NL FROM AB_FRONTESPIZIO WHERE CodiceAz=? AND TIPOINVIO" & If(Filtro = "0", "=", "<>") & "? ORDER BY ID", CodAnaAzienda, "0")
             Me.Text = "Modelli"
         Else
             ' The table name comes from the callers' fixed names, never from input.
             Campi = {"CODICE", "DESCRIZIONE"}
             Titoli = {"Codice", "Descrizione"}
-            Cmd.CommandText = "SELECT CODICE, DESCRIZIONE FROM [" & Tabella & "] ORDER BY CODICE"
+            Rs = ApriTabella("SELECT CODICE, DESCRIZIONE FROM [" & Tabella & "] ORDER BY CODICE")
         End If
 
         For Each Titolo As String In Titoli
             Elenco.Columns.Add(Titolo, GetType(String))
         Next
 
-        Dim Rs As New ADODB.Recordset
-        Rs.Open(Cmd, , ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockReadOnly)
         Do While Not Rs.EOF
             Dim Valori(Campi.Length - 1) As Object
             For I As Integer = 0 To Campi.Length - 1
@@ -58,19 +51,6 @@ errGestione:
         End If
     End Sub
 
-    ''' <summary>
-    ''' Keeps the rows where some column contains the typed text; LIKE's wildcards are taken
-    ''' literally.
-    ''' </summary>
-    Private Sub txtCerca_TextChanged(sender As Object, e As EventArgs) Handles txtCerca.TextChanged
-        Dim Testo As String = Regex.Replace(txtCerca.Text, "[\[\]*%]", "[$0]").Replace("'", "''")
-        Dim Condizioni As New List(Of String)
-        For Each Colonna As DataColumn In Elenco.Columns
-            Condizioni.Add("[" & Colonna.ColumnName & "] LIKE '%" & Testo & "%'")
-        Next
-        Elenco.DefaultView.RowFilter = String.Join(" OR ", Condizioni)
-    End Sub
-
     Private Sub Scegli()
         If grdElenco.CurrentRow Is Nothing Then Exit Sub
         RisultatoRicerca = grdElenco.CurrentRow.Cells(0).Value & ""
@@ -84,11 +64,6 @@ errGestione:
 
     Private Sub grdElenco_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles grdElenco.CellDoubleClick
         If e.RowIndex >= 0 Then Scegli()
-    End Sub
-
-    Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
-        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Close()
     End Sub
 
 End Class

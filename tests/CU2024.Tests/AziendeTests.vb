@@ -1,23 +1,19 @@
 Imports System.IO
-Imports System.Reflection
-Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
 ''' The company jobs through the forms' own code, each on a new archive: the company list, new and open
 ''' company, save and checks of the declarant, activity-code lookup, models, delete, the CSV and Abaco
-''' imports and the help links. The message boxes and dialogs the code opens are answered by Risposte.
+''' imports and the help links. The message boxes and dialogs the code opens are answered by Dialoghi.
 ''' </summary>
 Public Class AziendeTests
     Implements IDisposable
 
-    Private Const Privato As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
     Private ReadOnly Archivio As String = TestDb.CreateDatabase()
 
     Public Sub New()
-        basModulo.Base = New ADODB.Connection With {.ConnectionString = TestDb.ConnectionString(Archivio)}
-        basModulo.Base.Open()
+        TestDb.ApriBase(Archivio)
         basModulo.CartellaDtb = Archivio
         basModulo.CodAnaAzienda = ""
         basModulo.AziendaAbaco = False
@@ -31,55 +27,9 @@ Public Class AziendeTests
         File.Delete(Archivio)
     End Sub
 
-    ''' <summary>
-    ''' Answers, in order, the modal windows opened while it lives: a String presses the message box's
-    ''' button with that text (the message is kept in Messaggi), an Action(Of Form) works any other dialog.
-    ''' </summary>
-    Private Class Risposte
-        Implements IDisposable
-        Private WithEvents Orologio As New Timer With {.Interval = 50}
-        Private ReadOnly Coda As New Queue(Of Object)
-        Private Ultima As Form
-        Public ReadOnly Messaggi As New List(Of String)
-
-        Public Sub New(ParamArray Elenco() As Object)
-            For Each Risposta As Object In Elenco
-                Coda.Enqueue(Risposta)
-            Next
-            Orologio.Start()
-        End Sub
-
-        Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
-            If Ultima IsNot Nothing AndAlso (Ultima.IsDisposed OrElse Not Ultima.Visible) Then Ultima = Nothing
-            Dim Finestra As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso f IsNot Ultima)
-            If Finestra Is Nothing OrElse Coda.Count = 0 Then Return
-            Ultima = Finestra
-            Dim Risposta As Object = Coda.Dequeue()
-            If TypeOf Risposta Is String Then
-                Messaggi.Add(CStr(Finestra.GetType().GetField("msgbox_text", Privato).GetValue(Finestra)))
-                Finestra.Controls.OfType(Of Button).First(Function(b) b.Text = CStr(Risposta)).PerformClick()
-            Else
-                DirectCast(Risposta, Action(Of Form))(Finestra)
-            End If
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Orologio.Dispose()
-            Assert.Empty(Coda)
-        End Sub
-    End Class
-
-    Private Shared Function Membro(Oggetto As Object, Nome As String) As Object
-        Return Oggetto.GetType().GetProperty(Nome, Privato).GetValue(Oggetto)
-    End Function
-
-    Private Shared Function Esegui(Oggetto As Object, Nome As String, ParamArray Argomenti() As Object) As Object
-        Return Oggetto.GetType().GetMethod(Nome, Privato).Invoke(Oggetto, Argomenti)
-    End Function
-
     ''' <summary>Runs a button's handler of the form.</summary>
     Private Shared Sub Premi(Oggetto As Object, Gestore As String)
-        Esegui(Oggetto, Gestore, Nothing, EventArgs.Empty)
+        Invoca(Oggetto, Gestore, Nothing, EventArgs.Empty)
     End Sub
 
     Private Shared Function Aperta(Of T As Form)() As T
@@ -91,22 +41,8 @@ Public Class AziendeTests
         basModulo.SalvaAB_AZIENDE(CF, Persona, Cognome, Nome, RS, "ROMA", "RM", "00100", "VIA ROMA 1", "", "", "", "001", "", "", "", "", "", "", False, "", False, "")
     End Sub
 
-    Private Shared Function Valore(Sql As String) As Object
-        Dim Rs As New ADODB.Recordset
-        Rs.Open(Sql, basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
-        For Each Campo As ADODB.Field In Rs.Fields
-            Valore = If(Rs.EOF, Nothing, Campo.Value)
-            Exit For
-        Next
-        Rs.Close()
-    End Function
-
-    ''' <summary>A dialog answer: the file name typed into a WinForms file dialog, then its Open button.</summary>
-    Private Shared Function ScegliFile(Dialogo As FileDialog, Percorso As String) As Action(Of Form)
-        Return Sub(f)
-                   CType(GetType(FileDialog).GetField("fileNameComboBox", Privato).GetValue(Dialogo), ComboBox).Text = Percorso
-                   CType(GetType(FileDialog).GetField("openSaveButton", Privato).GetValue(Dialogo), Button).PerformClick()
-               End Sub
+    Private Shared Function Valore(Sql As String) As String
+        Return Valori(Sql)(0)
     End Function
 
     ''' <summary>A dialog answer for frmRicerca: the row whose first cell is Codice, then OK.</summary>
@@ -122,7 +58,7 @@ Public Class AziendeTests
     <Fact>
     Public Sub ElencoAziende_RigheEPulsanti()
         Dim Lista As New frmInputAzienda
-        Esegui(Lista, "CaricaListaAziende")
+        Invoca(Lista, "CaricaListaAziende")
         Dim Righe As DataTable = Membro(Lista, "DataSetAziende").Tables("Aziende")
         Assert.Equal(0, Righe.Rows.Count)
         Assert.False(CBool(Membro(Lista, "cmdGestioneModello").Enabled))
@@ -131,7 +67,7 @@ Public Class AziendeTests
 
         SalvaAzienda("RSSMRA80A01H501U", True, "ROSSI", "MARIO", "")
         SalvaAzienda("00743110157", False, "", "", "ALFA SRL")
-        Esegui(Lista, "CaricaListaAziende")
+        Invoca(Lista, "CaricaListaAziende")
         Assert.Equal({"00743110157|ALFA SRL|CU00002|False", "RSSMRA80A01H501U|ROSSI MARIO|CU00001|False"},
                      Righe.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
         Assert.True(CBool(Membro(Lista, "cmdGestioneModello").Enabled))
@@ -187,9 +123,9 @@ Public Class AziendeTests
         Membro(Scheda, "txtCOGNOME").Text = "ROSSI"
         Membro(Scheda, "txtNOME").Text = "MARIO"
         Membro(Scheda, "txtCOMUNE").Text = "ROMA"
-        Using R As New Risposte("Yes")
+        Using R As New Dialoghi
             Premi(Scheda, "cmdCambioAzienda_Click")
-            Assert.Equal({"Salvare i dati anagrafici inseriti?"}, R.Messaggi)
+            Assert.Equal({"CU2024: Salvare i dati anagrafici inseriti?"}, R.Messaggi)
         End Using
         Assert.True(Scheda.IsDisposed)
         Assert.Equal("CU00001", basModulo.CodAnaAzienda)
@@ -227,10 +163,11 @@ Public Class AziendeTests
         Membro(Scheda, "txtRS").Text = RS
         Membro(Scheda, "txtINTCF").Text = IntCF
         Membro(Scheda, "txtCFSOSTSUBENTR").Text = Subentrante
-        Dim Risposte As Object() = Attesi.Split("|"c).Select(Function(m, i) CObj(If(m.EndsWith("?"), If(i = 0, Risposta, "No"), "OK"))).ToArray()
-        Using R As New Risposte(Risposte)
-            Assert.False(CBool(Esegui(Scheda, "ControllaDati")))
-            Assert.Equal(Attesi.Split("|"c), R.Messaggi)
+        Using R As New Dialoghi
+            ' The first question gets Risposta, a later one No; a message box without them its OK.
+            R.Risposta = Function(Testo) If(R.Messaggi.Count = 1, Risposta, "No")
+            Assert.False(CBool(Invoca(Scheda, "ControllaDati")))
+            Assert.Equal(Attesi.Split("|"c).Select(Function(m) "Controllo: " & m), R.Messaggi)
         End Using
         Scheda.Dispose()
     End Sub
@@ -246,7 +183,7 @@ Public Class AziendeTests
         Membro(Scheda, "txtRS").Text = "ALFA SRL"
         Membro(Scheda, "txtINTCF").Text = "RSSMRA80A01H501U"
         Membro(Scheda, "txtCFSOSTSUBENTR").Text = "12345678903"
-        Assert.True(CBool(Esegui(Scheda, "ControllaDati")))
+        Assert.True(CBool(Invoca(Scheda, "ControllaDati")))
         Assert.Equal("", CStr(Membro(Scheda, "txtCOGNOME").Text))
         Assert.Equal("ALFA SRL", CStr(Membro(Scheda, "txtRS").Text))
         Scheda.Dispose()
@@ -256,8 +193,8 @@ Public Class AziendeTests
     <Fact>
     Public Sub CodiceAttivita_DallaRicerca()
         Dim Scheda As New frmGestioneModello
-        Using New Risposte(ScegliRiga("69.10.10"))
-            Esegui(Scheda, "txtCODICEATTIVITA_ButtonClick", Nothing, Nothing)
+        Using New Dialoghi(ScegliRiga("69.10.10"))
+            Invoca(Scheda, "txtCODICEATTIVITA_ButtonClick", Nothing, Nothing)
         End Using
         Assert.Equal("691010", CStr(Membro(Scheda, "txtCODICEATTIVITA").Text))
         Scheda.Dispose()
@@ -282,7 +219,7 @@ Public Class AziendeTests
         Dim ID As String = CStr(Valore("SELECT MAX(ID) FROM AB_FRONTESPIZIO"))
         Scheda = New frmGestioneModello
         Scheda.Show()
-        Using New Risposte(New Action(Of Form)(Sub(f) CType(Membro(f, "OK_Button"), Button).PerformClick()), ScegliRiga(ID))
+        Using New Dialoghi(Sub(f) If TypeOf f Is frmRicerca Then ScegliRiga(ID)(f) Else CType(Membro(f, "OK_Button"), Button).PerformClick())
             Premi(Scheda, "cmdModello_Click")
         End Using
         Assert.Equal(ID, CStr(Membro(Aperta(Of frmModello), "lblID").Text))
@@ -298,12 +235,12 @@ Public Class AziendeTests
         Next
         Dim Lista As New frmInputAzienda
         Lista.Show()
-        Using R As New Risposte("No")
+        Using R As New Dialoghi With {.Risposta = Function(Testo) "No"}
             Premi(Lista, "cmdEliminaAzienda_Click")
-            Assert.Equal({"Attenzione! Eliminando l'azienda ALFA SRL verranno eliminati anche tutti i suoi modelli. Confermi?"}, R.Messaggi)
+            Assert.Equal({"Eliminazione archivio azienda: Attenzione! Eliminando l'azienda ALFA SRL verranno eliminati anche tutti i suoi modelli. Confermi?"}, R.Messaggi)
         End Using
         Assert.Equal(1, CInt(Valore("SELECT COUNT(*) FROM D")))
-        Using New Risposte("Yes")
+        Using New Dialoghi
             Premi(Lista, "cmdEliminaAzienda_Click")
         End Using
         For Each Tabella As String In Tabelle.Append("AB_AZIENDE")
@@ -316,9 +253,9 @@ Public Class AziendeTests
     ' without 17 columns and stores each row of one that has them (the program's own sample header first).
     <Fact>
     Public Sub ImportaAziendeDaCSV_17Colonne()
-        Using R As New Risposte("OK")
+        Using R As New Dialoghi
             Premi(New frmInputAzienda, "cmdImportaAziende_Click")
-            Assert.Equal({"Attenzione! Funzione abilitata solo per le versioni multiaziendali,"}, R.Messaggi)
+            Assert.Equal({"Controllo Licenza: Attenzione! Funzione abilitata solo per le versioni multiaziendali,"}, R.Messaggi)
         End Using
 
         Dim Cartella As String = Path.Combine(Path.GetTempPath(), "CU2024_CSV_" & Guid.NewGuid().ToString("N"))
@@ -326,25 +263,24 @@ Public Class AziendeTests
         Dim Errato As String = Path.Combine(Cartella, "Errato.csv"), Giusto As String = Path.Combine(Cartella, "Sostituti.csv")
         File.WriteAllText(Errato, "CodiceFiscale;Cognome;Nome" & vbCrLf & "RSSMRA80A01H501U;Rossi;Mario" & vbCrLf)
         Dim Importa As New frmImportaAziendeDaCSV
-        Dim Salva As SaveFileDialog = Membro(Importa, "SaveFileDialogCSV"), Apri As OpenFileDialog = Membro(Importa, "OpenFileDialogCSV")
-        Using New Risposte(ScegliFile(Salva, Giusto), "OK")
+        Using New Dialoghi(Dialoghi.ScegliFile(Giusto))
             Premi(Importa, "cmdGeneraFileEsempio_Click")
         End Using
         File.AppendAllText(Giusto, vbCrLf & "VRDLGU85C55D704A;Verdi;Luigia;;Forlì;FC;47121;Via Emilia, 5;0543-123456;luigia@example.it;69.20.11;;;;;;;" & vbCrLf &
                                    "00743110157;Bianchi;;BETA S.p.A.;Milano;MI;20100;Corso Como 1;02123456;;62.01.00;RSSMRA80A01H501U;01;Rossi;Mario;;RSSMRA80A01H501U;" & vbCrLf)
-        Using R As New Risposte(ScegliFile(Apri, Errato), "OK")
-            Esegui(Importa, "ImportaSostituti")
-            Assert.Equal({"Nel file sono presenti 3 colonne invece che le 17 richieste. File non conforme."}, R.Messaggi)
+        Using R As New Dialoghi(Dialoghi.ScegliFile(Errato))
+            Invoca(Importa, "ImportaSostituti")
+            Assert.Equal({"Controllo: Nel file sono presenti 3 colonne invece che le 17 richieste. File non conforme."}, R.Messaggi)
         End Using
         Assert.Equal(0, CInt(Valore("SELECT COUNT(*) FROM AB_AZIENDE")))
-        Using R As New Risposte(ScegliFile(Apri, Giusto), "OK")
-            Esegui(Importa, "ImportaSostituti")
-            Assert.Equal({"Import terminato."}, R.Messaggi)
+        Using R As New Dialoghi(Dialoghi.ScegliFile(Giusto))
+            Invoca(Importa, "ImportaSostituti")
+            Assert.Equal({Importa.Text & ": Import terminato."}, R.Messaggi)
         End Using
         Directory.Delete(Cartella, True)
 
         Dim Lista As New frmInputAzienda
-        Esegui(Lista, "CaricaListaAziende")
+        Invoca(Lista, "CaricaListaAziende")
         Dim Righe As DataTable = Membro(Lista, "DataSetAziende").Tables("Aziende")
         Assert.Equal({"00743110157|BETA SpA|CU00002|False", "VRDLGU85C55D704A|Verdi Luigia|CU00001|False"},
                      Righe.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
@@ -359,13 +295,8 @@ Public Class AziendeTests
     ' (not BASE), imports none when the licence would be needed for more than one, else the ticked one.
     <Fact>
     Public Sub ImportaAziendeDaAbaco()
-        Dim Cartella As String = Path.Combine(Path.GetTempPath(), "CU2024_Abaco_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Cartella)
-        Dim Abaco As New ADODB.Connection With {.ConnectionString = "Data Source=" & Path.Combine(Cartella, "Abaco.db")}
-        Abaco.Open()
-        For Each Istruzione As String In Regex.Split(File.ReadAllText(Path.Combine(TestDb.RepoRoot(), "stubs", "Abaco", "Abaco.sql")), ";[ \t\r]*$", RegexOptions.Multiline)
-            If Regex.Replace(Istruzione, "--.*", "").Trim() <> "" Then Abaco.Execute(Istruzione)
-        Next
+        Dim Cartella As String = Nothing
+        Dim Abaco As ADODB.Connection = TestDb.ArchivioAbaco(Cartella)
         Abaco.Execute("INSERT INTO Aziende VALUES ('BASE'), ('C001'), ('C002')")
         Abaco.Execute("INSERT INTO Anagrafiche (CodiceAna, CodiceFiscale, RagioneSociale, Persona, Comune, Indirizzo, NumeroCivico) VALUES " &
                       "('BASE', '00000000000', 'Base', 0, NULL, NULL, NULL), ('C001', '01234567897', 'Rossi srl', 0, 'Milano', 'Via Dante', '3'), ('C002', 'BNCGNN90T10Z404H', 'Bianchi Giovanni', 1, 'Roma', NULL, NULL)")
@@ -373,28 +304,28 @@ Public Class AziendeTests
         Dim Prima As String = GetSetting("AbacoUI", "Costanti", "CartellaProgramma", "")
         SaveSetting("AbacoUI", "Costanti", "CartellaProgramma", Cartella)
         Try
-            Using R As New Risposte("No")
+            Using R As New Dialoghi With {.Risposta = Function(Testo) "No"}
                 Dim Lista As New frmInputAzienda
                 Lista.Show()
-                Assert.Equal({"Vuoi importare le aziende di Abaco Enterprise?"}, R.Messaggi)
+                Assert.Equal({"Abaco Enterprise: Vuoi importare le aziende di Abaco Enterprise?"}, R.Messaggi)
                 Assert.True(CBool(Membro(Lista, "cmdImportaAbaco").Visible))
             End Using
 
             Dim Elencate As String() = Nothing
-            Using New Risposte(New Action(Of Form)(Sub(f)
-                                                       Dim Righe As DataTable = Membro(f, "DataSetAzAbaco").Tables("AzAbaco")
-                                                       Elencate = Righe.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("CodiceAna"))).ToArray()
-                                                       Premi(f, "cmdCreaNuova_Click")
-                                                   End Sub))
+            Using New Dialoghi(Sub(f)
+                                   Dim Righe As DataTable = Membro(f, "DataSetAzAbaco").Tables("AzAbaco")
+                                   Elencate = Righe.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("CodiceAna"))).ToArray()
+                                   Premi(f, "cmdCreaNuova_Click")
+                               End Sub)
                 Call New frmImportAziendaAbaco().ShowDialog()
             End Using
             Assert.Equal({"C001", "C002"}, Elencate)
             Assert.Equal(0, CInt(Valore("SELECT COUNT(*) FROM AB_AZIENDE")))
 
-            Using New Risposte(New Action(Of Form)(Sub(f)
-                                                       Membro(f, "DataSetAzAbaco").Tables("AzAbaco").Rows(1)("chk") = False
-                                                       Premi(f, "cmdCreaNuova_Click")
-                                                   End Sub))
+            Using New Dialoghi(Sub(f)
+                                   Membro(f, "DataSetAzAbaco").Tables("AzAbaco").Rows(1)("chk") = False
+                                   Premi(f, "cmdCreaNuova_Click")
+                               End Sub)
                 Call New frmImportAziendaAbaco().ShowDialog()
             End Using
             Assert.Equal("C001|01234567897|ROSSI SRL|Milano|Via Dante 3|001|True", String.Join("|", {"CodiceAz", "CF", "RS", "COMUNE", "INDIRIZZO", "CODICESEDE", "ABACO"}.Select(

@@ -1,9 +1,8 @@
 ' Importing payees from CSV files with frmImportaCSV into the open model (frmModello's default instance), on files
 ' built from the sample layouts the form's own "Genera file di esempio" writes; the dialogs it opens are answered
-' by a timer on the test's thread.
+' by Dialoghi.
 Imports System.Globalization
 Imports System.IO
-Imports System.Reflection
 Imports System.Threading
 Imports System.Windows.Forms
 Imports Xunit
@@ -23,48 +22,9 @@ Public Class ImportaCSVTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Modello = Nothing
+        Chiudi()
         Thread.CurrentThread.CurrentCulture = CulturaPrima
         Directory.Delete(Cartella, True)
-    End Sub
-
-    ' My.Forms.frmModello, the instance the import adds its rows to; Nothing disposes it.
-    Private Shared Property Modello As frmModello
-        Get
-            Return ProprietaForms().GetValue(Forms())
-        End Get
-        Set(value As frmModello)
-            ProprietaForms().SetValue(Forms(), value)
-        End Set
-    End Property
-
-    Private Shared Function Forms() As Object
-        Return GetType(frmModello).Assembly.GetType("CU2024.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-    End Function
-
-    Private Shared Function ProprietaForms() As PropertyInfo
-        Return Forms().GetType().GetProperty("frmModello")
-    End Function
-
-    ' Opens model Id (0 = a new ordinary one) in a new frmModello, as frmGestioneModello does.
-    Private Shared Function ApriModello(id As Long) As frmModello
-        Modello = Nothing
-        Modello.CreaColonne("0", 0)
-        Modello.RichiamaModelloEsistente(id)
-        Return Modello
-    End Function
-
-    ' Saves the open model with frmModello's own Salva and returns its ID.
-    Private Shared Function SalvaModello() As Long
-        Invoca(Modello, "Salva")
-        Dim rs As New ADODB.Recordset
-        rs.Open("SELECT MAX(ID) AS U FROM AB_FRONTESPIZIO", basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
-        SalvaModello = CLng(rs.Fields("U").Value)
-        rs.Close()
-    End Function
-
-    Private Shared Sub Invoca(oggetto As Object, metodo As String, ParamArray argomenti() As Object)
-        oggetto.GetType().GetMethod(metodo, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(oggetto, argomenti)
     End Sub
 
     ' A new frmImportaCSV with option opzione (optQuadroG, optQuadroGNote, optQuadroH, optQuadroL) chosen.
@@ -78,7 +38,7 @@ Public Class ImportaCSVTests
     ' The column names of the sample the form's "Genera file di esempio" writes for the option.
     Private Function Tracciato(opzione As String, Optional conTipo As Boolean = False) As String()
         Dim file As String = Path.Combine(Cartella, opzione & If(conTipo, "_tipo", "") & "_esempio.csv")
-        Using frm As Form = Maschera(opzione), r As New Risponditore(file)
+        Using frm As Form = Maschera(opzione), r As New Dialoghi(Dialoghi.ScegliFile(file))
             CType(frm.Controls.Find("chkTipo", True)(0), CheckBox).Checked = conTipo
             Invoca(frm, "cmdGeneraFileEsempio_Click", frm, EventArgs.Empty)
             Assert.Equal({"Crea file: Creazione file ultimata."}, r.Messaggi)
@@ -105,7 +65,7 @@ Public Class ImportaCSVTests
 
     ' Runs the form's Import button on file for the option and returns the messages shown.
     Private Shared Function Importa(opzione As String, file As String, Optional titoli As Boolean = True, Optional conTipo As Boolean = False) As List(Of String)
-        Using frm As Form = Maschera(opzione), r As New Risponditore(file)
+        Using frm As Form = Maschera(opzione), r As New Dialoghi(Dialoghi.ScegliFile(file))
             CType(frm.Controls.Find("chkIntestazioneSuPrimaRigaCSV", True)(0), CheckBox).Checked = titoli
             CType(frm.Controls.Find("chkTipo", True)(0), CheckBox).Checked = conTipo
             Invoca(frm, "cmdImporta_Click", frm, EventArgs.Empty)
@@ -115,11 +75,7 @@ Public Class ImportaCSVTests
 
     ' The status bar's anomaly count of the open model.
     Private Shared Function Anomalie() As String
-        Return GetType(frmModello).GetProperty("stbPanelLeftAnamalieDettagli", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Modello).Caption
-    End Function
-
-    Private Shared Function Righe(ds As DataSet) As DataRow()
-        Return ds.Tables(0).Select("", "PROGRESSIVO")
+        Return Membro(Modello, "stbPanelLeftAnamalieDettagli").Caption
     End Function
 
     ' A payee's personal data (columns 1 to 26 of every layout).
@@ -141,18 +97,18 @@ Public Class ImportaCSVTests
         Assert.Equal({Fine}, Importa("optQuadroG", file))
 
         For passo = 1 To 2
-            Dim d() As DataRow = Righe(Modello.dsD)
+            Dim d() As DataRow = Vive(Modello.dsD)
             Assert.Equal({"BNCLCU75A41H501X", "VRDLGU85C55D704A"}, d.Select(Function(r) CStr(r("CF"))))
             Assert.Equal({"BIANCHI", "VERDI"}, d.Select(Function(r) CStr(r("COGNOME"))))
             Assert.Equal({False, True}, d.Select(Function(r) CBool(r("DatoAnomalo"))))
             Assert.Equal({"G1", "G2"}, d.Select(Function(r) CStr(r("ORDINEINTERNO"))))
             Assert.True(d.All(Function(r) CBool(r("QUADROG")) And Not CBool(r("QUADROH")) And Not CBool(r("QUADROL")) And r("NMODULIG") = 1 And r("NMODULIH") = 0 And r("NMODULIL") = 0))
-            Dim g1() As DataRow = Righe(Modello.dsG1)
+            Dim g1() As DataRow = Vive(Modello.dsG1)
             Assert.Equal({25000.5D, 18000D}, g1.Select(Function(r) CDec(r("DB001001"))))
             Assert.Equal(5100.25D, CDec(g1(0)("DB001021")))
             Assert.Equal(365, CInt(g1(0)("DB001011")))
             Assert.True(CBool(g1(0)("DB001010")))
-            Assert.Equal("Nota G", Righe(Modello.dsG3)(0)("ANNOTAZIONI"))
+            Assert.Equal("Nota G", Vive(Modello.dsG3)(0)("ANNOTAZIONI"))
             Assert.Equal("Certificazioni con anomalie: 1", Anomalie())
             ApriModello(SalvaModello())
         Next
@@ -171,7 +127,7 @@ Public Class ImportaCSVTests
         ' A code in lower case with a dash is matched; one that matches no payee is passed over.
         Dim file As String = Csv("note.csv", note, True, {"CF", "vrdlgu85c55-d704a", "TESTO ANNOTAZIONE", """Nota; nuova"""}, {"CF", "ZZZZZZ00A01H501Z", "TESTO ANNOTAZIONE", "Nessuno"})
         Assert.Equal({Fine}, Importa("optQuadroGNote", file))
-        Assert.Equal({"Prima", "Nota; nuova"}, Righe(Modello.dsG3).Select(Function(r) CStr(r("ANNOTAZIONI"))))
+        Assert.Equal({"Prima", "Nota; nuova"}, Vive(Modello.dsG3).Select(Function(r) CStr(r("ANNOTAZIONI"))))
         Assert.Equal(2, Modello.dsD.Tables(0).Rows.Count)
     End Sub
 
@@ -187,11 +143,11 @@ Public Class ImportaCSVTests
         Assert.Equal({Fine}, Importa("optQuadroH", file))
 
         For passo = 1 To 2
-            Dim d() As DataRow = Righe(Modello.dsD)
+            Dim d() As DataRow = Vive(Modello.dsD)
             Assert.Equal({"RSSMRA80C05F205O", "BNCGNN90T10Z404H"}, d.Select(Function(r) CStr(r("CF"))))
             Assert.Equal({False, True}, d.Select(Function(r) CBool(r("DatoAnomalo"))))
             Assert.True(d.All(Function(r) CBool(r("QUADROH")) And Not CBool(r("QUADROG")) And r("NMODULIH") = 1 And r("NMODULIG") = 0 And r("NMODULIL") = 0))
-            Dim h() As DataRow = Righe(Modello.dsH)
+            Dim h() As DataRow = Vive(Modello.dsH)
             Assert.Equal({1000D, 2000D}, h.Select(Function(r) CDec(r("AU001004"))))
             Assert.Equal({1000D, 1800D}, h.Select(Function(r) CDec(r("AU001008"))))
             Assert.Equal({"A", "A"}, h.Select(Function(r) CStr(r("AU001001"))))
@@ -215,12 +171,12 @@ Public Class ImportaCSVTests
         Assert.Equal({Fine}, Importa("optQuadroL", file))
 
         For passo = 1 To 2
-            Dim d() As DataRow = Righe(Modello.dsD)
+            Dim d() As DataRow = Vive(Modello.dsD)
             Assert.Equal({"MRNGPP70A01L219F", "FRRNNA82M50F839I"}, d.Select(Function(r) CStr(r("CF"))))
             Assert.Equal({False, True}, d.Select(Function(r) CBool(r("DatoAnomalo"))))
             ' One L module and no H module.
             Assert.True(d.All(Function(r) CBool(r("QUADROL")) And Not CBool(r("QUADROH")) And r("NMODULIL") = 1 And r("NMODULIH") = 0 And r("NMODULIG") = 0))
-            Dim l() As DataRow = Righe(Modello.dsL)
+            Dim l() As DataRow = Vive(Modello.dsL)
             Assert.Equal({60D, 400D}, l.Select(Function(r) CDec(r("LB001105"))))
             Assert.Equal({3000D, 3000D}, l.Select(Function(r) CDec(r("LB001001"))))
             Assert.True(l.All(Function(r) CBool(r("LB001002")) And Not CBool(r("LB001003")) And CStr(r("LB001108")) = "H501"))
@@ -251,7 +207,7 @@ Public Class ImportaCSVTests
                        "TIPO 1=SOSTITUZIONE 2=ANNULLAMENTO", "1", "PROTOCOLLO CERT", "12345678901234567", "PROTOCOLLO DOC", "000123"))
         ApriModello(0)
         Assert.Equal({Fine}, Importa("optQuadroH", file, True, True))
-        Dim d As DataRow = Righe(Modello.dsD)(0)
+        Dim d As DataRow = Vive(Modello.dsD)(0)
         Assert.Equal({"1", "12345678901234567", "000123"}, {d("TIPOINVIO"), d("PROTOCOLLO_SOST_ANN"), d("PROTOCOLLO")})
     End Sub
 
@@ -262,11 +218,11 @@ Public Class ImportaCSVTests
         ' Without the header line and the option off, every line is a payee.
         ApriModello(0)
         Assert.Equal({Fine}, Importa("optQuadroH", Csv("senza.csv", colonne, False, rossi), False))
-        Assert.Equal({"RSSMRA80C05F205O"}, Righe(Modello.dsD).Select(Function(r) CStr(r("CF"))))
+        Assert.Equal({"RSSMRA80C05F205O"}, Vive(Modello.dsD).Select(Function(r) CStr(r("CF"))))
         ' With the header line but the option off, the header is taken as a payee too (and is flagged).
         ApriModello(0)
         Assert.Equal({Fine}, Importa("optQuadroH", Csv("con.csv", colonne, True, rossi), False))
-        Dim d() As DataRow = Righe(Modello.dsD)
+        Dim d() As DataRow = Vive(Modello.dsD)
         Assert.Equal({"1CF", "RSSMRA80C05F205O"}, d.Select(Function(r) CStr(r("CF"))))
         Assert.Equal({True, False}, d.Select(Function(r) CBool(r("DatoAnomalo"))))
     End Sub
@@ -290,9 +246,9 @@ Public Class ImportaCSVTests
             riga({"AU001001", "G"}))
         ApriModello(0)
         Assert.Equal({Fine}, Importa("optQuadroH", file))
-        Assert.Equal({False, True, True, True, True, True, True, True, True, True, True}, Righe(Modello.dsD).Select(Function(r) CBool(r("DatoAnomalo"))))
+        Assert.Equal({False, True, True, True, True, True, True, True, True, True, True}, Vive(Modello.dsD).Select(Function(r) CBool(r("DatoAnomalo"))))
         ' An amount may be written with the thousands point.
-        Assert.Equal(1000D, CDec(Righe(Modello.dsH)(0)("AU001004")))
+        Assert.Equal(1000D, CDec(Vive(Modello.dsH)(0)("AU001004")))
         Assert.Equal("Certificazioni con anomalie: 10", Anomalie())
     End Sub
 
@@ -315,7 +271,7 @@ Public Class ImportaCSVTests
         ApriModello(0)
         Assert.Equal({Fine}, Importa("optQuadroL", file))
         ' A block with no amount (xx01) is not checked; nor is the first block.
-        Assert.Equal({False, True, True, True, True, True, True, True, False, False}, Righe(Modello.dsD).Select(Function(r) CBool(r("DatoAnomalo"))))
+        Assert.Equal({False, True, True, True, True, True, True, True, False, False}, Vive(Modello.dsD).Select(Function(r) CBool(r("DatoAnomalo"))))
     End Sub
 
     <Fact>
@@ -331,24 +287,27 @@ Public Class ImportaCSVTests
             riga({"1CF", "00743110157", "3NOME", "", "5DATANASCITA", ""}))
         ApriModello(0)
         Assert.Equal({Fine}, Importa("optQuadroG", file))
-        Dim d() As DataRow = Righe(Modello.dsD)
+        Dim d() As DataRow = Vive(Modello.dsD)
         Assert.Equal({False, False, True, True, False, False}, d.Select(Function(r) CBool(r("DatoAnomalo"))))
         ' A blank town also clears its province and code.
         Assert.Equal({"", ""}, {d(2)("PR2023"), d(2)("CODICECOMUNE2023")})
         ' Months outside 0-12 and the 010 fields outside 0-10 become 0; a blank code field is filled.
-        Assert.Equal({12, 0}, Righe(Modello.dsG2).Take(2).Select(Function(r) CInt(r("DB601005"))))
-        Assert.Equal({10, 0}, Righe(Modello.dsG3).Take(2).Select(Function(r) CInt(r("DB602010"))))
-        Assert.Equal("    000000000000", Righe(Modello.dsG2)(0)("DC001008"))
+        Assert.Equal({12, 0}, Vive(Modello.dsG2).Take(2).Select(Function(r) CInt(r("DB601005"))))
+        Assert.Equal({10, 0}, Vive(Modello.dsG3).Take(2).Select(Function(r) CInt(r("DB602010"))))
+        Assert.Equal("    000000000000", Vive(Modello.dsG2)(0)("DC001008"))
     End Sub
 
     <Fact>
     Public Sub EsempioDaElencoAziende_SenzaImportaScriveITracciati()
         Dim file As String = Path.Combine(Cartella, "L_locazioni.csv")
         Dim visibili() As Boolean = Nothing
-        Using aziende As New frmInputAzienda, r As New Risponditore(file)
+        Using aziende As New frmInputAzienda, r As New Dialoghi
             ' The form shown gets the L option and its "Genera file di esempio" button, then is closed.
             r.Altre = Sub(f As Form)
-                          If Not TypeOf f Is frmImportaCSV OrElse visibili IsNot Nothing Then Exit Sub
+                          If Not TypeOf f Is frmImportaCSV Then
+                              Dialoghi.ScegliFile(file)(f)
+                              Exit Sub
+                          End If
                           visibili = {f.Controls.Find("cmdImporta", True)(0).Visible, f.Controls.Find("chkIntestazioneSuPrimaRigaCSV", True)(0).Visible}
                           CType(f.Controls.Find("optQuadroL", True)(0), RadioButton).Checked = True
                           f.BeginInvoke(Sub()
@@ -362,57 +321,4 @@ Public Class ImportaCSVTests
         Assert.Equal({False, False}, visibili)
         Assert.Equal(130, IO.File.ReadAllText(file).Split(";"c).Length)
     End Sub
-
-    ''' <summary>
-    ''' Answers, from a timer on the test's thread, the dialogs the code under test opens: a file dialog gets the
-    ''' file's path and its Open or Save button; a message box is noted as "caption: text" and closed with its
-    ''' first button.
-    ''' </summary>
-    Private Class Risponditore
-        Implements IDisposable
-        Public ReadOnly Messaggi As New List(Of String)
-        ' Called for any other form shown.
-        Public Altre As Action(Of Form)
-        Private ReadOnly File As String
-        Private WithEvents Orologio As New Windows.Forms.Timer With {.Interval = 50}
-
-        Public Sub New(file As String)
-            Me.File = file
-            Orologio.Start()
-        End Sub
-
-        Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If Not f.Visible Then Continue For
-                Dim testo As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                Dim pulsanti As List(Of Button) = Controlli(f).OfType(Of Button)().ToList()
-                If testo IsNot Nothing Then
-                    Messaggi.Add(f.Text & ": " & CStr(testo.GetValue(f)))
-                    pulsanti(0).PerformClick()
-                Else
-                    Dim nome As ComboBox = Controlli(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                    Dim ok As Button = pulsanti.FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save")
-                    If nome IsNot Nothing AndAlso ok IsNot Nothing Then
-                        nome.Text = File
-                        ok.PerformClick()
-                    ElseIf Altre IsNot Nothing Then
-                        Altre(f)
-                    End If
-                End If
-            Next
-        End Sub
-
-        Private Shared Iterator Function Controlli(c As Control) As IEnumerable(Of Control)
-            For Each figlio As Control In c.Controls
-                Yield figlio
-                For Each n In Controlli(figlio)
-                    Yield n
-                Next
-            Next
-        End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Orologio.Dispose()
-        End Sub
-    End Class
 End Class

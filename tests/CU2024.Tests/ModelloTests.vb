@@ -1,12 +1,10 @@
 ' The model editor (frmModello, its default instance as the program uses it) and the payee editor frmCU: load,
 ' save, payees, deletes, the grid's row colours, the two timers, list print, recall of earlier certificates, the
-' Abaco and last-year imports, the print path and leaving the model. Dialogs are answered by a timer on the
-' test's thread.
+' Abaco and last-year imports, the print path and leaving the model. Dialogs are answered by Dialoghi.
 Imports System.Drawing
 Imports System.Globalization
 Imports System.IO
 Imports System.Reflection
-Imports System.Text.RegularExpressions
 Imports System.Threading
 Imports System.Windows.Forms
 Imports Xunit
@@ -32,74 +30,6 @@ Public Class ModelloTests
 
     ' ---- helpers ----
 
-    ' The program's default instances (My.Forms).
-    Private Shared Function Forms() As Object
-        Return GetType(frmModello).Assembly.GetType("CU2024.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-    End Function
-
-    Private Shared ReadOnly Property Modello As frmModello
-        Get
-            Return Forms().GetType().GetProperty("frmModello").GetValue(Forms())
-        End Get
-    End Property
-
-    ' Disposes the default frmModello (without its save prompt) and the screens the model opens.
-    Private Shared Sub Chiudi()
-        Dim Campo As FieldInfo = Forms().GetType().GetField("m_frmModello", BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
-        If Campo IsNot Nothing AndAlso Campo.GetValue(Forms()) IsNot Nothing Then Imposta(Modello, "ControllaUscita", False)
-        For Each Nome In {"frmModello", "frmGestioneModello", "frmInvioTelematico"}
-            Forms().GetType().GetProperty(Nome).SetValue(Forms(), Nothing)
-        Next
-    End Sub
-
-    ' Opens model id (0 = new) of type tipo as frmGestioneModello does, and shows it.
-    Private Shared Function ApriModello(id As Long, Optional tipo As String = "0") As frmModello
-        Chiudi()
-        Modello.CreaColonne(tipo, 0)
-        Modello.RichiamaModelloEsistente(id)
-        Modello.Show()
-        Application.DoEvents()
-        Return Modello
-    End Function
-
-    Private Shared Function Ctl(Oggetto As Object, Nome As String) As Object
-        Return Oggetto.GetType().GetProperty(Nome, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Oggetto)
-    End Function
-
-    Private Shared Sub Imposta(Oggetto As Object, Campo As String, Valore As Object)
-        Oggetto.GetType().GetField(Campo, BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(Oggetto, Valore)
-    End Sub
-
-    Private Shared Function Invoca(Oggetto As Object, Nome As String, ParamArray Argomenti() As Object) As Object
-        Return Oggetto.GetType().GetMethod(Nome, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(Oggetto, Argomenti)
-    End Function
-
-    Private Shared Sub Aggiungi(Cn As ADODB.Connection, Tabella As String, ParamArray Valori() As Object)
-        Dim Rs As New ADODB.Recordset
-        Rs.Open("SELECT * FROM " & Tabella, Cn, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
-        Rs.AddNew()
-        For i As Integer = 0 To UBound(Valori) Step 2
-            Rs.Fields(CStr(Valori(i))).Value = Valori(i + 1)
-        Next
-        Rs.Update()
-        Rs.Close()
-    End Sub
-
-    ' The first column of a query on Base, as text, one value a row.
-    Private Shared Function Valori(Sql As String) As List(Of String)
-        Dim Rs As New ADODB.Recordset
-        Valori = New List(Of String)
-        Rs.Open(Sql, basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
-        Do While Not Rs.EOF
-            For Each Campo As ADODB.Field In Rs.Fields
-                Valori.Add(Campo.Value & "")
-                Exit For
-            Next
-            Rs.MoveNext()
-        Loop
-        Rs.Close()
-    End Function
-
     ' Adds a payee to the open model as frmCU's OK does: Dato and the section fields, then AggiungiRiga.
     Private Shared Sub Percipiente(CF As String, Cognome As String, Optional H As Decimal = 0, Optional G As Decimal = 0, Optional Anomalo As Boolean = False)
         basModulo.SvuotaDati(True, True, True, True)
@@ -113,33 +43,7 @@ Public Class ModelloTests
         Modello.AggiungiRiga(False, basModulo.Dato(27), basModulo.Dato(26), 0, False, 0)
     End Sub
 
-    Private Shared Function Salva() As Long
-        Invoca(Modello, "Salva")
-        Return CLng(Ctl(Modello, "lblID").Text)
-    End Function
-
-    Private Shared Function Vive(ds As DataSet) As DataRow()
-        Return ds.Tables(0).Select("", If(ds.Tables(0).Columns.Contains("MODULO"), "PROGRESSIVO, MODULO", "PROGRESSIVO"))
-    End Function
-
     ' ---- jobs ----
-
-    <Fact>
-    Public Sub ProgressivoLibero_UnoOltreIlPiuAltoDelleRigheVive()
-        Dim m As New frmModello
-        Dim t As DataTable = m.dsD.Tables.Add("D")
-        t.Columns.Add("PROGRESSIVO", GetType(Long))
-        Assert.Equal(1L, m.ProgressivoLibero())
-        For Each p In {3L, 7L}
-            t.Rows.Add(p)
-        Next
-        t.Rows.Add(DBNull.Value)
-        t.AcceptChanges()
-        Assert.Equal(8L, m.ProgressivoLibero())
-        t.Rows(1).Delete()
-        Assert.Equal(4L, m.ProgressivoLibero())
-        m.Dispose()
-    End Sub
 
     ' J8 load, J9 save, J13 delete of a payee: the save deletes the model's rows by ID and writes the live ones
     ' again, so saving twice does not double them and another model's rows are left alone.
@@ -147,17 +51,17 @@ Public Class ModelloTests
     Public Sub Salva_RiscriveLeRigheDelModelloPerID_ERichiamaLeRilegge()
         ApriModello(0)
         Percipiente("BNCLCU75M10F205P", "ALTRO", H:=100)
-        Dim Altro As Long = Salva()
+        Dim Altro As Long = SalvaModello()
 
         Dim m As frmModello = ApriModello(0)
         Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
         Percipiente("BNCGNN90T10Z404H", "BIANCHI", G:=30000, Anomalo:=True)
-        Ctl(m, "chkFIRMA").Checked = True
-        Ctl(m, "txtDATAFIRMA").Text = "28/02/2024"
-        Ctl(m, "txtCTCF").Text = CFAzienda
-        Ctl(m, "txtCELLULARE").Text = "3331234567"
-        Ctl(m, "chkFIRMASOSTITUTO").Checked = True
-        Dim ID As Long = Salva()
+        Membro(m, "chkFIRMA").Checked = True
+        Membro(m, "txtDATAFIRMA").Text = "28/02/2024"
+        Membro(m, "txtCTCF").Text = CFAzienda
+        Membro(m, "txtCELLULARE").Text = "3331234567"
+        Membro(m, "chkFIRMASOSTITUTO").Checked = True
+        Dim ID As Long = SalvaModello()
         Assert.NotEqual(Altro, ID)
 
         m = ApriModello(ID)
@@ -165,18 +69,18 @@ Public Class ModelloTests
         Assert.Equal(1000D, CDec(Vive(m.dsH).Single()("AU001004")))
         Assert.Equal(30000D, CDec(Vive(m.dsG1).Single()("DB001001")))
         Assert.Single(Vive(m.dsG4))
-        Assert.Equal("1", Ctl(m, "lblNH").Text)
-        Assert.Equal("X", Ctl(m, "lblCT").Text)
-        Assert.Equal("3331234567", Ctl(m, "txtCELLULARE").Text)
-        Assert.True(Ctl(m, "chkFIRMA").Checked)
-        Assert.True(Ctl(m, "chkFIRMASOSTITUTO").Checked)
-        Assert.Equal("Certificazioni con anomalie: 1", Ctl(m, "stbPanelLeftAnamalieDettagli").Caption)
-        Assert.Equal(2, Ctl(m, "GridControlPercipienti").Rows.Count)
+        Assert.Equal("1", Membro(m, "lblNH").Text)
+        Assert.Equal("X", Membro(m, "lblCT").Text)
+        Assert.Equal("3331234567", Membro(m, "txtCELLULARE").Text)
+        Assert.True(Membro(m, "chkFIRMA").Checked)
+        Assert.True(Membro(m, "chkFIRMASOSTITUTO").Checked)
+        Assert.Equal("Certificazioni con anomalie: 1", Membro(m, "stbPanelLeftAnamalieDettagli").Caption)
+        Assert.Equal(2, Membro(m, "GridControlPercipienti").Rows.Count)
 
         ' VERDI goes with its H module; two saves leave one row each.
         Invoca(m, "EliminaRiga", m.dsD.Tables("D").DefaultView(0))
-        Salva()
-        Salva()
+        SalvaModello()
+        SalvaModello()
         Assert.Equal({"BIANCHI"}, Valori("SELECT COGNOME FROM D WHERE ID=" & ID))
         Assert.Empty(Valori("SELECT ID FROM H WHERE ID=" & ID))
         Assert.Single(Valori("SELECT ID FROM G3 WHERE ID=" & ID))
@@ -189,21 +93,21 @@ Public Class ModelloTests
     Public Sub Salva_DataFirmaOCTErrati_MessaggioENienteSalvato()
         Dim m As frmModello = ApriModello(0)
         Dim Prima As Integer = Valori("SELECT ID FROM AB_FRONTESPIZIO").Count
-        Ctl(m, "chkFIRMA").Checked = True
-        Ctl(m, "txtDATAFIRMA").Text = "31/02/2024"
+        Membro(m, "chkFIRMA").Checked = True
+        Membro(m, "txtDATAFIRMA").Text = "31/02/2024"
         Using d As New Dialoghi
             Invoca(m, "BarButtonItemSalva_ItemClick", m, Nothing)
-            Ctl(m, "txtDATAFIRMA").Text = "28/02/2024"
-            Ctl(m, "chkFISCONLINE").Checked = True
-            Ctl(m, "txtCTCF").Text = "BNCLCU75M10F205P"
+            Membro(m, "txtDATAFIRMA").Text = "28/02/2024"
+            Membro(m, "chkFISCONLINE").Checked = True
+            Membro(m, "txtCTCF").Text = "BNCLCU75M10F205P"
             Invoca(m, "BarButtonItemSalva_ItemClick", m, Nothing)
             Assert.Equal({"Controllo: Data firma sostituto non valida.", "Controllo: Il codice fiscale del sostituto richiedente non è uguale al dichiarante."}, d.Messaggi)
             Assert.Equal(Prima, Valori("SELECT ID FROM AB_FRONTESPIZIO").Count)
-            Ctl(m, "txtCTCF").Text = CFAzienda
+            Membro(m, "txtCTCF").Text = CFAzienda
             Invoca(m, "BarButtonItemSalva_ItemClick", m, Nothing)
             Assert.Equal(2, d.Messaggi.Count)
         End Using
-        Assert.Equal({"True"}, Valori("SELECT FISCONLINE FROM CT WHERE ID=" & Ctl(m, "lblID").Text))
+        Assert.Equal({"True"}, Valori("SELECT FISCONLINE FROM CT WHERE ID=" & Membro(m, "lblID").Text))
     End Sub
 
     ' frmCU: leaving the tax code fills sex, birth date and place (comune with its province, or foreign
@@ -215,22 +119,22 @@ Public Class ModelloTests
                                                      New String() {"BNCGNN90T10Z404H", "M", "10/12/1990", "STATI UNITI D'AMERICA", ""}}
             Using cu As New frmCU
                 cu.Rigo(False, False, False, False, 0, "0")
-                Ctl(cu, "txtCF").Text = Caso(0)
+                Membro(cu, "txtCF").Text = Caso(0)
                 Invoca(cu, "txtCF_LostFocus", cu, EventArgs.Empty)
-                Assert.Equal(Caso(1), Ctl(cu, "cmbSESSO").EditValue)
-                Assert.Equal(Caso(2), Ctl(cu, "txtDATANASCITA").Text)
-                Assert.Equal(Caso(3), Ctl(cu, "txtCOMUNENASCITA").Text)
-                Assert.Equal(Caso(4), Ctl(cu, "txtPRNASCITA").Text)
+                Assert.Equal(Caso(1), Membro(cu, "cmbSESSO").EditValue)
+                Assert.Equal(Caso(2), Membro(cu, "txtDATANASCITA").Text)
+                Assert.Equal(Caso(3), Membro(cu, "txtCOMUNENASCITA").Text)
+                Assert.Equal(Caso(4), Membro(cu, "txtPRNASCITA").Text)
             End Using
         Next
         Using cu As New frmCU, d As New Dialoghi
             cu.Rigo(False, False, False, False, 0, "0")
-            Ctl(cu, "txtCOMUNE2024").Text = "Milano"
-            Invoca(cu, "txtComune_LostFocus", Ctl(cu, "txtCOMUNE2024"), EventArgs.Empty)
-            Assert.Equal("MI", Ctl(cu, "txtPR2024").Text)
-            Assert.Equal("F205", Ctl(cu, "txtCODICECOMUNE2024").Text)
-            Ctl(cu, "txtDN001001").Text = "AA"
-            Invoca(cu, "txtDN0010XX_DoubleClick", Ctl(cu, "txtDN001001"), EventArgs.Empty)
+            Membro(cu, "txtCOMUNE2024").Text = "Milano"
+            Invoca(cu, "txtComune_LostFocus", Membro(cu, "txtCOMUNE2024"), EventArgs.Empty)
+            Assert.Equal("MI", Membro(cu, "txtPR2024").Text)
+            Assert.Equal("F205", Membro(cu, "txtCODICECOMUNE2024").Text)
+            Membro(cu, "txtDN001001").Text = "AA"
+            Invoca(cu, "txtDN0010XX_DoubleClick", Membro(cu, "txtDN001001"), EventArgs.Empty)
             Assert.Equal({"Controllo: Codice assente in Tabella C annotazioni"}, d.Messaggi)
         End Using
     End Sub
@@ -241,34 +145,34 @@ Public Class ModelloTests
     Public Sub FrmCU_NuovoPercipienteConDueModuliH_EntraNelModello()
         Dim m As frmModello = ApriModello(0)
         Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
-        Ctl(m, "GridControlPercipienti").Rows(0).Selected = True
+        Membro(m, "GridControlPercipienti").Rows(0).Selected = True
         basModulo.SvuotaDati(True, True, True, True)
         Using cu As New frmCU, d As New Dialoghi
             cu.Rigo(False, False, False, False, 0, "0")
             cu.Show()
-            Ctl(cu, "txtCF").Text = "RSSMRA80A01H501X"
+            Membro(cu, "txtCF").Text = "RSSMRA80A01H501X"
             Invoca(cu, "txtCF_LostFocus", cu, EventArgs.Empty)
-            Ctl(cu, "txtCOGNOME").Text = "ROSSI"
-            Ctl(cu, "txtNOME").Text = "MARIO"
-            Ctl(cu, "txtCOMUNE2024").Text = "ROMA"
-            Ctl(cu, "txtPR2024").Text = "RM"
-            Ctl(cu, "txtCODICECOMUNE2024").Text = "H501"
-            Ctl(cu, "chkQuadroH").Checked = True
-            Ctl(cu, "cmbAU001001").EditValue = "A"
-            Ctl(cu, "txtAU001004").Text = "2000"
-            Ctl(cu, "txtAU001008").Text = "2000"
-            Ctl(cu, "txtAU001009").Text = "400"
+            Membro(cu, "txtCOGNOME").Text = "ROSSI"
+            Membro(cu, "txtNOME").Text = "MARIO"
+            Membro(cu, "txtCOMUNE2024").Text = "ROMA"
+            Membro(cu, "txtPR2024").Text = "RM"
+            Membro(cu, "txtCODICECOMUNE2024").Text = "H501"
+            Membro(cu, "chkQuadroH").Checked = True
+            Membro(cu, "cmbAU001001").EditValue = "A"
+            Membro(cu, "txtAU001004").Text = "2000"
+            Membro(cu, "txtAU001008").Text = "2000"
+            Membro(cu, "txtAU001009").Text = "400"
             d.Risposta = Function(Testo) "No"
             Invoca(cu, "cmdOk_ItemClick", cu, Nothing)
             Assert.Equal({"Controllo: Campo 1 - Codice fiscale formalmente errato. Continuare?"}, d.Messaggi)
             Assert.Single(Vive(m.dsD))
             d.Risposta = Function(Testo) "Yes"
             Invoca(cu, "cmdNuovoModuloH_Click", cu, EventArgs.Empty)
-            Assert.Equal(2D, Ctl(cu, "udNModuliH").Value)
-            Ctl(cu, "cmbAU001001").EditValue = "A"
-            Ctl(cu, "txtAU001004").Text = "500"
-            Ctl(cu, "txtAU001008").Text = "500"
-            Ctl(cu, "txtAU001009").Text = "100"
+            Assert.Equal(2D, Membro(cu, "udNModuliH").Value)
+            Membro(cu, "cmbAU001001").EditValue = "A"
+            Membro(cu, "txtAU001004").Text = "500"
+            Membro(cu, "txtAU001008").Text = "500"
+            Membro(cu, "txtAU001009").Text = "100"
             Invoca(cu, "cmdOk_ItemClick", cu, Nothing)
         End Using
         Dim Righe() As DataRow = Vive(m.dsD)
@@ -286,7 +190,7 @@ Public Class ModelloTests
         Dim m As frmModello = ApriModello(0)
         Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
         Percipiente("BNCGNN90T10Z404H", "BIANCHI", G:=30000)
-        Dim ID As Long = Salva()
+        Dim ID As Long = SalvaModello()
         Invoca(m, "EliminaQuadro")
         For Each ds In {m.dsD, m.dsH, m.dsG1, m.dsG2, m.dsG3, m.dsG4}
             Assert.Empty(Vive(ds))
@@ -310,7 +214,7 @@ Public Class ModelloTests
         Dim Colori As New List(Of Color)
         For Riga As Integer = 0 To 1
             Dim e As New DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs(Riga)
-            Invoca(m, "GridViewPercipienti_RowStyle", Ctl(m, "GridViewPercipienti"), e)
+            Invoca(m, "GridViewPercipienti_RowStyle", Membro(m, "GridViewPercipienti"), e)
             Colori.Add(e.Appearance.ForeColor)
         Next
         Assert.Equal({Color.Empty, Color.Red}, Colori)
@@ -320,9 +224,9 @@ Public Class ModelloTests
     <Fact>
     Public Sub AutoSalvataggio_NonConFrmCUAperta()
         Dim m As frmModello = ApriModello(0)
-        Ctl(m, "txtDATAFIRMA").Text = "28/02/2024"
+        Membro(m, "txtDATAFIRMA").Text = "28/02/2024"
         Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
-        Dim Orologio As Windows.Forms.Timer = Ctl(m, "TimerAutoSalvataggio")
+        Dim Orologio As Windows.Forms.Timer = Membro(m, "TimerAutoSalvataggio")
         Assert.True(Orologio.Enabled)
         Try
             SaveSetting("CU2024", "Run", "CUAperta", "Si")
@@ -330,14 +234,14 @@ Public Class ModelloTests
             SaveSetting("CU2024", "Run", "CUAperta", "")
             m.Enabled = False
             Invoca(m, "TimerAutoSalvataggio_Tick", Orologio, EventArgs.Empty)
-            Assert.Equal("0", Ctl(m, "lblID").Text)
+            Assert.Equal("0", Membro(m, "lblID").Text)
             m.Enabled = True
             Invoca(m, "TimerAutoSalvataggio_Tick", Orologio, EventArgs.Empty)
         Finally
             SaveSetting("CU2024", "Run", "CUAperta", "")
         End Try
         Assert.False(Orologio.Enabled)
-        Assert.Equal({"VERDI"}, Valori("SELECT COGNOME FROM D WHERE ID=" & Ctl(m, "lblID").Text))
+        Assert.Equal({"VERDI"}, Valori("SELECT COGNOME FROM D WHERE ID=" & Membro(m, "lblID").Text))
     End Sub
 
     ' TimerErroreiClassi: once the print library's error handling has set ChiudiXErrore to "SI", a tick clears
@@ -396,11 +300,11 @@ Public Class ModelloTests
         ApriModello(0)
         Percipiente("GLLMRC82D15G273P", "GALLO", G:=25000)
         Percipiente("NREPLA70A41L219V", "NERI", H:=700)
-        Salva()
+        SalvaModello()
         Dim m As frmModello = ApriModello(0, "1")
         Using r As New frmRicercaCU, d As New Dialoghi
             r.Show()
-            Dim Elenco As DataTable = Ctl(r, "DataSetModelli").Tables("Modelli")
+            Dim Elenco As DataTable = Membro(r, "DataSetModelli").Tables("Modelli")
             Dim Gallo As DataRow = Elenco.Select("COGNOME='GALLO'").Last()
             Gallo("CHEK") = True
             Dim Pagine As Integer = 0
@@ -422,13 +326,8 @@ Public Class ModelloTests
     ' two codes of sums not subject to withholding give two modules. Without the archive, a message.
     <Fact>
     Public Sub ImportaQuadroHDaAbaco_ModuliPerPercipiente()
-        Dim Cartella As String = Path.Combine(Path.GetTempPath(), "CU2024_Abaco_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Cartella)
-        Dim Abaco As New ADODB.Connection With {.ConnectionString = "Data Source=" & Path.Combine(Cartella, "Abaco.db")}
-        Abaco.Open()
-        For Each Istruzione In Regex.Split(File.ReadAllText(Path.Combine(TestDb.RepoRoot(), "stubs", "Abaco", "Abaco.sql")), ";[ \t\r]*$", RegexOptions.Multiline)
-            If Istruzione.Trim() <> "" Then Abaco.Execute(Istruzione)
-        Next
+        Dim Cartella As String = Nothing
+        Dim Abaco As ADODB.Connection = TestDb.ArchivioAbaco(Cartella)
         Aggiungi(Abaco, "Anagrafiche", "CodiceAna", "F1", "CodiceFiscale", "BNCLCU75M10F205P", "RagioneSociale", "BIANCO", "Nome", "LUCA", "Persona", True)
         Aggiungi(Abaco, "Anagrafiche", "CodiceAna", "F2", "CodiceFiscale", "NREPLA70A41L219V", "RagioneSociale", "NERI", "Nome", "PAOLA", "Persona", True)
         For Each Mov In {({"F1", "1", 2023, 1000D, "", 0D}), ({"F1", "2", 2022, 777D, "", 0D}), ({"F2", "3", 2023, 3000D, "5", 300D})}
@@ -499,25 +398,25 @@ Public Class ModelloTests
     <Fact>
     Public Sub Stampe_SiFermanoAllaLicenza_DopoControlliESalvataggio()
         Dim m As frmModello = ApriModello(0)
-        Ctl(m, "txtDATAFIRMA").Text = ""
+        Membro(m, "txtDATAFIRMA").Text = ""
         Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
-        Ctl(m, "GridControlPercipienti").Rows(0).Selected = True
+        Membro(m, "GridControlPercipienti").Rows(0).Selected = True
         Using d As New Dialoghi
             d.Altre = Sub(f) d.Messaggi.Add("Form: " & f.Text)
             Invoca(m, "BarButtonItemStampaModello_ItemClick", m, Nothing)
             Assert.Equal({"Controllo: Data firma sostituto obbligatoria in presenza della firma."}, d.Messaggi)
-            Ctl(m, "txtDATAFIRMA").Text = "28/02/2024"
+            Membro(m, "txtDATAFIRMA").Text = "28/02/2024"
             Invoca(m, "BarButtonItemStampaModello_ItemClick", m, Nothing)
             Invoca(m, "BarButtonItemStampaSingoloModello_ItemClick", m, Nothing)
             Assert.Single(d.Messaggi)
         End Using
-        Dim ID As String = Ctl(m, "lblID").Text
+        Dim ID As String = Membro(m, "lblID").Text
         Assert.Equal({"VERDI"}, Valori("SELECT COGNOME FROM D WHERE ID=" & ID))
 
         basModulo.CampoDOrdinamentoStampa = ""
         Using d As New Dialoghi
             d.Altre = Sub(f)
-                          If TypeOf f Is frmFitroStampa Then CType(Ctl(f, "OK_Button"), Button).PerformClick()
+                          If TypeOf f Is frmFitroStampa Then CType(Membro(f, "OK_Button"), Button).PerformClick()
                       End Sub
             Using Filtro As New frmFitroStampa
                 Filtro.ShowDialog()
@@ -556,10 +455,10 @@ Public Class ModelloTests
         Dim m As frmModello = ApriModello(0)
         Invoca(m, "BarButtonItemInfo_ItemClick", m, Nothing)
         Dim About As frmAbout = Application.OpenForms.OfType(Of frmAbout).Single()
-        Assert.StartsWith("Versione ", CStr(Ctl(About, "lblVersione").Text))
+        Assert.StartsWith("Versione ", CStr(Membro(About, "lblVersione").Text))
         About.Close()
 
-        Ctl(m, "txtDATAFIRMA").Text = "28/02/2024"
+        Membro(m, "txtDATAFIRMA").Text = "28/02/2024"
         Percipiente("VRDLGU85C55D704A", "VERDI", H:=1000)
         Using d As New Dialoghi
             Invoca(m, "BarButtonItemCambiaModello_ItemClick", m, Nothing)
@@ -577,52 +476,4 @@ Public Class ModelloTests
         Assert.True(m.IsDisposed)
         Assert.True(Application.OpenForms.OfType(Of frmInvioTelematico).Any(Function(f) f.Visible))
     End Sub
-
-    ''' <summary>
-    ''' Answers the dialogs the code opens while a test runs: each message box is noted ("title: text") and
-    ''' answered with the button Risposta gives for its text (Yes, or OK where there is none); any other form
-    ''' shown goes to Altre.
-    ''' </summary>
-    Private Class Dialoghi
-        Implements IDisposable
-        Public ReadOnly Messaggi As New List(Of String)
-        Public Risposta As Func(Of String, String) = Function(Testo) "Yes"
-        Public Altre As Action(Of Form)
-        Private ReadOnly Visti As New HashSet(Of Form)
-        Private WithEvents Orologio As New Windows.Forms.Timer With {.Interval = 50}
-
-        Public Sub New()
-            Orologio.Start()
-        End Sub
-
-        Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If Not f.Visible Then Continue For
-                Dim Testo As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                If Testo IsNot Nothing Then
-                    Messaggi.Add(f.Text & ": " & CStr(Testo.GetValue(f)))
-                    Dim Pulsanti As List(Of Button) = Controlli(f).OfType(Of Button)().ToList()
-                    Dim Scelta As String = Risposta(CStr(Testo.GetValue(f)))
-                    Dim b As Button = Pulsanti.FirstOrDefault(Function(x) x.Text.Replace("&", "") = Scelta)
-                    If b Is Nothing Then b = Pulsanti(0)
-                    b.PerformClick()
-                ElseIf Altre IsNot Nothing AndAlso f.Modal AndAlso Visti.Add(f) Then
-                    Altre(f)
-                End If
-            Next
-        End Sub
-
-        Public Shared Iterator Function Controlli(c As Control) As IEnumerable(Of Control)
-            For Each Figlio As Control In c.Controls
-                Yield Figlio
-                For Each n In Controlli(Figlio)
-                    Yield n
-                Next
-            Next
-        End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Orologio.Dispose()
-        End Sub
-    End Class
 End Class

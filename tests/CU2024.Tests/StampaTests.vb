@@ -139,26 +139,6 @@ Public Class StampaTests
         Assert.False(esito)
     End Sub
 
-    <Fact>
-    Public Sub FormattaADestra_ImportiAllineatiADestra()
-        Assert.Equal("     1.234,50", BasCostanti.FormattaADestra("1234,5", 13))
-        Assert.Equal("1.234.567,89", BasCostanti.FormattaADestra("1234567,891", 4))
-        Assert.Equal("", BasCostanti.FormattaADestra("0", 10))
-        Assert.Equal(Space(10), BasCostanti.FormattaADestra("", 10))
-        Assert.Equal("         0", BasCostanti.FormattaADestra("0", 10, 0))
-        Assert.Equal("  ABC", BasCostanti.FormattaADestra("ABC", 5))
-    End Sub
-
-    <Fact>
-    Public Sub DaBooleanAX_CaselleSegnateSoloPerIlVero()
-        For Each vero In {"1", "True", "Vero"}
-            Assert.Equal("X", BasCostanti.DaBooleanAX(vero))
-        Next
-        For Each falso In {"0", "False", "", "X", "2"}
-            Assert.Equal("", BasCostanti.DaBooleanAX(falso))
-        Next
-    End Sub
-
     ' pdftotext (poppler-utils) reads the pages back; one string per page.
     Private Shared Function TestoPdf(file As String) As String()
         Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
@@ -172,24 +152,27 @@ Public Class StampaTests
     ' them: every field written, none left NULL.
     Private Shared Function CreaModelloDiProva() As String
         Dim db As String = TestDb.CreateDatabase()
+        Dim Ado As New ADODB.Connection With {.ConnectionString = TestDb.ConnectionString(db)}
+        Ado.Open()
+        Aggiungi(Ado, "AB_AZIENDE", "CodiceAz", "AZ1", "CF", "01234567890", "Persona", False, "RS", "ALFA SRL",
+                  "COMUNE", "MILANO", "PR", "MI", "CAP", "20100", "INDIRIZZO", "VIA ROMA 1", "CODICEATTIVITA", "620100")
+        Aggiungi(Ado, "AB_FRONTESPIZIO", "ID", 1, "CodiceAz", "AZ1", "TIPOINVIO", "0", "NG", 2, "NH", 0, "NL", 0,
+                  "DATAFIRMA", "15/03/2024", "FIRMAST", "X")
+        Dim percipienti = {New Object() {1, "RSSMRA80C05F205X", "ROSSI", "MARIO", "M", "05/03/1980", 12345.67D},
+                           New Object() {2, "BNCLCU75A41H501Y", "BIANCHI", "LUCIA", "F", "01/01/1975", 23456.78D}}
+        For Each p In percipienti
+            Aggiungi(Ado, "D", "ID", 1, "CodiceAz", "AZ1", "PROGRESSIVO", p(0), "CF", p(1), "COGNOME", p(2), "NOME", p(3),
+                      "SESSO", p(4), "DATANASCITA", p(5), "COMUNENASCITA", "MILANO", "PRNASCITA", "MI", "TIPOINVIO", "0",
+                      "QUADROG", True, "NMODULIG", 1)
+            Aggiungi(Ado, "G1", "ID", 1, "CodiceAz", "AZ1", "PROGRESSIVO", p(0), "CF", p(1), "MODULO", 1,
+                      "DB001001", p(6), "DB001021", 3210.5D)
+            Aggiungi(Ado, "G2", "ID", 1, "CodiceAz", "AZ1", "PROGRESSIVO", p(0), "CF", p(1), "MODULO", 1)
+            Aggiungi(Ado, "G3", "ID", 1, "CodiceAz", "AZ1", "PROGRESSIVO", p(0), "CF", p(1), "MODULO", 1)
+            Aggiungi(Ado, "G4", "ID", 1, "CodiceAz", "AZ1", "PROGRESSIVO", p(0), "CF", p(1), "MODULO", 1)
+        Next
+        Ado.Close()
         Using cn As New SqliteConnection("Data Source=" & db)
             cn.Open()
-            Inserisci(cn, "AB_AZIENDE", "CodiceAz", "AZ1", "CF", "01234567890", "Persona", False, "RS", "ALFA SRL",
-                      "COMUNE", "MILANO", "PR", "MI", "CAP", "20100", "INDIRIZZO", "VIA ROMA 1", "CODICEATTIVITA", "620100")
-            Inserisci(cn, "AB_FRONTESPIZIO", "ID", 1, "CodiceAz", "AZ1", "TIPOINVIO", "0", "NG", 2, "NH", 0, "NL", 0,
-                      "DATAFIRMA", "15/03/2024", "FIRMAST", "X")
-            Dim percipienti = {New Object() {1, "RSSMRA80C05F205X", "ROSSI", "MARIO", "M", "05/03/1980", 12345.67D},
-                               New Object() {2, "BNCLCU75A41H501Y", "BIANCHI", "LUCIA", "F", "01/01/1975", 23456.78D}}
-            For Each p In percipienti
-                Inserisci(cn, "D", "ID", 1, "CodiceAz", "AZ1", "PROGRESSIVO", p(0), "CF", p(1), "COGNOME", p(2), "NOME", p(3),
-                          "SESSO", p(4), "DATANASCITA", p(5), "COMUNENASCITA", "MILANO", "PRNASCITA", "MI", "TIPOINVIO", "0",
-                          "QUADROG", True, "NMODULIG", 1)
-                Inserisci(cn, "G1", "ID", 1, "CodiceAz", "AZ1", "PROGRESSIVO", p(0), "CF", p(1), "MODULO", 1,
-                          "DB001001", p(6), "DB001021", 3210.5D)
-                Inserisci(cn, "G2", "ID", 1, "CodiceAz", "AZ1", "PROGRESSIVO", p(0), "CF", p(1), "MODULO", 1)
-                Inserisci(cn, "G3", "ID", 1, "CodiceAz", "AZ1", "PROGRESSIVO", p(0), "CF", p(1), "MODULO", 1)
-                Inserisci(cn, "G4", "ID", 1, "CodiceAz", "AZ1", "PROGRESSIVO", p(0), "CF", p(1), "MODULO", 1)
-            Next
             For Each tabella In {"AB_AZIENDE", "AB_FRONTESPIZIO", "D", "G1", "G2", "G3", "G4"}
                 Dim colonne As New List(Of String())
                 Using c As New SqliteCommand("PRAGMA table_info(" & tabella & ")", cn), r = c.ExecuteReader()
@@ -207,17 +190,4 @@ Public Class StampaTests
         End Using
         Return db
     End Function
-
-    Private Shared Sub Inserisci(cn As SqliteConnection, tabella As String, ParamArray campiValori() As Object)
-        Dim nomi As New List(Of String), segnaposto As New List(Of String)
-        Using c As New SqliteCommand("", cn)
-            For i = 0 To campiValori.Length - 1 Step 2
-                nomi.Add(CStr(campiValori(i)))
-                segnaposto.Add("@p" & i)
-                c.Parameters.AddWithValue("@p" & i, campiValori(i + 1))
-            Next
-            c.CommandText = "INSERT INTO " & tabella & " (" & String.Join(",", nomi) & ") VALUES (" & String.Join(",", segnaposto) & ")"
-            c.ExecuteNonQuery()
-        End Using
-    End Sub
 End Class

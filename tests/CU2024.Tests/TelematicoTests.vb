@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
@@ -10,30 +9,6 @@ Public Class TelematicoTests
     Private Const CFSostituto As String = "01234567897"
     Private Const CFPercipiente1 As String = "VRDLGU85C15F205Z"
     Private Const CFPercipiente2 As String = "BNCLRA90D45L219K"
-
-    Private Shared Function Membro(Oggetto As Object, Nome As String) As Object
-        Return Oggetto.GetType().GetProperty(Nome, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Oggetto)
-    End Function
-
-    Private Shared Sub Esegui(Oggetto As Object, Nome As String, ParamArray Argomenti() As Object)
-        Oggetto.GetType().GetMethod(Nome, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Oggetto, Argomenti)
-    End Sub
-
-    Private Shared Sub Apri(Archivio As String)
-        basModulo.Base = New ADODB.Connection With {.ConnectionString = TestDb.ConnectionString(Archivio)}
-        basModulo.Base.Open()
-    End Sub
-
-    Private Shared Sub Aggiungi(Tabella As String, ParamArray Valori() As Object)
-        Dim Rs As New ADODB.Recordset
-        Rs.Open("SELECT * FROM " & Tabella, basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
-        Rs.AddNew()
-        For i As Integer = 0 To UBound(Valori) Step 2
-            Rs.Fields(CStr(Valori(i))).Value = Valori(i + 1)
-        Next
-        Rs.Update()
-        Rs.Close()
-    End Sub
 
     Private Shared Function Righe(Sql As String) As List(Of Dictionary(Of String, Object))
         Dim Rs As New ADODB.Recordset, Elenco As New List(Of Dictionary(Of String, Object))
@@ -55,24 +30,24 @@ Public Class TelematicoTests
     ''' to Limite; gives the files written, in order. The database stays open as Base.
     ''' </summary>
     Private Shared Function ScriviFile(Limite As Integer) As String()
-        Apri(TestDb.CreateDatabase())
-        Aggiungi("AB_AZIENDE", "CodiceAz", "CU00001", "CF", CFSostituto, "Persona", False, "RS", "ALFA SERVIZI SRL", "COMUNE", "MILANO", "PR", "MI", "CAP", "20121",
+        ApriBase(CreateDatabase())
+        Aggiungi(basModulo.Base, "AB_AZIENDE", "CodiceAz", "CU00001", "CF", CFSostituto, "Persona", False, "RS", "ALFA SERVIZI SRL", "COMUNE", "MILANO", "PR", "MI", "CAP", "20121",
                  "INDIRIZZO", "VIA GIUSEPPE MAZZINI 10", "TEL_FAX", "0212345678", "EMAIL", "amministrazione@alfaservizi.it", "CODICEATTIVITA", "620100", "CODICESEDE", "001",
                  "RCF", "RSSMRA80A01H501U", "RCODICECARICA", "1", "RCOGNOME", "ROSSI", "RNOME", "MARIO", "RCFRS", "", "INTCF", "BNCGNN70A01F205X", "RCASIPARTICOLARI", False, "CFSOSTSUBENTR", "", "ABACO", False)
-        Aggiungi("AB_FRONTESPIZIO", "CodiceAz", "CU00001", "TIPOINVIO", "0", "NG", 2, "NH", 1, "NL", 1, "CT", True, "TIPO_IMPEGNO", "1", "DATAIMPEGNO", "15/03/2024", "IMPEGNO", True,
+        Aggiungi(basModulo.Base, "AB_FRONTESPIZIO", "CodiceAz", "CU00001", "TIPOINVIO", "0", "NG", 2, "NH", 1, "NL", 1, "CT", True, "TIPO_IMPEGNO", "1", "DATAIMPEGNO", "15/03/2024", "IMPEGNO", True,
                  "INVIATO", False, "PROTOCOLLO_SOST_ANN", "0", "PROTOCOLLO", "000000", "DATAFIRMA", "14/03/2024", "FIRMA", True, "FIRMASTINT", "", "FIRMAST", "", "EVENTIECCEZIONALI", 0, "DATACREAZIONEMOD", Date.Today)
         Dim ID As Long = Righe("SELECT ID FROM AB_FRONTESPIZIO")(0)("ID")
-        Aggiungi("CT", "ID", ID, "CodiceAz", "CU00001", "CELLULARE", "3331234567", "EMAIL", "ricezione730@alfaservizi.it", "FISCONLINE", True, "CODSEDEENTRATEL", "",
+        Aggiungi(basModulo.Base, "CT", "ID", ID, "CodiceAz", "CU00001", "CELLULARE", "3331234567", "EMAIL", "ricezione730@alfaservizi.it", "FISCONLINE", True, "CODSEDEENTRATEL", "",
                  "INTCF", "", "INTCODSEDEENTRATEL", "", "INTCELLULARE", "", "INTEMAIL", "", "FIRMASOSTITUTO", True)
-        Aggiungi("D", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "COGNOME", "VERDI", "NOME", "LUIGI", "SESSO", "M", "DATANASCITA", "15/03/1985",
+        Aggiungi(basModulo.Base, "D", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "COGNOME", "VERDI", "NOME", "LUIGI", "SESSO", "M", "DATANASCITA", "15/03/1985",
                  "COMUNENASCITA", "SAN GIOVANNI IN PERSICETO", "PRNASCITA", "BO", "EVENTIECCEZ", "0", "COMUNE2024", "MILANO", "PR2024", "MI", "CODICECOMUNE2024", "F205",
                  "QUADROG", True, "QUADROH", True, "NMODULIG", 2, "NMODULIH", 1, "NMODULIL", 0, "TIPOINVIO", "0")
-        Aggiungi("D", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 2, "CF", CFPercipiente2, "COGNOME", "BIANCHI", "NOME", "LAURA", "SESSO", "F", "DATANASCITA", "05/04/1990",
+        Aggiungi(basModulo.Base, "D", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 2, "CF", CFPercipiente2, "COGNOME", "BIANCHI", "NOME", "LAURA", "SESSO", "F", "DATANASCITA", "05/04/1990",
                  "COMUNENASCITA", "TORINO", "PRNASCITA", "TO", "EVENTIECCEZ", "0", "COMUNE2023", "TORINO", "PR2023", "TO", "CODICECOMUNE2023", "L219",
                  "QUADROL", True, "NMODULIG", 0, "NMODULIH", 0, "NMODULIL", 1, "TIPOINVIO", "0")
-        Aggiungi("G1", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DB001001", 25000.5D, "DB001010", True, "DB001011", 365)
+        Aggiungi(basModulo.Base, "G1", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DB001001", 25000.5D, "DB001010", True, "DB001011", 365)
         ' The second G module has 100 amounts set, more than one record holds.
-        Aggiungi("G1", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 2)
+        Aggiungi(basModulo.Base, "G1", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 2)
         Dim G1 As New ADODB.Recordset
         G1.Open("SELECT * FROM G1 WHERE MODULO=2", basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
         For Each F As ADODB.Field In G1.Fields.Cast(Of ADODB.Field)().Where(Function(c) TypeOf c.Value Is Decimal).Take(100)
@@ -80,9 +55,9 @@ Public Class TelematicoTests
         Next
         G1.Update()
         G1.Close()
-        Aggiungi("H", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "AU001001", "STUDIO ALFA", "AU001002", "01234567897", "AU001003", True,
+        Aggiungi(basModulo.Base, "H", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "AU001001", "STUDIO ALFA", "AU001002", "01234567897", "AU001003", True,
                  "AU001004", 2, "AU001010", 1250, "AU001012", 250.75D)
-        Aggiungi("L", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 2, "CF", CFPercipiente2, "MODULO", 1, "LB001001", 1500, "LB001002", True, "LB001004", 3,
+        Aggiungi(basModulo.Base, "L", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 2, "CF", CFPercipiente2, "MODULO", 1, "LB001001", 1500, "LB001002", True, "LB001004", 3,
                  "LB001006", "VIA GIUSEPPE GARIBALDI 123", "LB001007", "TORINO", "LB001008", "TO")
 
         Dim Precedente As String = GetSetting("CU2024", "Costanti", "LimiteRecordXFile", "")
@@ -96,7 +71,7 @@ Public Class TelematicoTests
             Dim Lista As DataTable = CType(Membro(Form, "DataSetListaModelli"), DataSet).Tables("ListaModelli")
             Assert.Equal(1, Lista.Rows.Count)
             Lista.Rows(0)("CHECK") = True
-            Esegui(Form, "CreaFileTelematico", Cartella)
+            Invoca(Form, "CreaFileTelematico", Cartella)
         Finally
             Form.Dispose()
             SaveSetting("CU2024", "Costanti", "LimiteRecordXFile", If(Precedente = "", "40000", Precedente))
@@ -134,7 +109,7 @@ Public Class TelematicoTests
     End Sub
 
     <Fact>
-    Public Sub CreaFile_RecordDiLunghezzaFissaConIPercipienti()
+    Public Sub CreaFile_RecordDiLunghezzaFissaEValoriInSlot()
         Dim Files() As String = ScriviFile(40000)
         Assert.Single(Files)
         Assert.Equal(0L, New FileInfo(Files(0)).Length Mod 1900)
@@ -154,12 +129,6 @@ Public Class TelematicoTests
         Assert.Equal("000000001000000004000000002", Rec(8).Substring(15, 27))
         ' The models sent are marked INVIATO.
         Assert.True(CBool(Righe("SELECT INVIATO FROM AB_FRONTESPIZIO")(0)("INVIATO")))
-        basModulo.Base.Close()
-    End Sub
-
-    <Fact>
-    Public Sub CreaFile_ValoriESuddivisioneInSlot()
-        Dim Rec() As String = Record(ScriviFile(40000)(0))
         Dim D1 As List(Of String) = Slot(Rec(2))
         ' A text past 16 characters goes on with "+", the space at the cut starting the next piece.
         Assert.Equal({"DA002006SAN GIOVANNI IN ", "DA002006+ PERSICETO      "}.Select(Function(s) s.Substring(0, 24)), D1.Where(Function(s) s.StartsWith("DA002006")))
@@ -189,9 +158,9 @@ Public Class TelematicoTests
         Dim HSorgente = Righe("SELECT * FROM H"), LSorgente = Righe("SELECT * FROM L")
         basModulo.Base.Close()
 
-        Apri(TestDb.CreateDatabase())
+        ApriBase(CreateDatabase())
         Dim Form As New frmImportaFile
-        Esegui(Form, "ImportaFile", Files(0))
+        Invoca(Form, "ImportaFile", Files(0))
         Form.Dispose()
 
         Confronta(AzSorgente, Righe("SELECT * FROM AB_AZIENDE").Single())
@@ -214,11 +183,11 @@ Public Class TelematicoTests
 
     <Fact>
     Public Sub SceltaContribuente_RiempieMittentiEModelli()
-        Apri(TestDb.CreateDatabase())
-        Aggiungi("AB_AZIENDE", "CodiceAz", "CU00001", "CF", CFSostituto, "Persona", False, "RS", "ALFA SERVIZI SRL", "INTCF", "BNCGNN70A01F205X")
-        Aggiungi("AB_AZIENDE", "CodiceAz", "CU00002", "CF", "12345678903", "Persona", False, "RS", "BETA SNC", "INTCF", "")
+        ApriBase(CreateDatabase())
+        Aggiungi(basModulo.Base, "AB_AZIENDE", "CodiceAz", "CU00001", "CF", CFSostituto, "Persona", False, "RS", "ALFA SERVIZI SRL", "INTCF", "BNCGNN70A01F205X")
+        Aggiungi(basModulo.Base, "AB_AZIENDE", "CodiceAz", "CU00002", "CF", "12345678903", "Persona", False, "RS", "BETA SNC", "INTCF", "")
         For Each Codice As String In {"CU00001", "CU00002"}
-            Aggiungi("AB_FRONTESPIZIO", "CodiceAz", Codice, "TIPOINVIO", "0", "INVIATO", False, "DATACREAZIONEMOD", Date.Today)
+            Aggiungi(basModulo.Base, "AB_FRONTESPIZIO", "CodiceAz", Codice, "TIPOINVIO", "0", "INVIATO", False, "DATACREAZIONEMOD", Date.Today)
         Next
         Dim Form As New frmInvioTelematico
         Try
@@ -252,10 +221,10 @@ Public Class TelematicoTests
         Assert.Equal("00020002", Record(Files(1))(0).Substring(521, 8))
 
         ' The second file finds the company and its model and is merged into it.
-        Apri(TestDb.CreateDatabase())
+        ApriBase(CreateDatabase())
         For Each File As String In Files
             Dim Form As New frmImportaFile
-            Esegui(Form, "ImportaFile", File)
+            Invoca(Form, "ImportaFile", File)
             Form.Dispose()
         Next
         Dim Fr = Righe("SELECT * FROM AB_FRONTESPIZIO").Single()
