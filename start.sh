@@ -11,6 +11,6 @@ mkdir -p "$HOME/Desktop"
 exe=001_CU2024/src/bin/Debug/CU2024.exe
 dotnet build 001_CU2024/src/CU2024.vbproj -c Debug -nologo -v q -clp:ErrorsOnly >&2
 if [ -z "$DISPLAY" ]; then
-  exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "$exe" "$@"
+  exec xvfb-run -a -s "-screen 0 1600x1200x24" mono "$exe" "$@"
 fi
 exec mono "$exe" "$@"

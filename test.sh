@@ -11,7 +11,7 @@ runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2
 dll=tests/CU2024.Tests/bin/Debug/CU2024.Tests.dll
 mkdir -p out
 set +e
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noappdomain -parallel none -xml out/tests.xml | tee out/tests.log
+xvfb-run -a -s "-screen 0 1600x1200x24" mono "$runner" "$dll" -noappdomain -parallel none -xml out/tests.xml | tee out/tests.log
 rc=$?
 set -e
 total=$(grep -o 'total="[0-9]*"' out/tests.xml | head -1 | grep -o '[0-9]*')
