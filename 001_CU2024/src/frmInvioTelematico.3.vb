@@ -284,6 +284,10 @@ errori:
         Me.Close()
     End Sub
 
+    Private Sub chkModelliInviati_CheckedChanged(sender As Object, e As EventArgs) Handles chkModelliInviati.CheckedChanged
+        If Visible AndAlso Trim(cmbCF.EditValue) <> "" Then RichiamaModelli()
+    End Sub
+
     Private Sub tsmiAggiornaControlliTel_Click(sender As Object, e As EventArgs) Handles tsmiAggiornaControlliTel.Click
         If New Aggiornamento().ControlliAggiornati() Then MsgBox("I controlli telematici sono già aggiornati.", MsgBoxStyle.Information, Me.Text)
     End Sub

@@ -1,8 +1,9 @@
 Imports Xunit
 
 ''' <summary>
-''' The tax-code and comune rules of basModulo that frmCU and the company form rest on, in the cases the job tests
-''' do not reach: omocodia, accents, unknown and malformed codes.
+''' The rules of basModulo that the jobs rest on: tax code and VAT number, in the cases the job tests do not reach
+''' (omocodia, accents, unknown and malformed codes), the server's date literal and DELETE prefix, and the refused
+''' licence keeping the demo, single-company version.
 ''' </summary>
 Public Class BasModuloTests
     Implements IClassFixture(Of ArchivioDiProva)
@@ -36,5 +37,42 @@ Public Class BasModuloTests
         Assert.Equal("FC", basModulo.ProvinciaDaComune("Forlì"))
         Assert.Equal("D704", basModulo.CodiceComuneDaComune("forlì"))
         Assert.Equal("", basModulo.ProvinciaDaComune("ATLANTIDE"))
+    End Sub
+
+    <Fact>
+    Public Sub PartitaIVA_CifraDiControllo()
+        Assert.True(basModulo.CheckPartitaIVA("00743110157", "IT"))
+        Assert.True(basModulo.CheckPartitaIVA("12345678903", "IT"))
+        Assert.False(basModulo.CheckPartitaIVA("12345678904", "IT"))
+        Assert.False(basModulo.CheckPartitaIVA("1234567890", "IT"))
+        Assert.False(basModulo.CheckPartitaIVA("1234567890A", "IT"))
+    End Sub
+
+    <Fact>
+    Public Sub DQ_DataPerIlServer()
+        Assert.Equal("#01/31/2023#", basModulo.DQ(New Date(2023, 1, 31), "MM/dd/yyyy", "ACCESS"))
+        Assert.Equal("'01/31/2023'", basModulo.DQ(New Date(2023, 1, 31), "MM/dd/yyyy", "SQL"))
+    End Sub
+
+    <Fact>
+    Public Sub StrDELETE_SecondoIlServer()
+        Dim Prima As String = GetSetting("CU2024", "Costanti", "TipoServer", "")
+        Try
+            SaveSetting("CU2024", "Costanti", "TipoServer", "ACCESS")
+            Assert.Equal("DELETE * FROM ", basModulo.strDELETE("SQL"))
+            SaveSetting("CU2024", "Costanti", "TipoServer", "SQLITE")
+            Assert.Equal("DELETE FROM ", basModulo.strDELETE("SQL"))
+            SaveSetting("CU2024", "Costanti", "TipoServer", "SQL")
+            Assert.Equal("DELETE FROM ", basModulo.strDELETE("SQL"))
+        Finally
+            SaveSetting("CU2024", "Costanti", "TipoServer", Prima)
+            If Prima = "" Then DeleteSetting("CU2024", "Costanti", "TipoServer")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Licenza_RifiutataDemoMonoaziendale()
+        Assert.True(basModulo.VersioneDemo())
+        Assert.False(basModulo.VersioneMultiaziendale())
     End Sub
 End Class

@@ -45,6 +45,24 @@ Public Class ModelloTests
 
     ' ---- jobs ----
 
+    ' The payee numbering: one more than the highest PROGRESSIVO among the live rows of D.
+    <Fact>
+    Public Sub ProgressivoLibero_UnoOltreIlPiuAltoDelleRigheVive()
+        Dim m As New frmModello
+        Dim t As DataTable = m.dsD.Tables.Add("D")
+        t.Columns.Add("PROGRESSIVO", GetType(Long))
+        Assert.Equal(1L, m.ProgressivoLibero())
+        For Each p In {3L, 7L}
+            t.Rows.Add(p)
+        Next
+        t.Rows.Add(DBNull.Value)
+        t.AcceptChanges()
+        Assert.Equal(8L, m.ProgressivoLibero())
+        t.Rows(1).Delete()
+        Assert.Equal(4L, m.ProgressivoLibero())
+        m.Dispose()
+    End Sub
+
     ' J8 load, J9 save, J13 delete of a payee: the save deletes the model's rows by ID and writes the live ones
     ' again, so saving twice does not double them and another model's rows are left alone.
     <Fact>
