@@ -8,7 +8,7 @@ Namespace ADODB
         Public ReadOnly Property Parameters As New Parameters
 
         Public Function CreateParameter(Name As String, Type As DataTypeEnum, Direction As ParameterDirectionEnum, Size As Integer, Value As Object) As Parameter
-            Return New Parameter With {.Name = Name, .Value = Value}
+            Return New Parameter With {.Value = Value}
         End Function
 
         Public Sub Execute()
@@ -35,7 +35,6 @@ Namespace ADODB
     End Class
 
     Public Class Parameter
-        Public Property Name As String
         Public Property Value As Object
     End Class
 End Namespace

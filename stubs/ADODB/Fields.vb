@@ -73,29 +73,14 @@ Namespace ADODB
         Public Shared Narrowing Operator CType(f As Field) As Boolean
             Return CBool(f.Value)
         End Operator
-        Public Shared Narrowing Operator CType(f As Field) As Byte
-            Return CByte(f.Value)
-        End Operator
-        Public Shared Narrowing Operator CType(f As Field) As Short
-            Return CShort(f.Value)
-        End Operator
         Public Shared Narrowing Operator CType(f As Field) As Integer
             Return CInt(f.Value)
         End Operator
         Public Shared Narrowing Operator CType(f As Field) As Long
             Return CLng(f.Value)
         End Operator
-        Public Shared Narrowing Operator CType(f As Field) As Single
-            Return CSng(f.Value)
-        End Operator
-        Public Shared Narrowing Operator CType(f As Field) As Double
-            Return CDbl(f.Value)
-        End Operator
         Public Shared Narrowing Operator CType(f As Field) As Decimal
             Return CDec(f.Value)
-        End Operator
-        Public Shared Narrowing Operator CType(f As Field) As Date
-            Return CDate(f.Value)
         End Operator
 
         Private Function GetTypeCode() As TypeCode Implements IConvertible.GetTypeCode

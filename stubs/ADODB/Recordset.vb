@@ -168,20 +168,16 @@ Namespace ADODB
             dirty(i) = True
         End Sub
 
-        ' The CLR type of a column, from its declared SQLite type (as the schema writes it).
+        ' The CLR type of a column, from the declared types the schemas use (an expression column has none).
         Friend Shared Function ClrType(decl As String) As Type
-            Dim u As String = If(decl, "").ToUpperInvariant()
-            If u = "" Then Return Nothing
-            If u.Contains("BIT") OrElse u.Contains("BOOL") OrElse u.Contains("YESNO") Then Return GetType(Boolean)
-            If u.Contains("MONEY") OrElse u.Contains("CURRENCY") OrElse u.Contains("DECIMAL") OrElse u.Contains("NUMERIC") Then Return GetType(Decimal)
-            If u.Contains("DATE") OrElse u.Contains("TIME") Then Return GetType(Date)
-            If u.Contains("BIGINT") Then Return GetType(Long)
-            If u.Contains("SMALLINT") OrElse u.Contains("SHORT") Then Return GetType(Short)
-            If u.Contains("BYTE") OrElse u.Contains("TINYINT") Then Return GetType(Byte)
-            If u.Contains("INT") OrElse u.Contains("LONG") OrElse u.Contains("COUNTER") Then Return GetType(Integer)
-            If u.Contains("REAL") OrElse u.Contains("FLOA") OrElse u.Contains("DOUB") Then Return GetType(Double)
-            If u.Contains("SINGLE") Then Return GetType(Single)
-            Return GetType(String)
+            Select Case UCase(decl)
+                Case "" : Return Nothing
+                Case "BIT" : Return GetType(Boolean)
+                Case "MONEY" : Return GetType(Decimal)
+                Case "DATETIME" : Return GetType(Date)
+                Case "INTEGER" : Return GetType(Integer)
+                Case Else : Return GetType(String)
+            End Select
         End Function
 
         ' Converts a value to the column's type as ADO does (VB conversion rules); Nothing/DBNull -> DBNull.
@@ -191,12 +187,7 @@ Namespace ADODB
             If t Is Nothing OrElse v.GetType() Is t Then Return v
             Select Case Type.GetTypeCode(t)
                 Case TypeCode.Boolean : Return CBool(v)
-                Case TypeCode.Byte : Return CByte(v)
-                Case TypeCode.Int16 : Return CShort(v)
                 Case TypeCode.Int32 : Return CInt(v)
-                Case TypeCode.Int64 : Return CLng(v)
-                Case TypeCode.Single : Return CSng(v)
-                Case TypeCode.Double : Return CDbl(v)
                 Case TypeCode.Decimal : Return CDec(v)
                 Case TypeCode.DateTime : Return CDate(v)
                 Case Else : Return CStr(v)

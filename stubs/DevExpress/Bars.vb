@@ -115,17 +115,14 @@ End Namespace
 
 Namespace DevExpress.XtraBars.Ribbon
     Public Enum RibbonControlStyle
-        [Default]
         Office2019
     End Enum
 
     Public Enum RibbonItemStyles
-        [Default]
         Large
     End Enum
 
     Public Enum ShowPageHeadersMode
-        [Default]
         ShowOnMultiplePages
     End Enum
 
@@ -145,8 +142,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Implements ISupportInitialize
         Public ReadOnly Property Items As New List(Of BarItem)
         Public ReadOnly Property RepositoryItems As New List(Of RepositoryItem)
-        Public ReadOnly Property ExpandCollapseItem As BarItem = New BarButtonItem
-        Public ReadOnly Property SearchEditItem As BarItem = New BarEditItem
+        Public ReadOnly Property ExpandCollapseItem As New BarItem
+        Public ReadOnly Property SearchEditItem As New BarItem
         Public ReadOnly Property Toolbar As New RibbonQuickAccessToolbar
         Public Property MaxItemId As Integer
         Public Property RibbonStyle As RibbonControlStyle

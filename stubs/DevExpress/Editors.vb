@@ -8,7 +8,6 @@ Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraEditors
     Public Enum FindMode
-        [Default]
         Always
     End Enum
 
@@ -113,16 +112,14 @@ Namespace DevExpress.XtraEditors
 
     Public Class ProgressBarControl
         Inherits ProgressBar
-        Public Sub New()
-            Properties = New RepositoryItemProgressBar With {.OwnerEdit = Me}
-        End Sub
-        Public ReadOnly Property Properties As RepositoryItemProgressBar
-        ''' <summary>The position, kept within Minimum..Maximum.</summary>
+        Public ReadOnly Property Properties As New RepositoryItemProgressBar
+        ''' <summary>The position, kept within the Properties' Minimum..Maximum, which it takes on.</summary>
         Public Property EditValue As Object
             Get
                 Return Value
             End Get
             Set(v As Object)
+                Minimum = Properties.Minimum : Maximum = Properties.Maximum
                 Value = Math.Max(Minimum, Math.Min(Maximum, CInt(v)))
             End Set
         End Property
@@ -137,7 +134,7 @@ Namespace DevExpress.XtraEditors.Controls
     End Enum
 
     Public Class EditorButton
-        Public Property Kind As ButtonPredefines = ButtonPredefines.Ellipsis
+        Public Property Kind As ButtonPredefines
         Public Sub New()
         End Sub
         Public Sub New(kind As ButtonPredefines)
@@ -234,7 +231,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
         Public ReadOnly Property Items As ImageComboBoxItemCollection
         Public Sub New(combo As ComboBox)
-            OwnerEdit = combo
             Items = New ImageComboBoxItemCollection(combo)
         End Sub
     End Class
@@ -253,27 +249,8 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemProgressBar
         Inherits RepositoryItem
-        Private min As Integer, max As Integer = 100
         Public Property Minimum As Integer
-            Get
-                Return min
-            End Get
-            Set(value As Integer)
-                min = value
-                Dim p = TryCast(OwnerEdit, ProgressBar)
-                If p IsNot Nothing Then p.Minimum = value
-            End Set
-        End Property
-        Public Property Maximum As Integer
-            Get
-                Return max
-            End Get
-            Set(value As Integer)
-                max = value
-                Dim p = TryCast(OwnerEdit, ProgressBar)
-                If p IsNot Nothing Then p.Maximum = value
-            End Set
-        End Property
+        Public Property Maximum As Integer = 100
     End Class
 End Namespace
 

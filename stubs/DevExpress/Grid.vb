@@ -126,7 +126,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
     End Enum
 
     Public Enum GridBestFitMode
-        [Default]
         Full
     End Enum
 
@@ -149,7 +148,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Class OptionsView
         Public Property BestFitMode As GridBestFitMode
-        Public Property ColumnHeaderAutoHeight As DefaultBoolean = DefaultBoolean.Default
+        Public Property ColumnHeaderAutoHeight As DefaultBoolean
         Public Property ShowGroupPanel As Boolean = True
     End Class
 

@@ -4,19 +4,16 @@ Imports System.ComponentModel
 
 Namespace DevExpress.Utils
     Public Enum DefaultBoolean
-        [True] = 0
-        [False] = 1
-        [Default] = 2
+        [True]
+        [False]
     End Enum
 
     Public Enum HorzAlignment
-        [Default]
         Center
         Far
     End Enum
 
     Public Enum GroupStyle
-        [Default]
         Title
         Light
     End Enum
@@ -48,13 +45,10 @@ Namespace DevExpress.Utils
 End Namespace
 
 Namespace DevExpress.Utils.Svg
-    ''' <summary>An SVG picture as read from the forms' resources (kept as its bytes; resx data converts from Byte(), resgen stores it serialized).</summary>
+    ''' <summary>An SVG picture of the forms' resources (resx data converts from Byte(), resgen stores it serialized); nothing
+    ''' here draws SVG, so its bytes are not kept.</summary>
     <Serializable, TypeConverter(GetType(SvgImageConverter))>
     Public Class SvgImage
-        Public Property Data As Byte()
-        Public Sub New(data As Byte())
-            Me.Data = data
-        End Sub
     End Class
 
     Public Class SvgImageConverter
@@ -63,7 +57,7 @@ Namespace DevExpress.Utils.Svg
             Return sourceType Is GetType(Byte()) OrElse MyBase.CanConvertFrom(context, sourceType)
         End Function
         Public Overrides Function ConvertFrom(context As ITypeDescriptorContext, culture As Globalization.CultureInfo, value As Object) As Object
-            If TypeOf value Is Byte() Then Return New SvgImage(DirectCast(value, Byte()))
+            If TypeOf value Is Byte() Then Return New SvgImage()
             Return MyBase.ConvertFrom(context, culture, value)
         End Function
     End Class
@@ -96,7 +90,5 @@ End Namespace
 Namespace DevExpress.XtraEditors.Mask
     Public Enum MaskType
         None
-        Numeric
-        Simple
     End Enum
 End Namespace
