@@ -84,6 +84,7 @@ Partial Public Class frmImportaFile
         Dim Dato() As String
         Dim DaSalvare As Boolean = False
         Dim n As Integer, k As Integer
+        Dim ProgressivoG As Long = -1, ModuloG As Long, UltimoCodiceG As String = ""
 
         IDcomAziendaPresente = 0
         Do
@@ -122,6 +123,12 @@ Partial Public Class frmImportaFile
                     If DaSalvare Then SalvaModello(RigaB)
                     DaSalvare = False
                     ScriviD(IDcom, csLong(DDato(5)), CodAnaAzienda, Dato)
+                    ' A payee's first D record holds its G module 1; a record that goes on in code
+                    ' order from a full one continues its module, any other starts the next.
+                    If csLong(DDato(5)) <> ProgressivoG Then ProgressivoG = csLong(DDato(5)) : ModuloG = 0 : UltimoCodiceG = ""
+                    If UltimoCodiceG = "" OrElse UltimoCodiceG > Trim(Mid(Dato(1), 1, 8)) Then ModuloG += 1
+                    UltimoCodiceG = Trim(Mid(Dato(SlotD), 1, 8))
+                    ScriviG(IDcom, ProgressivoG, ModuloG, CodAnaAzienda, DDato(4), Dato)
                 Case "H"
                     If DaSalvare Then SalvaModello(RigaB)
                     DaSalvare = False
@@ -138,6 +145,64 @@ Partial Public Class frmImportaFile
 
 Errore:
         If GestioneERRORE(Err.Number, Err.Description, Me.Text & " Importa", False) <> "N" Then Resume Next
+        End
+    End Sub
+
+    ''' <summary>
+    ''' Writes the G slots of one D record into the payee's G1, G2, G3 and G4 rows of module
+    ''' sgModulo, adding a row where a table gets its first value: the code is the column's name,
+    ''' and the value is read as the column's type. Then flags the D row as ScriviH does.
+    ''' </summary>
+    Private Sub ScriviG(ByVal ID As Long, ByVal sgProgressivo As Long, ByVal sgModulo As Long, ByVal CodiceAz As String, ByVal CFPercipiente As String, ParamArray Dato() As String)
+        On Error GoTo errReally
+
+        Dim Valore As String, Scritto As Boolean = False
+        For Each Tabella As String In {"G1", "G2", "G3", "G4"}
+            Dim rsG As New ADODB.Recordset
+            rsG.Open("SELECT * FROM " & Tabella & " WHERE ID=" & ID & " AND PROGRESSIVO=" & sgProgressivo & " AND MODULO=" & sgModulo & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
+            For i As Integer = 1 To SlotD
+                For Each F As ADODB.Field In rsG.Fields
+                    If Len(F.Name) = 8 AndAlso F.Name = Trim(Mid(Dato(i), 1, 8)) Then
+                        If rsG.EOF Then
+                            rsG.AddNew()
+                            rsG.Fields("ID").Value = ID
+                            rsG.Fields("PROGRESSIVO").Value = sgProgressivo
+                            rsG.Fields("CodiceAz").Value = CodiceAz
+                            rsG.Fields("CF").Value = CFPercipiente
+                            rsG.Fields("MODULO").Value = sgModulo
+                        End If
+                        Valore = Trim(Mid(Dato(i), 9, 16))
+                        Select Case F.Type
+                            Case ADODB.DataTypeEnum.adCurrency : F.Value = csDbl(Valore)
+                            Case ADODB.DataTypeEnum.adBoolean : F.Value = CBool(csLong(Valore))
+                            Case ADODB.DataTypeEnum.adInteger : F.Value = csLong(Valore)
+                            Case Else
+                                ' Dates were written without slashes; pieces of a text are joined.
+                                If Valore Like "########" AndAlso IsDate(csData(Valore)) Then Valore = csData(Valore)
+                                F.Value = F.Value & Replace(Valore, "+", "")
+                        End Select
+                        Scritto = True
+                    End If
+                Next
+            Next
+            If Not rsG.EOF Then rsG.Update()
+            rsG.Close()
+        Next
+
+        If Scritto Then
+            Dim rsT As New ADODB.Recordset
+            rsT.Open("SELECT * FROM D WHERE ID=" & ID & " AND PROGRESSIVO=" & sgProgressivo & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
+            If Not rsT.EOF Then
+                rsT.Fields("QUADROG").Value = True
+                rsT.Fields("NMODULIG").Value = sgModulo
+                rsT.Update()
+            End If
+            rsT.Close()
+        End If
+        Exit Sub
+
+errReally:
+        If GestioneERRORE(Err.Number, Err.Description, Me.Text & " ScriviG", False) <> "N" Then Resume Next
         End
     End Sub
 

@@ -236,6 +236,7 @@ errorHandler:
                 EliminaRigheAzienda("G1", CodiceAz)
                 EliminaRigheAzienda("G2", CodiceAz)
                 EliminaRigheAzienda("G3", CodiceAz)
+                EliminaRigheAzienda("G4", CodiceAz)
                 EliminaRigheAzienda("H", CodiceAz)
                 EliminaRigheAzienda("L", CodiceAz)
                 EliminaRigheAzienda("AB_AZIENDE", CodiceAz)

@@ -18,6 +18,10 @@ Namespace ADODB
     End Enum
 
     Public Enum DataTypeEnum
+        adInteger = 3
+        adCurrency = 6
+        adDate = 7
+        adBoolean = 11
         adVarChar = 200
         adVarWChar = 202
     End Enum

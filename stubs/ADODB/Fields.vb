@@ -48,9 +48,22 @@ Namespace ADODB
             End Get
         End Property
 
-        Friend ReadOnly Property Type As Type
+        Friend ReadOnly Property ClrType As Type
             Get
                 Return rs.Types(index)
+            End Get
+        End Property
+
+        ' ADO's type of the column (Text for a column without a declared type).
+        Public ReadOnly Property Type As DataTypeEnum
+            Get
+                Select Case System.Type.GetTypeCode(ClrType)
+                    Case TypeCode.Boolean : Return DataTypeEnum.adBoolean
+                    Case TypeCode.Decimal : Return DataTypeEnum.adCurrency
+                    Case TypeCode.Int32 : Return DataTypeEnum.adInteger
+                    Case TypeCode.DateTime : Return DataTypeEnum.adDate
+                    Case Else : Return DataTypeEnum.adVarWChar
+                End Select
             End Get
         End Property
 

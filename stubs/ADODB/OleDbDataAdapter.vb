@@ -11,7 +11,7 @@ Public Class OleDbDataAdapter
         Dim fields As New List(Of ADODB.Field)
         For Each f As ADODB.Field In rs.Fields
             fields.Add(f)
-            If Not t.Columns.Contains(f.Name) Then t.Columns.Add(f.Name, If(f.Type, GetType(Object)))
+            If Not t.Columns.Contains(f.Name) Then t.Columns.Add(f.Name, If(f.ClrType, GetType(Object)))
         Next
         Dim n As Integer = 0
         Do While Not rs.EOF

@@ -225,13 +225,15 @@ Public Class AziendeTests
         Assert.Equal(ID, CStr(Membro(Aperta(Of frmModello), "lblID").Text))
     End Sub
 
-    ' J4: after its prompt (No keeps everything) the company's rows go from every table the code names.
+    ' J4: after its prompt (No keeps everything) the company's rows go from every table of its models;
+    ' another company's rows stay.
     <Fact>
     Public Sub EliminaAzienda_RigheDiOgniTabella()
         SalvaAzienda("00743110157", False, "", "", "ALFA SRL")
-        Dim Tabelle() As String = {"AB_FRONTESPIZIO", "CT", "D", "G1", "G2", "G3", "H", "L"}
+        Dim Tabelle() As String = {"AB_FRONTESPIZIO", "CT", "D", "G1", "G2", "G3", "G4", "H", "L"}
         For Each Tabella As String In Tabelle
             basModulo.Base.Execute("INSERT INTO " & Tabella & " (ID, CodiceAz) VALUES (1, 'CU00001')")
+            basModulo.Base.Execute("INSERT INTO " & Tabella & " (ID, CodiceAz) VALUES (2, 'CU00002')")
         Next
         Dim Lista As New frmInputAzienda
         Lista.Show()
@@ -239,13 +241,14 @@ Public Class AziendeTests
             Premi(Lista, "cmdEliminaAzienda_Click")
             Assert.Equal({"Eliminazione archivio azienda: Attenzione! Eliminando l'azienda ALFA SRL verranno eliminati anche tutti i suoi modelli. Confermi?"}, R.Messaggi)
         End Using
-        Assert.Equal(1, CInt(Valore("SELECT COUNT(*) FROM D")))
+        Assert.Equal(2, CInt(Valore("SELECT COUNT(*) FROM D")))
         Using New Dialoghi
             Premi(Lista, "cmdEliminaAzienda_Click")
         End Using
-        For Each Tabella As String In Tabelle.Append("AB_AZIENDE")
-            Assert.Equal(0, CInt(Valore("SELECT COUNT(*) FROM " & Tabella)))
+        For Each Tabella As String In Tabelle
+            Assert.Equal("CU00002", Valore("SELECT group_concat(CodiceAz) FROM " & Tabella))
         Next
+        Assert.Equal(0, CInt(Valore("SELECT COUNT(*) FROM AB_AZIENDE")))
         Assert.False(CBool(Membro(Lista, "cmdEliminaAzienda").Enabled))
     End Sub
 

@@ -45,7 +45,10 @@ Public Class TelematicoTests
         Aggiungi(basModulo.Base, "D", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 2, "CF", CFPercipiente2, "COGNOME", "BIANCHI", "NOME", "LAURA", "SESSO", "F", "DATANASCITA", "05/04/1990",
                  "COMUNENASCITA", "TORINO", "PRNASCITA", "TO", "EVENTIECCEZ", "0", "COMUNE2023", "TORINO", "PR2023", "TO", "CODICECOMUNE2023", "L219",
                  "QUADROL", True, "NMODULIG", 0, "NMODULIH", 0, "NMODULIL", 1, "TIPOINVIO", "0")
-        Aggiungi(basModulo.Base, "G1", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DB001001", 25000.5D, "DB001010", True, "DB001011", 365)
+        Aggiungi(basModulo.Base, "G1", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DB001001", 25000.5D, "DB001008", "01/02/2024", "DB001010", True, "DB001011", 365)
+        Aggiungi(basModulo.Base, "G2", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DB001470", 1200.25D, "DB001472", True, "DB001473", "AB12")
+        Aggiungi(basModulo.Base, "G3", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DC001078", "REDDITI ESENTI DA PENSIONE ESTERA", "DN001001", "AA")
+        Aggiungi(basModulo.Base, "G4", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DC001053", 80.4D, "DC001059", True)
         ' The second G module has 100 amounts set, more than one record holds.
         Aggiungi(basModulo.Base, "G1", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 2)
         Dim G1 As New ADODB.Recordset
@@ -156,6 +159,7 @@ Public Class TelematicoTests
         Dim AzSorgente = Righe("SELECT * FROM AB_AZIENDE")(0), FrSorgente = Righe("SELECT * FROM AB_FRONTESPIZIO")(0)
         Dim CTSorgente = Righe("SELECT * FROM CT")(0), DSorgente = Righe("SELECT * FROM D ORDER BY PROGRESSIVO")
         Dim HSorgente = Righe("SELECT * FROM H"), LSorgente = Righe("SELECT * FROM L")
+        Dim GSorgente = {"G1", "G2", "G3", "G4"}.Select(Function(t) Righe("SELECT * FROM " & t & " ORDER BY PROGRESSIVO, MODULO")).ToList()
         basModulo.Base.Close()
 
         ApriBase(CreateDatabase())
@@ -171,10 +175,17 @@ Public Class TelematicoTests
         Confronta(CTSorgente, Righe("SELECT * FROM CT").Single(), "ID")
         Dim D = Righe("SELECT * FROM D ORDER BY PROGRESSIVO")
         Assert.Equal(2, D.Count)
-        ' Section G is not read back by the importer.
         For i As Integer = 0 To 1
             Assert.Equal(Fr("ID"), D(i)("ID"))
-            Confronta(DSorgente(i), D(i), "ID", "QUADROG", "NMODULIG")
+            Confronta(DSorgente(i), D(i), "ID")
+        Next
+        ' Every G row, module 2 from the two records it fills.
+        For t As Integer = 0 To 3
+            Dim G = Righe("SELECT * FROM G" & (t + 1) & " ORDER BY PROGRESSIVO, MODULO")
+            Assert.Equal(GSorgente(t).Count, G.Count)
+            For i As Integer = 0 To G.Count - 1
+                Confronta(GSorgente(t)(i), G(i), "ID")
+            Next
         Next
         Confronta(HSorgente.Single(), Righe("SELECT * FROM H").Single(), "ID")
         Confronta(LSorgente.Single(), Righe("SELECT * FROM L").Single(), "ID")
@@ -232,7 +243,7 @@ Public Class TelematicoTests
         Dim D = Righe("SELECT * FROM D ORDER BY PROGRESSIVO").Where(Function(r) r("ID") = Fr("ID")).ToList()
         Assert.Equal(2, D.Count)
         For i As Integer = 0 To 1
-            Confronta(DSorgente(i), D(i), "ID", "QUADROG", "NMODULIG")
+            Confronta(DSorgente(i), D(i), "ID")
         Next
         Assert.Single(Righe("SELECT * FROM H").Where(Function(r) r("ID") = Fr("ID")))
         Assert.Single(Righe("SELECT * FROM L").Where(Function(r) r("ID") = Fr("ID")))
