@@ -47,7 +47,7 @@ Partial Public Class frmImportaFile
 
     ''' <summary>
     ''' Quanti slots from position Inizio as Dato(1) to Dato(Quanti) of the 76 elements that
-    ''' ScriviCT, ScriviD, ScriviH and ScriviL read.
+    ''' ScriviCT, ScriviD, ScriviG, ScriviH and ScriviL read.
     ''' </summary>
     Private Function Slot(ByVal Riga As String, ByVal Inizio As Integer, ByVal Quanti As Integer) As String()
         Dim Dato(SlotD) As String
@@ -72,7 +72,7 @@ Partial Public Class frmImportaFile
     ''' <summary>
     ''' Reads the file record by record. Each B record starts a model: its company and frontespizio
     ''' are written at its first D record (SalvaAzienda_Frontespizio needs DDato), with the CT
-    ''' section when field 25 is set; D records go to ScriviD, H records to ScriviH or, with LB
+    ''' section when field 25 is set; D records go to ScriviD and ScriviG, H records to ScriviH or, with LB
     ''' codes, to ScriviL. When the company already has a model of the same kind, the model read is
     ''' merged into it (FondiDichiarazioni) at the next B, at Z or at the end of the file.
     ''' </summary>
