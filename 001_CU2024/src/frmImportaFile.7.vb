@@ -162,7 +162,7 @@ Errore:
             rsG.Open("SELECT * FROM " & Tabella & " WHERE ID=" & ID & " AND PROGRESSIVO=" & sgProgressivo & " AND MODULO=" & sgModulo & "", Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockOptimistic)
             For i As Integer = 1 To SlotD
                 For Each F As ADODB.Field In rsG.Fields
-                    If Len(F.Name) = 8 AndAlso F.Name = Trim(Mid(Dato(i), 1, 8)) Then
+                    If F.Name = Trim(Mid(Dato(i), 1, 8)) Then
                         If rsG.EOF Then
                             rsG.AddNew()
                             rsG.Fields("ID").Value = ID

@@ -20,7 +20,6 @@ Namespace ADODB
     Public Enum DataTypeEnum
         adInteger = 3
         adCurrency = 6
-        adDate = 7
         adBoolean = 11
         adVarChar = 200
         adVarWChar = 202

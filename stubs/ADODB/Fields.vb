@@ -54,14 +54,13 @@ Namespace ADODB
             End Get
         End Property
 
-        ' ADO's type of the column (Text for a column without a declared type).
+        ' ADO's type of the column, for the types the program asks about (Text for any other).
         Public ReadOnly Property Type As DataTypeEnum
             Get
                 Select Case System.Type.GetTypeCode(ClrType)
                     Case TypeCode.Boolean : Return DataTypeEnum.adBoolean
                     Case TypeCode.Decimal : Return DataTypeEnum.adCurrency
                     Case TypeCode.Int32 : Return DataTypeEnum.adInteger
-                    Case TypeCode.DateTime : Return DataTypeEnum.adDate
                     Case Else : Return DataTypeEnum.adVarWChar
                 End Select
             End Get
