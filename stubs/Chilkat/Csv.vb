@@ -33,7 +33,15 @@ Namespace Chilkat
             Righe.Clear()
             Colonne = 0
             Try
-                Using p As New TextFieldParser(path, System.Text.Encoding.Default)
+                ' A file with a byte order mark is read as the mark says (TextFieldParser detects it); otherwise as
+                ' UTF-8 when its bytes are valid UTF-8, else as Windows-1252 (what an Italian Windows writes).
+                Dim codifica As System.Text.Encoding = System.Text.Encoding.UTF8
+                Try
+                    Call New System.Text.UTF8Encoding(False, True).GetString(IO.File.ReadAllBytes(path))
+                Catch ex As System.Text.DecoderFallbackException
+                    codifica = System.Text.Encoding.GetEncoding(1252)
+                End Try
+                Using p As New TextFieldParser(path, codifica)
                     p.SetDelimiters(Delimiter)
                     p.HasFieldsEnclosedInQuotes = True
                     p.TrimWhiteSpace = False

@@ -212,6 +212,20 @@ Public Class ImportaCSVTests
     End Sub
 
     <Fact>
+    Public Sub LettereAccentate_DaUtf8SenzaBomEDaWindows1252()
+        Dim colonne() As String = Tracciato("optQuadroH")
+        For Each codifica In {New Text.UTF8Encoding(False), Text.Encoding.GetEncoding(1252)}
+            Dim file As String = Csv("accenti.csv", colonne, True,
+                Anagrafica("FRNNCL80A01B639X", "François", "Nicolò", "M", "01/01/1980", "6COMUNENASCITA", "Cantù", "AU001001", "A", "AU001004", "100", "AU001008", "100"))
+            IO.File.WriteAllText(file, IO.File.ReadAllText(file), codifica)
+            ApriModello(0)
+            Assert.Equal({Fine}, Importa("optQuadroH", file))
+            Dim d As DataRow = Vive(Modello.dsD)(0)
+            Assert.Equal({"FRANÇOIS", "NICOLÒ", "CANTÙ"}, {d("COGNOME"), d("NOME"), d("COMUNENASCITA")})
+        Next
+    End Sub
+
+    <Fact>
     Public Sub PrimaRigaTitoli_SoloSeSpuntata()
         Dim colonne() As String = Tracciato("optQuadroH")
         Dim rossi() As String = Anagrafica("RSSMRA80C05F205O", "Rossi", "Mario", "M", "05/03/1980", "AU001001", "A", "AU001004", "100", "AU001008", "100")
