@@ -129,7 +129,7 @@ Public Class ModelloTests
     End Sub
 
     ' frmCU: leaving the tax code fills sex, birth date and place (comune with its province, or foreign
-    ' state); leaving a comune fills its province and code; an unknown Tabella C code is refused.
+    ' state); leaving a comune fills its province and code; a Tabella C code adds its text, an unknown one is refused.
     <Fact>
     Public Sub FrmCU_CodiceFiscaleEComuneCompilanoICampi()
         ApriModello(0)
@@ -151,9 +151,13 @@ Public Class ModelloTests
             Invoca(cu, "txtComune_LostFocus", Membro(cu, "txtCOMUNE2024"), EventArgs.Empty)
             Assert.Equal("MI", Membro(cu, "txtPR2024").Text)
             Assert.Equal("F205", Membro(cu, "txtCODICECOMUNE2024").Text)
-            Membro(cu, "txtDN001001").Text = "AA"
+            Membro(cu, "txtDN001001").Text = "AD"
             Invoca(cu, "txtDN0010XX_DoubleClick", Membro(cu, "txtDN001001"), EventArgs.Empty)
+            Assert.Equal(Environment.NewLine & "Reddito prodotto all'estero: Stato estero (…), reddito (…).", Membro(cu, "txtANNOTAZIONI").Text)
+            Membro(cu, "txtDN001002").Text = "ZZ"
+            Invoca(cu, "txtDN0010XX_DoubleClick", Membro(cu, "txtDN001002"), EventArgs.Empty)
             Assert.Equal({"Controllo: Codice assente in Tabella C annotazioni"}, d.Messaggi)
+            Assert.Equal(Environment.NewLine & "Reddito prodotto all'estero: Stato estero (…), reddito (…).", Membro(cu, "txtANNOTAZIONI").Text)
         End Using
     End Sub
 

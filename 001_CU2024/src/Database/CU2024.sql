@@ -1320,11 +1320,16 @@ INSERT INTO [_PAESI_INTERNAZIONALI] (CODICE, DESCRIZIONE) VALUES
 ('Z250', 'YEMEN REPUBBLICA DEMOCRATICA POPOLARE'),
 ('Z355', 'ZAMBIA'),
 ('Z356', 'ZANZIBAR');
--- Tabella C of the CU annotations: codes and texts are not in the code; the table starts empty.
+-- Tabella C of the CU annotations, looked up from frmCU's section G.
 CREATE TABLE [_TCANNOTAZIONI] (
   CODICE TEXT COLLATE NOCASE PRIMARY KEY,
   DESCRIZIONE TEXT
 );
+-- Three codes of Tabella C, in short form; (…) marks what the user fills in.
+INSERT INTO [_TCANNOTAZIONI] (CODICE, DESCRIZIONE) VALUES
+('AA', 'Tributi sospesi: alla ripresa della riscossione il contribuente li versa da sé, nei modi fissati per la ripresa.'),
+('AB', 'Somme percepite come erede o avente diritto (art. 2122 c.c. o art. 12-bis della legge n. 898 del 1970). Deceduto: codice fiscale (…), dati anagrafici (…).'),
+('AD', 'Reddito prodotto all''estero: Stato estero (…), reddito (…).');
 -- Activity codes (ATECO), looked up from the company form: a few real rows only.
 CREATE TABLE [_CODICEATTIVITA] (
   CODICE TEXT COLLATE NOCASE PRIMARY KEY,
