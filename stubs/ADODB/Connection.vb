@@ -26,6 +26,12 @@ Namespace ADODB
             Db.Open()
         End Sub
 
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(Db Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
+
         Public Sub Close()
             Db.Close()
             Db = Nothing

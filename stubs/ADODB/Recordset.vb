@@ -55,6 +55,12 @@ Namespace ADODB
             _fields = Nothing
         End Sub
 
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(rows Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
+
         Public ReadOnly Property Fields As Fields
             Get
                 Return _fields

@@ -7,6 +7,7 @@ Imports Sharp = PdfSharp.Pdf
 Namespace DevExpress.Pdf
 
     Public Class PdfDocumentProcessor
+        Implements IDisposable
         Private Doc As Sharp.PdfDocument
         Private Wrapper As PdfDocument
 
@@ -42,6 +43,10 @@ Namespace DevExpress.Pdf
         Public Sub CloseDocument()
             Doc = Nothing
             Wrapper = Nothing
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            CloseDocument()
         End Sub
     End Class
 

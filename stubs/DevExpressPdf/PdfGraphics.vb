@@ -8,6 +8,7 @@ Imports PdfSharp.Fonts
 Namespace DevExpress.Pdf
 
     Public Class PdfGraphics
+        Implements IDisposable
         Private ReadOnly Texts As New List(Of Tuple(Of String, Font, Color, PointF))
 
         Shared Sub New()
@@ -27,6 +28,10 @@ Namespace DevExpress.Pdf
                     g.DrawString(t.Item1, f, b, t.Item4.X * 72 / 96, t.Item4.Y * 72 / 96, XStringFormats.TopLeft)
                 Next
             End Using
+            Texts.Clear()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
             Texts.Clear()
         End Sub
     End Class
