@@ -140,6 +140,7 @@ Errore:
         Bind1.DataMember = "G1"
 
         Bind1.Filter = "PROGRESSIVO =" & ProgressivoCU & ""
+        Bind1.Sort = "MODULO"
         ' Pages are renumbered 1..n in view order. For example, removing page 3 of 5 turns pages 4
         ' and 5 into 3 and 4.
         For i = 0 To Bind1.Count - 1
@@ -153,6 +154,7 @@ Errore:
         Bind2.DataMember = "G2"
 
         Bind2.Filter = "PROGRESSIVO =" & ProgressivoCU & ""
+        Bind2.Sort = "MODULO"
         For i = 0 To Bind2.Count - 1
             Dim r As DataRowView = Bind2(i)
             r.BeginEdit()

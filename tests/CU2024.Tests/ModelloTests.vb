@@ -206,6 +206,32 @@ Public Class ModelloTests
         Assert.Equal({1, 1, 2}, Vive(m.dsH).Select(Function(r) CInt(r("MODULO"))))
     End Sub
 
+    ' frmCU's G pages: page 1 saved again goes to the end of G1; deleting page 2 then renumbers the
+    ' other pages in page order.
+    <Fact>
+    Public Sub FrmCU_EliminaModuloG_RinumeraInOrdineDiPagina()
+        Dim m As frmModello = ApriModello(0)
+        Percipiente("VRDLGU85C55D704A", "VERDI", G:=100)
+        Using cu As New frmCU, d As New Dialoghi
+            d.Risposta = Function(Testo) "Yes"
+            cu.Rigo(True, False, True, False, 1, "0")
+            cu.Show()
+            Dim Pagina As NumericUpDown = Membro(cu, "udNModuliG")
+            ' Pages 2 and 3 are added, then page 1 is shown and saved again by "Nuovo modulo".
+            For Each Importo As String In {"200", "300"}
+                Invoca(cu, "cmdNuovoModuloG_Click", cu, EventArgs.Empty)
+                Pagina.Value = Pagina.Maximum
+                Membro(cu, "txtDB001001").Text = Importo
+            Next
+            Invoca(cu, "cmdNuovoModuloG_Click", cu, EventArgs.Empty)
+            Pagina.Value = 1
+            Invoca(cu, "cmdNuovoModuloG_Click", cu, EventArgs.Empty)
+            Pagina.Value = 2
+            Invoca(cu, "cmdEliminaModuloG_Click", cu, EventArgs.Empty)
+        End Using
+        Assert.Equal({"1:100", "2:300"}, Vive(m.dsG1).Select(Function(r) r("MODULO") & ":" & CDec(r("DB001001"))))
+    End Sub
+
     ' J13 clear the list, J14 delete the model: every table of the model, G3 and G4 too, loses its rows.
     <Fact>
     Public Sub CancellaElencoEdEliminaModello()
