@@ -179,12 +179,12 @@ Partial Public Class frmCU
             chkAU001003.Checked = AU001003
             txtAU001004.Text = AU001004
             txtAU001005.Text = AU001005
-            ' When AU001006 equals Nothing, the combo is not touched and keeps its previous value.
+            ' When AU001006 equals Nothing, the combo is cleared.
             ' For a number that means zero; for a string it means empty or Nothing under VB
-            ' comparison. This differs from the combos cleared with "" elsewhere in this routine,
-            ' so switching between records can leave an old choice showing. Otherwise the value
+            ' comparison. Like the combos cleared with "" elsewhere in this routine, no old
+            ' choice stays showing when switching between records. Otherwise the value
             ' goes in as a string through CStr.
-            If AU001006 <> Nothing Then cmbAU001006.EditValue = CStr(AU001006)
+            If AU001006 <> Nothing Then cmbAU001006.EditValue = CStr(AU001006) Else cmbAU001006.EditValue = Nothing
             txtAU001007.Text = AU001007
             txtAU001008.Text = AU001008
             txtAU001009.Text = AU001009
