@@ -90,6 +90,7 @@ Partial Public Class frmCU
                 MsgBox("Codice assente in Tabella C annotazioni", MsgBoxStyle.ApplicationModal + MsgBoxStyle.Exclamation, "Controllo")
                 txtCODICE.Focus()
             End If
+            TrCO.Close()
         End If
 
         Exit Sub
@@ -107,6 +108,7 @@ ERR_txtDN0010XX_DoubleClick:
 
         FrmRicercaAnnotazioneCU.CortruisciRicerca("_TCANNOTAZIONI", "")
         FrmRicercaAnnotazioneCU.ShowDialog()
+        FrmRicercaAnnotazioneCU.Dispose()
     End Sub
 
     Private Sub frmCU_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
