@@ -204,7 +204,7 @@ errror:
             Resume Next
         End If
     End Sub
-    Private Sub txtComune_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCOMUNE2024.LostFocus, txtCOMUNE2023.LostFocus, txtCOMUNENASCITA.LostFocus, txtLB001006.LostFocus, txtLB001106.LostFocus, txtLB001206.LostFocus, txtLB001406.LostFocus
+    Private Sub txtComune_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCOMUNE2024.LostFocus, txtCOMUNE2023.LostFocus, txtCOMUNENASCITA.LostFocus, txtLB001006.LostFocus, txtLB001106.LostFocus, txtLB001206.LostFocus, txtLB001306.LostFocus, txtLB001406.LostFocus
         On Error GoTo errror
         Dim oControl As DevExpress.XtraEditors.TextEdit = DirectCast(sender, DevExpress.XtraEditors.TextEdit)
         Select Case sender.Name
