@@ -115,17 +115,6 @@ Partial Public Class frmCU
                 End If
             End If
 
-            If Trim(txtNOME.Text) = "" Then
-                If MsgBox("Campo 3 - Nome obbligatorio. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Controllo") = MsgBoxResult.No Then
-                    tabCertificazione.SelectedTabPage = tabPercipiente
-                    txtNOME.Focus()
-                    ControllaDati = False
-                    Exit Function
-                Else
-                    DatoAnomaloDettagli = True
-                End If
-            End If
-
             ' In VB, comparing with Nothing is also true for an empty string, so a cleared combo
             ' counts as missing as well as an unset one.
             If cmbSESSO.EditValue = Nothing Then
@@ -201,8 +190,8 @@ Partial Public Class frmCU
 
 
         If txtDB001021.Text <> "0" Then
-            If IIf(cmbCATECORIEPARTICOLARI.EditValue <> "Z", True, False) = False Then
-                If IIf(cmbCATECORIEPARTICOLARI.EditValue <> "Z1", True, False) = False Then
+            If IIf(cmbCATECORIEPARTICOLARI.EditValue <> "Z", True, False) = True Then
+                If IIf(cmbCATECORIEPARTICOLARI.EditValue <> "Z1", True, False) = True Then
                     If Trim(txtCOMUNE2023.Text) = "" Then
                         If MsgBox("Campo 20 - Comune obbligatorio. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Controllo") = MsgBoxResult.No Then
                             tabCertificazione.SelectedTabPage = tabPercipiente
@@ -1801,39 +1790,41 @@ Partial Public Class frmCU
                     End If
                 End If
 
-                If CDecVS(txtAU001013.Text) <> 0 Then
-                    If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 13 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Controllo") = MsgBoxResult.No Then
-                        Me.tabCertificazione.SelectedTabPage = Me.tabH
-                        Me.UiTabPageH.SelectedTabPage = Me.UiTabPageH1
-                        txtAU001013.Focus()
-                        ControllaDati = False
-                        Exit Function
-                    Else
-                        DatoAnomaloDettagli = True
+                If cmbAU001001.EditValue <> "N" Then
+                    If CDecVS(txtAU001013.Text) <> 0 Then
+                        If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 13 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Controllo") = MsgBoxResult.No Then
+                            Me.tabCertificazione.SelectedTabPage = Me.tabH
+                            Me.UiTabPageH.SelectedTabPage = Me.UiTabPageH1
+                            txtAU001013.Focus()
+                            ControllaDati = False
+                            Exit Function
+                        Else
+                            DatoAnomaloDettagli = True
+                        End If
                     End If
-                End If
 
-                If CDecVS(txtAU001015.Text) <> 0 Then
-                    If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 15 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Controllo") = MsgBoxResult.No Then
-                        Me.tabCertificazione.SelectedTabPage = Me.tabH
-                        Me.UiTabPageH.SelectedTabPage = Me.UiTabPageH1
-                        txtAU001015.Focus()
-                        ControllaDati = False
-                        Exit Function
-                    Else
-                        DatoAnomaloDettagli = True
+                    If CDecVS(txtAU001015.Text) <> 0 Then
+                        If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 15 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Controllo") = MsgBoxResult.No Then
+                            Me.tabCertificazione.SelectedTabPage = Me.tabH
+                            Me.UiTabPageH.SelectedTabPage = Me.UiTabPageH1
+                            txtAU001015.Focus()
+                            ControllaDati = False
+                            Exit Function
+                        Else
+                            DatoAnomaloDettagli = True
+                        End If
                     End If
-                End If
 
-                If CDecVS(txtAU001016.Text) <> 0 Then
-                    If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 16 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Controllo") = MsgBoxResult.No Then
-                        Me.tabCertificazione.SelectedTabPage = Me.tabH
-                        Me.UiTabPageH.SelectedTabPage = Me.UiTabPageH1
-                        txtAU001016.Focus()
-                        ControllaDati = False
-                        Exit Function
-                    Else
-                        DatoAnomaloDettagli = True
+                    If CDecVS(txtAU001016.Text) <> 0 Then
+                        If MsgBox("Se il campo 1 assume il valore diverso da 'N' il campo 16 deve essere 0 del quadro lavoratore autonomo.. Continuare?", MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Controllo") = MsgBoxResult.No Then
+                            Me.tabCertificazione.SelectedTabPage = Me.tabH
+                            Me.UiTabPageH.SelectedTabPage = Me.UiTabPageH1
+                            txtAU001016.Focus()
+                            ControllaDati = False
+                            Exit Function
+                        Else
+                            DatoAnomaloDettagli = True
+                        End If
                     End If
                 End If
 
