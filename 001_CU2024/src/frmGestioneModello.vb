@@ -199,6 +199,7 @@ errorHandler:
                     txtCFSOSTSUBENTR.Text = rs.Fields("CFSOSTSUBENTR").Value
                 End If
             End If
+            rs.Close()
         End If
 
         Exit Sub
@@ -410,7 +411,10 @@ uscita:
                 Else
                     frmSceltaModello.SceltaModello(tipoinvio)
                     ' Cancelling the choice leaves this form open with nothing opened.
-                    If frmSceltaModello.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then GoTo uscita
+                    If frmSceltaModello.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then
+                        rs.Close()
+                        GoTo uscita
+                    End If
                     ' ModelloNuovo was False on entry to this branch. The new-model path runs only
                     ' if the choice dialog changed it.
                     If ModelloNuovo Then
@@ -435,10 +439,14 @@ uscita:
                             rs.Close()
                             Me.Close()
                             Me.Dispose()
+                        Else
+                            rs.Close()
                         End If
                     End If
                 End If
             Else
+                rs.Close()
+
                 Dim rs2 As New Recordset
 
                 ' For replacement or cancellation, any type other than "0" counts as an existing
@@ -446,7 +454,10 @@ uscita:
                 rs2.Open("SELECT * FROM [AB_FRONTESPIZIO] WHERE CodiceAz='" & Replace(CodAnaAzienda, "'", "''") & "'" & " AND TIPOINVIO<>'0'", Base, CursorTypeEnum.adOpenKeyset, LockTypeEnum.adLockReadOnly)
                 If rs2.EOF = False Then
                     frmSceltaModello.SceltaModello(tipoinvio)
-                    If frmSceltaModello.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then GoTo uscita
+                    If frmSceltaModello.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then
+                        rs2.Close()
+                        GoTo uscita
+                    End If
                     If ModelloNuovo Then
                         frmModello.CreaColonne(tipoinvio, eventiecc)
                         frmModello.RichiamaModelloEsistente(0)
@@ -467,6 +478,8 @@ uscita:
                             rs2.Close()
                             Me.Close()
                             Me.Dispose()
+                        Else
+                            rs2.Close()
                         End If
                     End If
                 Else
