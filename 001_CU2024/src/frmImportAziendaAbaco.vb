@@ -140,6 +140,9 @@ L0:
         ' the method.
         If GestioneERRORE(Err.Number, Err.Description, Me.Text & " Importa", False) <> "N" Then
             Resume Next
+        Else
+            If rsAna IsNot Nothing AndAlso rsAna.State <> ADODB.ObjectStateEnum.adStateClosed Then rsAna.Close()
+            If BaseAbaco IsNot Nothing AndAlso BaseAbaco.State <> ADODB.ObjectStateEnum.adStateClosed Then BaseAbaco.Close()
         End If
     End Sub
 
