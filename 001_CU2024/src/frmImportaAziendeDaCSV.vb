@@ -39,7 +39,7 @@ Public Class frmImportaAziendeDaCSV
                 objWriter.Write("RapprCognome(MAX-24);")
                 objWriter.Write("RapprNome(MAX-20);")
                 objWriter.Write("RapprCodFiscalePersonaGiuridica(MAX-11);")
-                objWriter.Write("IntermediarioCodFiscale(MAX-16);")
+                objWriter.WriteLine("IntermediarioCodFiscale(MAX-16)")
                 objWriter.Close()
             End Using
         End If
@@ -135,7 +135,7 @@ errHandler:
             Dato(7) = Strings.Left(TogliSpazi(objCSV.GetCell(row, 6)), 5) 'Cap azienda
             Dato(8) = Strings.Left(TogliSpazi(objCSV.GetCell(row, 7)), 35) 'Indirizzo azienda
             Dato(9) = Strings.Left(TogliSpazi(objCSV.GetCell(row, 8)), 12) 'Telefono azienda
-            Dato(10) = Strings.Left(TogliSpazi(objCSV.GetCell(row, 9)), 100) 'Email azienda
+            Dato(10) = Strings.Left(Trim(objCSV.GetCell(row, 9)), 100) 'Email azienda
             Dato(11) = Strings.Left(TogliSpazi(objCSV.GetCell(row, 10)), 14) 'CodiceAttività dell'azienda
             Dato(12) = Strings.Left(TogliSpazi(objCSV.GetCell(row, 11)), 16) 'Rappresentante CodFisc azienda
             Dato(13) = Strings.Left(TogliSpazi(objCSV.GetCell(row, 12)), 2) 'CodiceCarica Rapp azienda

@@ -48,9 +48,6 @@ Namespace Chilkat
                     Dim primaRiga As Boolean = True
                     While Not p.EndOfData
                         Dim campi As String() = p.ReadFields()
-                        ' A names line ending with the delimiter (as CU2024's sample of companies does) has no column
-                        ' after it: an unnamed last field is not a column.
-                        If primaRiga AndAlso HasColumnNames AndAlso campi.Length > 1 AndAlso campi(campi.Length - 1) = "" Then Array.Resize(campi, campi.Length - 1)
                         If primaRiga Then Colonne = campi.Length
                         If Not (primaRiga And HasColumnNames) Then Righe.Add(campi)
                         primaRiga = False

@@ -269,8 +269,8 @@ Public Class AziendeTests
         Using New Dialoghi(Dialoghi.ScegliFile(Giusto))
             Premi(Importa, "cmdGeneraFileEsempio_Click")
         End Using
-        File.AppendAllText(Giusto, vbCrLf & "VRDLGU85C55D704A;Verdi;Luigia;;Forlì;FC;47121;Via Emilia, 5;0543-123456;luigia@example.it;69.20.11;;;;;;;" & vbCrLf &
-                                   "00743110157;Bianchi;;BETA S.p.A.;Milano;MI;20100;Corso Como 1;02123456;;62.01.00;RSSMRA80A01H501U;01;Rossi;Mario;;RSSMRA80A01H501U;" & vbCrLf)
+        File.AppendAllText(Giusto, "VRDLGU85C55D704A;Verdi;Luigia;;Forlì;FC;47121;Via Emilia, 5;0543-123456;luigia.verdi@studio-verdi.it;69.20.11;;;;;;" & vbCrLf &
+                                   "00743110157;Bianchi;;BETA S.p.A.;Milano;MI;20100;Corso Como 1;02123456;;62.01.00;RSSMRA80A01H501U;01;Rossi;Mario;;RSSMRA80A01H501U" & vbCrLf)
         Using R As New Dialoghi(Dialoghi.ScegliFile(Errato))
             Invoca(Importa, "ImportaSostituti")
             Assert.Equal({"Controllo: Nel file sono presenti 3 colonne invece che le 17 richieste. File non conforme."}, R.Messaggi)
@@ -287,7 +287,7 @@ Public Class AziendeTests
         Dim Righe As DataTable = Membro(Lista, "DataSetAziende").Tables("Aziende")
         Assert.Equal({"00743110157|BETA SpA|CU00002|False", "VRDLGU85C55D704A|Verdi Luigia|CU00001|False"},
                      Righe.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
-        Assert.Equal("Forlì|47121|Via Emilia 5|0543123456|692011|001|True", String.Join("|", {"COMUNE", "CAP", "INDIRIZZO", "TEL_FAX", "CODICEATTIVITA", "CODICESEDE", "Persona"}.Select(
+        Assert.Equal("Forlì|47121|Via Emilia 5|0543123456|luigia.verdi@studio-verdi.it|692011|001|True", String.Join("|", {"COMUNE", "CAP", "INDIRIZZO", "TEL_FAX", "EMAIL", "CODICEATTIVITA", "CODICESEDE", "Persona"}.Select(
                      Function(c) Valore("SELECT " & c & " FROM AB_AZIENDE WHERE CodiceAz='CU00001'"))))
         Assert.Equal("RSSMRA80A01H501U|01|Rossi|Mario|RSSMRA80A01H501U|False", String.Join("|", {"RCF", "RCODICECARICA", "RCOGNOME", "RNOME", "INTCF", "Persona"}.Select(
                      Function(c) Valore("SELECT " & c & " FROM AB_AZIENDE WHERE CodiceAz='CU00002'"))))
