@@ -73,7 +73,7 @@ Partial Public Class frmImportaCSV
                     swFileOUT.Write("8CATECORIEPARTICOLARI;")
                     swFileOUT.Write("9EVENTIECCEZ;")
                     swFileOUT.Write("10CASIDIESCLUSIONE;")
-                    swFileOUT.Write("11STOTOESTERO;")
+                    swFileOUT.Write("11STATOESTERO;")
                     swFileOUT.Write("20COMUNE2023;")
                     swFileOUT.Write("21PR2023;")
                     swFileOUT.Write("22CODICECOMUNE2023;")
