@@ -381,9 +381,6 @@ Partial Class frmImportaCSV
 
                 End If
 
-                ' Any zero AU001004 is flagged here, whatever AU001001 or AU001003 hold.
-                If CDec(AU001004) = 0 Then Anomalia = True
-
                 Dim TOTALEA1054 As Decimal
                 ' For example, with 1000 in AU001004, 200 in AU001005 and 100 in AU001007,
                 ' AU001008 must be exactly 700.
