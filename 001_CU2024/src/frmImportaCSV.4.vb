@@ -384,10 +384,21 @@ Partial Public Class frmImportaCSV
                 If Trim(Dato(7)) = "" Then Anomalia = True
 
             End If
-            ' Only blocks LB0011xx to LB0014xx are checked, each only when its xx01 value is
-            ' nonzero; a zero there leaves the whole block unchecked. Block LB0010xx has no checks
-            ' here.
+            ' Blocks LB0010xx to LB0014xx are checked, each only when its xx01 value is
+            ' nonzero; a zero there leaves the whole block unchecked.
             If Dato(28) <> "2" Then
+                If LB001001 <> 0 Then
+                    If LB001002 = False And LB001003 = False Then Anomalia = True
+                    If LB001002 And LB001003 Then Anomalia = True
+                    If LB001004 And LB001021 Then Anomalia = True
+                    If LB001005 = 0 Then Anomalia = True
+                    If LB001005 > 365 Then Anomalia = True
+                    If Trim(LB001008) = "" Then Anomalia = True
+                    If Trim(LB001010) = "" Then Anomalia = True
+                    If LB001019 = 0 Then Anomalia = True
+                    If LB001020 = 0 Then Anomalia = True
+                End If
+
                 If LB001101 <> 0 Then
                     ' Exactly one of xx02 and xx03 must be set; neither or both flags the row.
                     If LB001102 = False And LB001103 = False Then Anomalia = True

@@ -281,11 +281,11 @@ Public Class ImportaCSVTests
             riga({"LB001208", ""}),
             riga({"LB001220", ""}),
             riga({"LB001201", "", "LB001205", "900"}),
-            riga({"LB001005", "900"}))
+            riga({"LB001001", "500", "LB001005", "900"}))
         ApriModello(0)
         Assert.Equal({Fine}, Importa("optQuadroL", file))
-        ' A block with no amount (xx01) is not checked; nor is the first block.
-        Assert.Equal({False, True, True, True, True, True, True, True, False, False}, Vive(Modello.dsD).Select(Function(r) CBool(r("DatoAnomalo"))))
+        ' A block with no amount (xx01) is not checked; the first block is, like the others.
+        Assert.Equal({False, True, True, True, True, True, True, True, False, True}, Vive(Modello.dsD).Select(Function(r) CBool(r("DatoAnomalo"))))
     End Sub
 
     <Fact>
