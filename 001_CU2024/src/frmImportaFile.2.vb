@@ -52,9 +52,10 @@ Partial Public Class frmImportaFile
 
         For i = 1 To 75
             ' A value longer than 16 characters arrives as several slots with the same code. The
-            ' pieces are joined in slot order, and every "+" is removed from each piece.
+            ' pieces are joined in slot order, and every "+" is removed from each piece (for EMAIL
+            ' and INTEMAIL only a leading "+" is removed).
             If Trim(Mid(Dato(i), 1, 8)) = "CT001002" Then lRs.Fields("CELLULARE").Value += Replace(Trim(Mid(Dato(i), 9, 16)), "+", "")
-            If Trim(Mid(Dato(i), 1, 8)) = "CT001003" Then lRs.Fields("EMAIL").Value += Replace(Trim(Mid(Dato(i), 9, 16)), "+", "")
+            If Trim(Mid(Dato(i), 1, 8)) = "CT001003" Then lRs.Fields("EMAIL").Value += IIf(Strings.Left(Trim(Mid(Dato(i), 9, 16)), 1) = "+", Mid(Trim(Mid(Dato(i), 9, 16)), 2), Trim(Mid(Dato(i), 9, 16)))
 
             ' "0" gives False and any other integer gives True. Text that is not a number raises
             ' an error, which the handler below deals with.
@@ -64,7 +65,7 @@ Partial Public Class frmImportaFile
             If Trim(Mid(Dato(i), 1, 8)) = "CT003001" Then lRs.Fields("INTCF").Value = Trim(Mid(Dato(i), 9, 16))
             If Trim(Mid(Dato(i), 1, 8)) = "CT003002" Then lRs.Fields("INTCODSEDEENTRATEL").Value = Trim(Mid(Dato(i), 9, 16))
             If Trim(Mid(Dato(i), 1, 8)) = "CT003003" Then lRs.Fields("INTCELLULARE").Value += Replace(Trim(Mid(Dato(i), 9, 16)), "+", "")
-            If Trim(Mid(Dato(i), 1, 8)) = "CT003004" Then lRs.Fields("INTEMAIL").Value += Replace(Trim(Mid(Dato(i), 9, 16)), "+", "")
+            If Trim(Mid(Dato(i), 1, 8)) = "CT003004" Then lRs.Fields("INTEMAIL").Value += IIf(Strings.Left(Trim(Mid(Dato(i), 9, 16)), 1) = "+", Mid(Trim(Mid(Dato(i), 9, 16)), 2), Trim(Mid(Dato(i), 9, 16)))
 
         Next i
 

@@ -37,8 +37,8 @@ Public Class TelematicoTests
         Aggiungi(basModulo.Base, "AB_FRONTESPIZIO", "CodiceAz", "CU00001", "TIPOINVIO", "0", "NG", 2, "NH", 1, "NL", 1, "CT", True, "TIPO_IMPEGNO", "1", "DATAIMPEGNO", "15/03/2024", "IMPEGNO", True,
                  "INVIATO", False, "PROTOCOLLO_SOST_ANN", "0", "PROTOCOLLO", "000000", "DATAFIRMA", "14/03/2024", "FIRMA", True, "FIRMASTINT", "", "FIRMAST", "", "EVENTIECCEZIONALI", 0, "DATACREAZIONEMOD", Date.Today)
         Dim ID As Long = Righe("SELECT ID FROM AB_FRONTESPIZIO")(0)("ID")
-        Aggiungi(basModulo.Base, "CT", "ID", ID, "CodiceAz", "CU00001", "CELLULARE", "3331234567", "EMAIL", "ricezione730@alfaservizi.it", "FISCONLINE", True, "CODSEDEENTRATEL", "",
-                 "INTCF", "", "INTCODSEDEENTRATEL", "", "INTCELLULARE", "", "INTEMAIL", "", "FIRMASOSTITUTO", True)
+        Aggiungi(basModulo.Base, "CT", "ID", ID, "CodiceAz", "CU00001", "CELLULARE", "3331234567", "EMAIL", "ricezione+730@alfaservizi.it", "FISCONLINE", True, "CODSEDEENTRATEL", "",
+                 "INTCF", "", "INTCODSEDEENTRATEL", "", "INTCELLULARE", "", "INTEMAIL", "studio+cu@alfaservizi.it", "FIRMASOSTITUTO", True)
         Aggiungi(basModulo.Base, "D", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "COGNOME", "VERDI", "NOME", "LUIGI", "SESSO", "M", "DATANASCITA", "15/03/1985",
                  "COMUNENASCITA", "SAN GIOVANNI IN PERSICETO", "PRNASCITA", "BO", "EVENTIECCEZ", "0", "COMUNE2024", "MILANO", "PR2024", "MI", "CODICECOMUNE2024", "F205",
                  "QUADROG", True, "QUADROH", True, "NMODULIG", 2, "NMODULIH", 1, "NMODULIL", 0, "TIPOINVIO", "0")
