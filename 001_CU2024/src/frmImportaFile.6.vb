@@ -39,6 +39,8 @@ Partial Public Class frmImportaFile
 
         ' iProgressivo holds the next free PROGRESSIVO in the target company.
         Dim iProgressivo As Long
+        ' Set by the handler below when any step fails.
+        Dim bErrore As Boolean = False
 
         ' Starting at 1 means a target with no D rows, or only rows whose PROGRESSIVO is Null,
         ' gets numbers from 1 upwards.
@@ -846,20 +848,19 @@ Partial Public Class frmImportaFile
                 Rs7.Fields("DB001631").Value = Rs8.Fields("DB001631").Value
                 Rs7.Fields("DB001632").Value = Rs8.Fields("DB001632").Value
 
-                Rs7.Fields("DB001651").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001652").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001653").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001654").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001655").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001656").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001657").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001658").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001659").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001660").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001661").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001662").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001663").Value = Rs8.Fields("DB001632").Value
-                Rs7.Fields("DB001663").Value = Rs8.Fields("DB001632").Value
+                Rs7.Fields("DB001651").Value = Rs8.Fields("DB001651").Value
+                Rs7.Fields("DB001652").Value = Rs8.Fields("DB001652").Value
+                Rs7.Fields("DB001653").Value = Rs8.Fields("DB001653").Value
+                Rs7.Fields("DB001654").Value = Rs8.Fields("DB001654").Value
+                Rs7.Fields("DB001655").Value = Rs8.Fields("DB001655").Value
+                Rs7.Fields("DB001656").Value = Rs8.Fields("DB001656").Value
+                Rs7.Fields("DB001657").Value = Rs8.Fields("DB001657").Value
+                Rs7.Fields("DB001658").Value = Rs8.Fields("DB001658").Value
+                Rs7.Fields("DB001659").Value = Rs8.Fields("DB001659").Value
+                Rs7.Fields("DB001660").Value = Rs8.Fields("DB001660").Value
+                Rs7.Fields("DB001661").Value = Rs8.Fields("DB001661").Value
+                Rs7.Fields("DB001662").Value = Rs8.Fields("DB001662").Value
+                Rs7.Fields("DB001663").Value = Rs8.Fields("DB001663").Value
 
                 Rs7.Fields("DB001681").Value = Rs8.Fields("DB001681").Value
                 Rs7.Fields("DB001682").Value = Rs8.Fields("DB001682").Value
@@ -1376,13 +1377,15 @@ Partial Public Class frmImportaFile
 
 
         ' The source rows are removed only after every table has been read and copied; calling
-        ' this before the loop would leave nothing to copy. Because the handler can resume, this
-        ' line is also reached after failed steps whenever GestioneERRORE returns anything other
-        ' than "N".
-        EliminaModelloImportato(IDcom)
+        ' this before the loop would leave nothing to copy. When any step has failed, the source
+        ' rows are kept.
+        If Not bErrore Then
+            EliminaModelloImportato(IDcom)
+        End If
         ' Keeps the normal path from falling through into the error handler.
         Exit Sub
 errori:
+        bErrore = True
         ' GestioneERRORE decides how to go on. Any result other than "N" resumes; "N" reaches End,
         ' which stops the whole application at once without closing the recordsets. The label
         ' passed is the form caption followed by the method name.

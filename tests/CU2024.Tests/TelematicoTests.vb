@@ -46,7 +46,7 @@ Public Class TelematicoTests
                  "COMUNENASCITA", "TORINO", "PRNASCITA", "TO", "EVENTIECCEZ", "0", "COMUNE2023", "TORINO", "PR2023", "TO", "CODICECOMUNE2023", "L219",
                  "QUADROL", True, "NMODULIG", 0, "NMODULIH", 0, "NMODULIL", 1, "TIPOINVIO", "0")
         Aggiungi(basModulo.Base, "G1", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DB001001", 25000.5D, "DB001008", "01/02/2024", "DB001010", True, "DB001011", 365)
-        Aggiungi(basModulo.Base, "G2", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DB001470", 1200.25D, "DB001472", True, "DB001473", "AB12")
+        Aggiungi(basModulo.Base, "G2", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DB001470", 1200.25D, "DB001472", True, "DB001473", "AB12", "DB001651", 310.5D)
         Aggiungi(basModulo.Base, "G3", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DC001078", "REDDITI ESENTI DA PENSIONE ESTERA", "DN001001", "AA")
         Aggiungi(basModulo.Base, "G4", "ID", ID, "CodiceAz", "CU00001", "PROGRESSIVO", 1, "CF", CFPercipiente1, "MODULO", 1, "DC001053", 80.4D, "DC001059", True)
         ' The second G module has 100 amounts set, more than one record holds.
@@ -189,6 +189,12 @@ Public Class TelematicoTests
         Next
         Confronta(HSorgente.Single(), Righe("SELECT * FROM H").Single(), "ID")
         Confronta(LSorgente.Single(), Righe("SELECT * FROM L").Single(), "ID")
+
+        ' The same file again is merged into that model, each payee under a new progressive.
+        Form = New frmImportaFile
+        Invoca(Form, "ImportaFile", Files(0))
+        Form.Dispose()
+        Confronta(GSorgente(1).Single(), Righe("SELECT * FROM G2 ORDER BY PROGRESSIVO").Last(), "ID", "PROGRESSIVO")
         basModulo.Base.Close()
     End Sub
 
