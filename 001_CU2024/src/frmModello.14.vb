@@ -601,6 +601,11 @@ Errori:
         System.Windows.Forms.Cursor.Current = Cursors.Default
         Me.Enabled = True
         If GestioneERRORE(Err.Number, Err.Description, Me.Text & " - ImportQuadroH_Da_Abaco", False) <> "N" Then Resume Next
+        If rsMovRA IsNot Nothing AndAlso rsMovRA.State <> ObjectStateEnum.adStateClosed Then rsMovRA.Close()
+        If rsAnaPerFis IsNot Nothing AndAlso rsAnaPerFis.State <> ObjectStateEnum.adStateClosed Then rsAnaPerFis.Close()
+        If rsAnagrafiche IsNot Nothing AndAlso rsAnagrafiche.State <> ObjectStateEnum.adStateClosed Then rsAnagrafiche.Close()
+        If rsSoggetto IsNot Nothing AndAlso rsSoggetto.State <> ObjectStateEnum.adStateClosed Then rsSoggetto.Close()
+        If BaseAbaco IsNot Nothing AndAlso BaseAbaco.State <> ObjectStateEnum.adStateClosed Then BaseAbaco.Close()
 
     End Sub
 
