@@ -84,6 +84,7 @@ Partial Public Class frmModello
             ' An ID that no longer matches any row falls back to adding a new header row.
             If rs.EOF Then
                 rs.AddNew()
+                lblID.Text = "0"
             End If
 
         End If
