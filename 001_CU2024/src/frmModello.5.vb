@@ -418,7 +418,12 @@ errHandler:
         ' Only the first selected row is edited, even when several are selected.
         Dim row As DataRowView = GridViewPercipienti.GetRow(selectedRowHandles(0))
 
-        RiempiDati(row)
+        Try
+            RiempiDati(row)
+        Catch ex As Exception
+            GestioneERRORE(Err.Number, ex.Message, Me.Text & " - RiempiDati", False)
+            Exit Sub
+        End Try
 
         TimerAutoSalvataggio.Enabled = True
 

@@ -12,7 +12,12 @@ Partial Public Class frmModello
 
         ' Only the first selected row is opened.
         Dim m_PrimarySelectRow As DataRowView = GridViewPercipienti.GetRow(Sel(0))
-        RiempiDati(m_PrimarySelectRow)
+        Try
+            RiempiDati(m_PrimarySelectRow)
+        Catch ex As Exception
+            GestioneERRORE(Err.Number, ex.Message, Me.Text & " - RiempiDati", False)
+            Exit Sub
+        End Try
         TimerAutoSalvataggio.Enabled = True
 
         ' The CUAperta setting stays "Si" only while the modal frmCU is open. ShowDialog blocks,
@@ -21,6 +26,7 @@ Partial Public Class frmModello
         Dim CU As New frmCU
         CU.Rigo(True, QH, QG, QL, NPROG, TipoModello)
         CU.ShowDialog()
+        CU.Dispose()
         SaveSetting("CU2024", "Run", "CUAperta", "")
 
     End Sub
@@ -236,8 +242,8 @@ gesError:
     ''' <summary>
     ''' Clears Dato, then loads it from the row. Null PROGRESSIVO becomes 0. The protocols, merger
     ''' fields and FLAGCONFERMA get defaults when null; other columns are copied as they are. Any
-    ''' exception is swallowed, which leaves Dato partly filled and NPROG, QH, QG and QL as they
-    ''' were.
+    ''' exception is passed to the caller, which leaves Dato partly filled and NPROG, QH, QG and QL
+    ''' as they were.
     ''' </summary>
     Private Sub RiempiDati(ByVal Riga As DataRowView)
         Try
@@ -298,7 +304,8 @@ gesError:
             QL = Dato(35)
 
         Catch ex As Exception
-            'Esci senza fare null        21/06/2016
+            'Rilancia al chiamante        21/06/2016
+            Throw
         End Try
     End Sub
 
