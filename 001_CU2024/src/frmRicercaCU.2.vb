@@ -20,6 +20,7 @@ Partial Public Class frmRicercaCU
 
         Dim n_mod As Long = 0
         Dim n_id As Long = 0
+        Dim r, rh, rl, rg1, RG2, RG3, RG4 As ADODB.Recordset
 
         ' The wait cursor and the disabled form keep the user from confirming again while the
         ' copy runs. Both are undone on the normal exit and on the error path.
@@ -48,7 +49,7 @@ Partial Public Class frmRicercaCU
                         n_mod = 0
                     End If
                     '-----QUADRO D----
-                    Dim r As New ADODB.Recordset
+                    r = New ADODB.Recordset
                     ' The source is read by the archived key (ID, PROGRESSIVO), while the copy
                     ' is filed under n_modulo. The two must not be confused. For the example
                     ' above the text is "SELECT * FROM D WHERE ID=7 AND PROGRESSIVO=3". A null
@@ -123,7 +124,7 @@ Partial Public Class frmRicercaCU
                         ' first.
                         row.EndEdit()
                         '-------QUADRO H-----------
-                        Dim rh As New ADODB.Recordset
+                        rh = New ADODB.Recordset
                         ' The sections are read with the archived key, not n_modulo, because
                         ' the new progressive exists only in frmModello.
                         rh.Open("SELECT * FROM H WHERE ID=" & n_id & " AND PROGRESSIVO=" & n_mod & "", basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
@@ -212,7 +213,7 @@ Partial Public Class frmRicercaCU
                         ' r and one section recordset are open at a time.
                         rh.Close()
                         '-------QUADRO L-----------
-                        Dim rl As New ADODB.Recordset
+                        rl = New ADODB.Recordset
                         rl.Open("SELECT * FROM L WHERE ID=" & n_id & " AND PROGRESSIVO=" & n_mod & "", basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
                         ' Same pattern as H: one CreaRecordL call per archived L row, each
@@ -331,7 +332,7 @@ Partial Public Class frmRicercaCU
                         Loop
                         rl.Close()
                         '----------QUADRO G1---
-                        Dim rg1 As New ADODB.Recordset
+                        rg1 = New ADODB.Recordset
                         rg1.Open("SELECT * FROM G1 WHERE ID=" & n_id & " AND PROGRESSIVO=" & n_mod & "", basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
                         ' One CreaRecordG1 call per archived G1 row. Every field listed must
@@ -545,7 +546,7 @@ Partial Public Class frmRicercaCU
                         Loop
                         rg1.Close()
                         '-------QUADRO G2-----------
-                        Dim RG2 As New ADODB.Recordset
+                        RG2 = New ADODB.Recordset
                         RG2.Open("SELECT * FROM G2 WHERE ID=" & n_id & " AND PROGRESSIVO=" & n_mod & "", basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
                         ' G2 also fills some DC fields. The set of fields is tied to the G2
@@ -801,7 +802,7 @@ Partial Public Class frmRicercaCU
                         Loop
                         RG2.Close()
                         '-------QUADRO G3-----------
-                        Dim RG3 As New ADODB.Recordset
+                        RG3 = New ADODB.Recordset
                         RG3.Open("SELECT * FROM G3 WHERE ID=" & n_id & " AND PROGRESSIVO=" & n_mod & "", basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
                         ' G3 mixes DC, DB, DF and DN fields and ANNOTAZIONI. Each one must
@@ -1058,7 +1059,7 @@ Partial Public Class frmRicercaCU
                         Loop
                         RG3.Close()
                         '-------QUADRO G4-----------
-                        Dim RG4 As New ADODB.Recordset
+                        RG4 = New ADODB.Recordset
                         RG4.Open("SELECT * FROM G4 WHERE ID=" & n_id & " AND PROGRESSIVO=" & n_mod & "", basModulo.Base, ADODB.CursorTypeEnum.adOpenKeyset, ADODB.LockTypeEnum.adLockReadOnly)
 
                         ' G4 is the last section copied. An error in any earlier section with
@@ -1120,6 +1121,17 @@ Errore:
         ' ends here with the search form left open. Rows already added to frmModello for
         ' earlier certificates stay there.
         If GestioneERRORE(Err.Number, Err.Description, Me.Text & " - cmdOk_Click", False) <> "N" Then Resume Next
+        ChiudiRecordset(r)
+        ChiudiRecordset(rh)
+        ChiudiRecordset(rl)
+        ChiudiRecordset(rg1)
+        ChiudiRecordset(RG2)
+        ChiudiRecordset(RG3)
+        ChiudiRecordset(RG4)
+    End Sub
+
+    Private Sub ChiudiRecordset(rs As ADODB.Recordset)
+        If rs IsNot Nothing AndAlso (rs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then rs.Close()
     End Sub
 
 End Class
