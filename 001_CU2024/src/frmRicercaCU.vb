@@ -48,6 +48,7 @@ Partial Public Class frmRicercaCU
             Rec.Close()
             Rec1.MoveNext()
         End While
+        Rec1.Close()
 
         Cursor.Current = Cursors.Default
         Me.Enabled = True
