@@ -28,6 +28,7 @@ Public Class frmSceltaModello
         End If
 
 
+        If Not Rs Is Nothing AndAlso Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
         Exit Sub
 
 errGestione:
@@ -35,6 +36,7 @@ errGestione:
         If GestioneERRORE(Err.Number, Err.Description, Me.Text & " SceltaModello", False) <> "N" Then
             Resume Next
         End If
+        If Not Rs Is Nothing AndAlso Rs.State <> ObjectStateEnum.adStateClosed Then Rs.Close()
         Exit Sub
 
     End Sub
