@@ -73,9 +73,8 @@ Partial Public Class clsStampaModelloOrdinario
         'PIANO E MODULE
         'N°VARI 
         Dato(76) = FormattaADestra(Dato(76), 11, 2)
-        ' Only these amounts are right-aligned before drawing. Dato(77) to Dato(80) are printed as
-        ' received.
-        For n As Integer = 81 To 84
+        ' Only these amounts are right-aligned before drawing.
+        For n As Integer = 77 To 84
             Dato(n) = FormattaADestra(Dato(n), 11, 2)
         Next
         Dato(86) = FormattaADestra(Dato(86), 11, 2)
@@ -285,6 +284,9 @@ Partial Public Class clsStampaModelloOrdinario
         '----------------
         G.AddToPageForeground(Pagina)
         SalvaFile(Pdfp)
+        G.Dispose()
+        MiaFont.Dispose()
+        Pdfp.Dispose()
     End Sub
 
 End Class
