@@ -22,16 +22,16 @@ Partial Public Class clsStampaModelloOrdinario
 		' Dato must reach at least index 873, or an IndexOutOfRangeException stops the page. Dato
 		' is changed in place by the blanking and formatting, so the caller's array holds the
 		' printed strings afterwards.
-		Dim dpdNuovo As New PdfDocumentProcessor
+		Using dpdNuovo As New PdfDocumentProcessor
 		dpdNuovo.LoadDocument(PathModelli & "\11.pdf")
-		Dim gNuovo As PdfGraphics = dpdNuovo.CreateGraphics
+		Using gNuovo As PdfGraphics = dpdNuovo.CreateGraphics
 		Dim mypages As IList(Of PdfPage) = dpdNuovo.Document.Pages
 		' Everything is drawn on the last page of the template.
 		Dim pNuovo As PdfPage = mypages(mypages.Count - 1)
 		Dim brush As SolidBrush = Brushes.Black
 		' A fixed-width font is what lets the padded strings from FormattaADestra line up at the
 		' right edge of each box. A proportional font would shift digits between rows.
-		Dim font As New Font("Lucida Console", 8, FontStyle.Regular)
+		Using font As New Font("Lucida Console", 8, FontStyle.Regular)
 
 		Dim p1 As New PointF
 		Dim p2min As New PointF
@@ -578,6 +578,9 @@ Partial Public Class clsStampaModelloOrdinario
 		' The page is saved only after the graphics have been added. Moving this earlier would
 		' save a blank template.
 		SalvaFile(dpdNuovo)
+		End Using
+		End Using
+		End Using
 	End Sub
 
 End Class
