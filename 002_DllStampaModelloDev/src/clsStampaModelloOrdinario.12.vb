@@ -29,6 +29,7 @@ Partial Public Class clsStampaModelloOrdinario
 
         doc = New DevExpress.Pdf.PdfDocumentProcessor
         'Procedo a caricare il documento con una delle DLL di DevExpress
+        Try
         doc.LoadDocument(PathModelli & "\12.pdf")
 
         'Creo gli allogiamenti necessari per poterci scrivere sopra
@@ -399,6 +400,11 @@ Partial Public Class clsStampaModelloOrdinario
         ' All DrawString calls must come before the page foreground is added just above, and
         ' before this save. Text drawn later would not reach the saved file.
         SalvaFile(doc)
+        Finally
+            If gr IsNot Nothing Then gr.Dispose()
+            If aFont IsNot Nothing Then aFont.Dispose()
+            doc.Dispose()
+        End Try
 
 
     End Sub
@@ -421,6 +427,7 @@ Partial Public Class clsStampaModelloOrdinario
 
         doc = New DevExpress.Pdf.PdfDocumentProcessor
         'Procedo a caricare il documento con una delle DLL di DevExpress
+        Try
         doc.LoadDocument(PathModelli & "\13.pdf")
         'Creo gli allogiamenti necessari per poterci scrivere sopra
         gr = doc.CreateGraphics()
@@ -685,6 +692,11 @@ Partial Public Class clsStampaModelloOrdinario
         ' Aggiungo la pagina al documento
         gr.AddToPageForeground(lastPage)
         SalvaFile(doc)
+        Finally
+            If gr IsNot Nothing Then gr.Dispose()
+            If aFont IsNot Nothing Then aFont.Dispose()
+            doc.Dispose()
+        End Try
 
     End Sub
 
