@@ -25,8 +25,11 @@ Partial Public Class clsStampaModelloOrdinario
 
 
         Dim pdfProcessor As New DevExpress.Pdf.PdfDocumentProcessor
+        Dim graphics As PdfGraphics = Nothing
+        Dim fontC As Font = Nothing
+        Try
         pdfProcessor.LoadDocument(PathModelli & "\14.pdf")
-        Dim graphics As PdfGraphics = pdfProcessor.CreateGraphics
+        graphics = pdfProcessor.CreateGraphics
         ' Only the last page of the template is written to. A template with several pages gets
         ' nothing on the earlier ones, and a template with no pages makes the index -1 and throws.
         Dim page = pdfProcessor.Document.Pages(pdfProcessor.Document.Pages.Count - 1)
@@ -34,7 +37,7 @@ Partial Public Class clsStampaModelloOrdinario
         ' Lucida Console is monospaced, so each padded character takes the same width. This is
         ' what lets the padded amounts line up at the right edge of their boxes. A proportional
         ' font would make them drift.
-        Dim fontC As New Font("Lucida Console", 8, FontStyle.Regular)
+        fontC = New Font("Lucida Console", 8, FontStyle.Regular)
         Dim PaPointOrigine As New PointF
         Dim Pa As New PointF
 
@@ -443,6 +446,11 @@ Partial Public Class clsStampaModelloOrdinario
         ' Saving happens after the foreground is added, so the saved file includes everything
         ' drawn above.
         Me.SalvaFile(pdfProcessor)
+        Finally
+            If fontC IsNot Nothing Then fontC.Dispose()
+            If graphics IsNot Nothing Then graphics.Dispose()
+            pdfProcessor.Dispose()
+        End Try
 
     End Sub
 End Class
