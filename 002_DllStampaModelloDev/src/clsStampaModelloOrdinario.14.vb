@@ -20,8 +20,11 @@ Partial Public Class clsStampaModelloOrdinario
         Dim M2 As String = ""
         Dim Pagina As Integer = 0
         Dim pdfProcessor As New DevExpress.Pdf.PdfDocumentProcessor
+        Dim gr As PdfGraphics = Nothing
+        Dim NFont As Font = Nothing
+        Try
         pdfProcessor.LoadDocument(PathModelli & "\15.pdf")
-        Dim gr As PdfGraphics = pdfProcessor.CreateGraphics()
+        gr = pdfProcessor.CreateGraphics()
         Dim pp As IList(Of PdfPage) = pdfProcessor.Document.Pages
         ' Only the last page of the template is written to. A template with no pages fails here
         ' with a negative index.
@@ -29,7 +32,7 @@ Partial Public Class clsStampaModelloOrdinario
         Dim NBrush As SolidBrush = System.Drawing.Brushes.Black
         ' Lucida Console is monospaced, so the width of a printed value depends only on its number
         ' of characters.
-        Dim NFont As Font = New Drawing.Font("Lucida Console", 8, FontStyle.Regular)
+        NFont = New Drawing.Font("Lucida Console", 8, FontStyle.Regular)
         Dim rect, rect2 As PointF
         rect = New Point(128, 27)
         ' Every hard-coded point goes through ConvertCoordinates with the same 96, 96 arguments on
@@ -58,8 +61,8 @@ Partial Public Class clsStampaModelloOrdinario
         End If
         ' Only the exact string "0" is blanked, so values such as "0,00" or " 0" are printed as
         ' given. The yes/no indexes are skipped here so that DaBooleanAX still gets their original
-        ' value rather than an already blanked one. The loop stops at 419.
-        For i = 1 To 419
+        ' value rather than an already blanked one. The loop stops at 421.
+        For i = 1 To 421
             Select Case i
             Case 2, 3, 21, 102, 103, 121, 202, 203, 221, 302, 303, 321, 402, 403, 421
             Case Else
@@ -409,5 +412,10 @@ Partial Public Class clsStampaModelloOrdinario
         ' DrawString and come before SalvaFile, or the saved document lacks the values.
         gr.AddToPageForeground(p)
         SalvaFile(pdfProcessor)
+        Finally
+            If NFont IsNot Nothing Then NFont.Dispose()
+            If gr IsNot Nothing Then gr.Dispose()
+            pdfProcessor.Dispose()
+        End Try
     End Sub
 End Class
