@@ -165,6 +165,9 @@ Partial Public Class clsStampaModelloOrdinario
                     Call CreaFoglio13(Mod_CU_Quadr_Q, "1", "1", "XXX")
                     Call CreaFoglio14(Mod_CU_Quadr_LC, "1", "1", "XXX")
                     Call CreaFoglio15(Mod_CU_Quadr_R, "1", "1", "XXX")
+                    Base.Close()
+                    Base = Nothing
+                    Cursor.Current = Cursors.Default
                     Exit Function
                 End If
             End If
@@ -379,6 +382,9 @@ Partial Public Class clsStampaModelloOrdinario
                 ADT(11) = COD_SEDE
                 ADT(12) = CFZSOSTSUBEN
                 ADT(13) = rsADT.Fields("CF").Value
+                For contatore = 1 To 16
+                    CFSPEZZATO(contatore) = ""
+                Next contatore
                 If Len(rsADT.Fields("CF").Value) > 0 Then
                     For contatore = 1 To Len(rsADT.Fields("CF").Value)
                         CFSPEZZATO(contatore) = Mid(rsADT.Fields("CF").Value, contatore, 1)
@@ -987,7 +993,7 @@ Partial Public Class clsStampaModelloOrdinario
                         Next
                         Call CreaFoglio11(Mod_CU_Quadr_RU_F2_F7, br.Fields("PROGRESSIVO").Value, br.Fields("MODULO").Value, rsADT.Fields("CF").Value)
 
-                        Call SvuotaCampi(Mod_CU_Quadr_ED, 1, ID.Length)
+                        Call SvuotaCampi(Mod_CU_Quadr_ED, 1, Mod_CU_Quadr_ED.Length)
                         ' Box 875 and the later A/B pairs follow the same hyphen join. Boxes 918
                         ' and 919 are never read.
                         Mod_CU_Quadr_ED(874) = br_3.Fields("DF001874").Value
@@ -1009,7 +1015,7 @@ Partial Public Class clsStampaModelloOrdinario
                         Mod_CU_Quadr_ED(920) = br_3.Fields("DF001920").Value
                         Call CreaFoglio12(Mod_CU_Quadr_ED, br.Fields("PROGRESSIVO").Value, br.Fields("MODULO").Value, rsADT.Fields("CF").Value)
 
-                        Call SvuotaCampi(Mod_CU_Quadr_Q, 0, Mod_CU_Quadr_RU_F2_F7.Length)
+                        Call SvuotaCampi(Mod_CU_Quadr_Q, 0, Mod_CU_Quadr_Q.Length)
                         'CASELLA DA 1 A 53
                         Dim contatore_casella As Integer
                         contatore_casella = 1
@@ -1350,11 +1356,23 @@ Partial Public Class clsStampaModelloOrdinario
 DichErr:
 
         ' When GestioneERRORE answers anything other than "N", execution resumes at the statement
-        ' after the one that failed. "N" stops the run, and IniziaStampa keeps whatever value it
-        ' had at that point.
+        ' after the one that failed. "N" stops the run, closes the open recordsets and the
+        ' connection, and IniziaStampa returns False.
         If basGestioneErrore.GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - Compare", False) <> "N" Then Resume Next
+        Call ChiudiRecordset(br_4)
+        Call ChiudiRecordset(br_3)
+        Call ChiudiRecordset(br_2)
+        Call ChiudiRecordset(br)
+        Call ChiudiRecordset(rsADT)
+        If Base IsNot Nothing AndAlso Base.State <> ADODB.ObjectStateEnum.adStateClosed Then Base.Close()
+        Base = Nothing
+        IniziaStampa = False
         Cursor.Current = Cursors.Default
     End Function
+
+    Private Shared Sub ChiudiRecordset(ByVal rs As ADODB.Recordset)
+        If rs IsNot Nothing AndAlso rs.State <> ADODB.ObjectStateEnum.adStateClosed Then rs.Close()
+    End Sub
 
     ''' <summary>
     ''' Wraps a column name in square brackets for SQL, doubling any "]" inside it so the name
