@@ -156,6 +156,9 @@ Errore:
         Dim Processor As PdfDocumentProcessor = New PdfDocumentProcessor()
         Dim Xf As Integer
         Dim i As Int16
+        Dim Grafica As PdfGraphics = Nothing
+        Dim Carattere As Font = Nothing
+        Try
 
         ' With an empty Dato(4) no page is built or appended at all.
         If Len(Dato(4)) = 0 Then
@@ -163,13 +166,13 @@ Errore:
         End If
 
         Processor.LoadDocument(PathModelli & "\1.pdf")
-        Dim Grafica As PdfGraphics = Processor.CreateGraphics()
+        Grafica = Processor.CreateGraphics()
         Dim allPages As IList(Of PdfPage) = Processor.Document.Pages
         ' Drawing targets the last page of the template, whatever the variable name says.
         Dim firstPage As PdfPage = allPages(allPages.Count - 1)
 
         Dim textBrush As SolidBrush = Brushes.Black
-        Dim Carattere = New Font("Lucida Console", 8, FontStyle.Regular)
+        Carattere = New Font("Lucida Console", 8, FontStyle.Regular)
         Dim Punto As PointF = New PointF
         Dim PointFP As PointF = New PointF
 
@@ -302,6 +305,11 @@ Errore:
         Grafica.AddToPageForeground(firstPage)
 
         SalvaFile(Processor)
+        Finally
+            If Carattere IsNot Nothing Then Carattere.Dispose()
+            If Grafica IsNot Nothing Then Grafica.Dispose()
+            Processor.Dispose()
+        End Try
 
 
     End Sub
@@ -382,6 +390,9 @@ Errore:
         Grafica.AddToPageForeground(firstPage)
 
         SalvaFile(Processor)
+        Carattere.Dispose()
+        Grafica.Dispose()
+        Processor.Dispose()
 
 
     End Sub
@@ -593,6 +604,9 @@ Errore:
         Grafica.AddToPageForeground(firstPage)
 
         SalvaFile(Processor)
+        Carattere.Dispose()
+        Grafica.Dispose()
+        Processor.Dispose()
 
 
     End Sub
