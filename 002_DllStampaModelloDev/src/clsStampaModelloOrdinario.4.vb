@@ -538,6 +538,8 @@ Partial Public Class clsStampaModelloOrdinario
         'CREO IL FILE DI OUTPUT*********************************************************************
         graphics.AddToPageForeground(firstPage)
         Call SalvaFile(documentProcessor)
+        graphics.Dispose()
+        f.Dispose()
 
     End Sub
 End Class
