@@ -16,7 +16,7 @@ Partial Public Class clsStampaModelloOrdinario
     ''' </summary>
     Sub CreaFoglio5(ByVal Dato() As String, ByVal PROGRESSIVO As String, ByVal MODULO As String, ByVal CF As String)
 
-        Dim processor As New PdfDocumentProcessor()
+        Using processor As New PdfDocumentProcessor()
         ' The template file name is fixed as 5.pdf and is joined to PathModelli with a backslash.
         ' PathModelli must point to the folder that holds the page templates.
         processor.LoadDocument(PathModelli & "\5.pdf")
@@ -25,7 +25,7 @@ Partial Public Class clsStampaModelloOrdinario
         Dim Pixel1 As String = ""
         Dim Pixel2 As String = ""
 
-        Dim graphics As PdfGraphics = processor.CreateGraphics()
+        Using graphics As PdfGraphics = processor.CreateGraphics()
         Dim pages As IList(Of PdfPage) = processor.Document.Pages
         ' Text goes on the last page of the template. If 5.pdf ever has more pages, only the last
         ' one is filled. A template with no pages makes the index -1 and the call fails.
@@ -34,7 +34,7 @@ Partial Public Class clsStampaModelloOrdinario
         ' Lucida Console is fixed-pitch, so strings padded to the same length end at the same x.
         ' That is what keeps the right-aligned amounts lined up under each other; a proportional
         ' font would break the alignment.
-        Dim Font As Font = New Font("Lucida Console", 8, FontStyle.Regular)
+        Using Font As Font = New Font("Lucida Console", 8, FontStyle.Regular)
 
         Dim PointF As New PointF
         Dim ConvertPoint As New PointF
@@ -561,7 +561,7 @@ Partial Public Class clsStampaModelloOrdinario
 
         PointF = New PointF(399, Incremento)
         ConvertPoint = ConvertCoordinates(PointF, lastPage, 96, 96)
-        graphics.DrawString(Dato(403), Font, brush, ConvertPoint)
+        graphics.DrawString(Dato(401), Font, brush, ConvertPoint)
 
         ' Text drawn through graphics reaches the page only with this call. It has to come before
         ' SalvaFile, or the saved page keeps the blank template.
@@ -569,6 +569,10 @@ Partial Public Class clsStampaModelloOrdinario
 
         ' Runs only after the text has been added to the page foreground.
         SalvaFile(processor)
+
+        End Using
+        End Using
+        End Using
 
     End Sub
 
