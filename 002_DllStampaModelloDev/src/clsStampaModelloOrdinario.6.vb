@@ -13,9 +13,9 @@ Partial Public Class clsStampaModelloOrdinario
         Dim i As Integer
         Dim Quadra As String = ""
         Dim Ottavo As String = ""
-        Dim processor As New PdfDocumentProcessor()
+        Using processor As New PdfDocumentProcessor()
         processor.LoadDocument(PathModelli & "\6.pdf")
-        Dim export As PdfGraphics = processor.CreateGraphics()
+        Using export As PdfGraphics = processor.CreateGraphics()
         Dim Pagine As IList(Of PdfPage) = processor.Document.Pages
         ' Text is drawn on the last page of the template. A template with no pages would make the
         ' index -1.
@@ -24,7 +24,7 @@ Partial Public Class clsStampaModelloOrdinario
         ' Lucida Console is monospaced. A value padded to a fixed number of characters therefore
         ' always has the same printed width, which lets the fixed x positions below line up
         ' right-aligned amounts.
-        Dim FontEdit As Font = New Font("Lucida Console", 8, System.Drawing.FontStyle.Regular)
+        Using FontEdit As Font = New Font("Lucida Console", 8, System.Drawing.FontStyle.Regular)
 
         Dim p1 As System.Drawing.PointF = New System.Drawing.PointF()
 
@@ -470,5 +470,8 @@ Partial Public Class clsStampaModelloOrdinario
 
 
         SalvaFile(processor)
+        End Using
+        End Using
+        End Using
     End Sub
 End Class
