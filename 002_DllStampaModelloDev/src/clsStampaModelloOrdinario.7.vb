@@ -534,6 +534,9 @@ Partial Public Class clsStampaModelloOrdinario
         ' Saving comes last, after all the drawn fields are on the page.
         SalvaFile(PdfProcessor)
 
+        graphics.Dispose()
+        myFont.Dispose()
+
     End Sub
 
 
