@@ -29,6 +29,7 @@ Partial Public Class clsStampaModelloOrdinario
 
         ' 4 STAMPA IL TEMPORANEO
         graphics = processor.CreateGraphics()
+        Try
         Dim pagine As IList(Of PdfPage) = processor.Document.Pages
         ' Only the last page of the template receives the text; a template with extra pages would
         ' leave the earlier ones untouched.
@@ -626,6 +627,10 @@ Partial Public Class clsStampaModelloOrdinario
         ' Anything drawn after that call would not be in the saved document.
         SalvaFile(processor)
 
+        Finally
+            graphics.Dispose()
+            myFont.Dispose()
+        End Try
 
     End Sub
 
