@@ -16,9 +16,9 @@ Partial Public Class clsStampaModelloOrdinario
         Dim modulo1 As String = ""
         Dim modulo2 As String = ""
         Dim i, i2 As Short
-        Dim p As New PdfDocumentProcessor
+        Using p As New PdfDocumentProcessor
         p.LoadDocument(PathModelli & "\9.pdf")
-        Dim g As PdfGraphics = p.CreateGraphics()
+        Using g As PdfGraphics = p.CreateGraphics()
         Dim Pages As IList(Of PdfPage) = p.Document.Pages
         ' Everything is drawn on the template's last page, so the 9.pdf template is expected to
         ' hold this form as its final page.
@@ -26,7 +26,7 @@ Partial Public Class clsStampaModelloOrdinario
         Dim b As SolidBrush = Brushes.Black
         ' Lucida Console is fixed-width, so the padding from FormattaADestra and the 14-unit box
         ' spacing line up. A proportional font would break the right alignment.
-        Dim font As New Font("Lucida Console", 8, FontStyle.Regular)
+        Using font As New Font("Lucida Console", 8, FontStyle.Regular)
         Dim nuovo As New PointF
         Dim new2 As New PointF
 
@@ -454,5 +454,8 @@ Partial Public Class clsStampaModelloOrdinario
         ' the saved file has no text.
         g.AddToPageForeground(Page)
         SalvaFile(p)
+        End Using
+        End Using
+        End Using
     End Sub
 End Class
