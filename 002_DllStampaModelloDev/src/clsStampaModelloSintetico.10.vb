@@ -13,8 +13,11 @@ Partial Public Class clsStampaModelloSintetico
         ' Fills sheet 8 on the last page of the template. Dato must reach at least index 138. The
         ' fields read are 1 to 39 (with gaps), 101 to 108 and 131 to 138.
         Dim pdfProcessor As New PdfDocumentProcessor()
+        Dim g As PdfGraphics = Nothing
+        Dim font As Font = Nothing
+        Try
         pdfProcessor.LoadDocument(PathModelli + "\8.pdf")
-        Dim g As PdfGraphics = pdfProcessor.CreateGraphics()
+        g = pdfProcessor.CreateGraphics()
         Dim pages As IList(Of PdfPage) = pdfProcessor.Document.Pages
         ' All text goes on the last page of the template. A template with no pages gives index -1,
         ' and the lookup fails.
@@ -24,7 +27,7 @@ Partial Public Class clsStampaModelloSintetico
         Dim br As SolidBrush = DirectCast(Brushes.Black, SolidBrush)
         ' Lucida Console is fixed-width, so a field's drawn width depends only on its character
         ' count. A proportional font would shift where the longer strings end.
-        Dim font As New Font("Lucida Console", 8, FontStyle.Regular)
+        font = New Font("Lucida Console", 8, FontStyle.Regular)
         Dim pScpvs As New PointF
         Dim pScpvp As New PointF
         Dim ImportoA As String
@@ -233,6 +236,11 @@ Partial Public Class clsStampaModelloSintetico
         ' Saving must follow AddToPageForeground, or the saved document holds only the blank
         ' template.
         SalvaFile(pdfProcessor)
+        Finally
+            If font IsNot Nothing Then font.Dispose()
+            If g IsNot Nothing Then g.Dispose()
+            pdfProcessor.Dispose()
+        End Try
     End Sub
 
 End Class
