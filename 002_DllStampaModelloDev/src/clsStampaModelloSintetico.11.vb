@@ -21,12 +21,12 @@ Partial Public Class clsStampaModelloSintetico
         Dim MODULO1 As String = ""
         Dim MODULO2 As String = ""
 
-        Dim pdfProcessor As New PdfDocumentProcessor
+        Using pdfProcessor As New PdfDocumentProcessor
 
         Dim inputFileName As String = PathModelli & "\9.pdf"
 
         pdfProcessor.LoadDocument(inputFileName)
-        Dim graphics As PdfGraphics = pdfProcessor.CreateGraphics()
+        Using graphics As PdfGraphics = pdfProcessor.CreateGraphics()
         Dim Pages As IList(Of PdfPage) = pdfProcessor.Document.Pages
         ' Fields are drawn on the last page of the template. A template with no pages gives index
         ' -1 and throws.
@@ -34,7 +34,7 @@ Partial Public Class clsStampaModelloSintetico
         Dim Pennello As SolidBrush = Brushes.Black
         ' Lucida Console is monospaced, so a string's drawn width grows by the same amount for
         ' each character.
-        Dim Fonts As New System.Drawing.Font("Lucida Console", 8, FontStyle.Regular)
+        Using Fonts As New System.Drawing.Font("Lucida Console", 8, FontStyle.Regular)
         Dim Point As PointF = New Point
         Dim Point1 As PointF = New Point
 
@@ -176,11 +176,11 @@ Partial Public Class clsStampaModelloSintetico
         End If
 
         If Dato(116) = "0" Then
-            Dato(121) = ""
+            Dato(116) = ""
         End If
 
         If Dato(216) = "0" Then
-            Dato(221) = ""
+            Dato(216) = ""
         End If
 
         If Dato(302) = "0" Then
@@ -642,6 +642,9 @@ Partial Public Class clsStampaModelloSintetico
         ' Each CreaFoglio call loads its own template into a new processor and saves it once,
         ' here.
         SalvaFile(pdfProcessor)
+        End Using
+        End Using
+        End Using
 
 
     End Sub
@@ -653,16 +656,16 @@ Partial Public Class clsStampaModelloSintetico
     Public Sub CreaFoglio10(Dato() As String)
 
 
-        Dim pdfProcessor As New PdfDocumentProcessor
+        Using pdfProcessor As New PdfDocumentProcessor
 
         Dim inputFileName As String = PathModelli & "\10.pdf"
 
         pdfProcessor.LoadDocument(inputFileName)
-        Dim graphics As PdfGraphics = pdfProcessor.CreateGraphics()
+        Using graphics As PdfGraphics = pdfProcessor.CreateGraphics()
         Dim Pages As IList(Of PdfPage) = pdfProcessor.Document.Pages
         Dim page As PdfPage = Pages(Pages.Count - 1)
         Dim Pennello As SolidBrush = Brushes.Black
-        Dim Fonts As New System.Drawing.Font("Lucida Console", 8, FontStyle.Regular)
+        Using Fonts As New System.Drawing.Font("Lucida Console", 8, FontStyle.Regular)
         Dim Point As PointF = New Point
         Dim Point1 As PointF = New Point
 
@@ -713,6 +716,9 @@ Partial Public Class clsStampaModelloSintetico
 
 
         SalvaFile(pdfProcessor)
+        End Using
+        End Using
+        End Using
 
 
     End Sub
@@ -725,16 +731,16 @@ Partial Public Class clsStampaModelloSintetico
     Public Sub CreaFoglio11(CFSPEZZATO() As String)
 
 
-        Dim pdfProcessor As New PdfDocumentProcessor
+        Using pdfProcessor As New PdfDocumentProcessor
 
         Dim inputFileName As String = PathModelli & "\11.pdf"
 
         pdfProcessor.LoadDocument(inputFileName)
-        Dim graphics As PdfGraphics = pdfProcessor.CreateGraphics()
+        Using graphics As PdfGraphics = pdfProcessor.CreateGraphics()
         Dim Pages As IList(Of PdfPage) = pdfProcessor.Document.Pages
         Dim page As PdfPage = Pages(Pages.Count - 1)
         Dim Pennello As SolidBrush = Brushes.Black
-        Dim Fonts As New System.Drawing.Font("Lucida Console", 8, FontStyle.Regular)
+        Using Fonts As New System.Drawing.Font("Lucida Console", 8, FontStyle.Regular)
         Dim Point As PointF = New Point
         Dim Point1 As PointF = New Point
 
@@ -755,6 +761,9 @@ Partial Public Class clsStampaModelloSintetico
         graphics.AddToPageForeground(page)
 
         SalvaFile(pdfProcessor)
+        End Using
+        End Using
+        End Using
 
 
     End Sub
