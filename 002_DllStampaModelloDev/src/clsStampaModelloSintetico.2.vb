@@ -298,6 +298,9 @@ Partial Public Class clsStampaModelloSintetico
                 foglio1(12) = RS.Fields("CF").Value
                 ' CFSPEZZATO gets the recipient CF one character per box, from index 1, for
                 ' CreaFoglio11.
+                For k1 = 1 To 16
+                    CFSPEZZATO(k1) = ""
+                Next k1
                 If (Len(RS.Fields("CF").Value)) > 0 Then
                     Dim TOT As Integer
                     Dim k As Integer
@@ -386,6 +389,8 @@ Partial Public Class clsStampaModelloSintetico
                         SvuotaCampi(foglio10, 0, foglio10.Length)
                         SvuotaCampi(foglio11, 0, foglio11.Length)
                         SvuotaCampi(foglio12, 0, foglio12.Length)
+                        SvuotaCampi(foglio13, 0, foglio13.Length)
+                        SvuotaCampi(foglio14, 0, foglio14.Length)
                         For k1 = 1 To 12
                             ' Column names are built from the slot number padded to three digits:
                             ' k1 = 7 reads DB001007.
@@ -840,6 +845,7 @@ Partial Public Class clsStampaModelloSintetico
 
                         ' Page 6 takes DC fields 74 to 96 and DF fields 801 to 813 and 920, all
                         ' from G3.
+                        SvuotaCampi(foglio6, 0, foglio6.Length)
                         For k1 = 74 To 86
                             foglio6(k1) = G3.Fields("DC001" & Format(k1, "000").ToString()).Value
                         Next
@@ -863,6 +869,9 @@ Partial Public Class clsStampaModelloSintetico
                         End If
                         CreaFoglio7(daAn, G1.Fields("PROGRESSIVO").Value, G1.Fields("MODULO").Value, RS.Fields("CF").Value)
                     End If
+                    G2.Close()
+                    G3.Close()
+                    G4.Close()
                     G1.MoveNext()
                 End While
                 G1.Close()
@@ -1098,13 +1107,18 @@ Partial Public Class clsStampaModelloSintetico
         System.Windows.Forms.Cursor.Current = Cursors.Default
         Exit Function
 Errore:
-        ' If GestioneERRORE answers "N", the print stops: the cursor is reset and the function
-        ' returns whatever value it held when the error occurred. Any other answer resumes after
-        ' the failing statement.
+        ' If GestioneERRORE answers "N", the print stops: the connection is closed, the cursor is
+        ' reset and the function returns False. Any other answer resumes after the failing
+        ' statement.
         If GestioneERRORE(Err.Number, Err.Description, "DLLStampaModello - InizioStampa", False) <> "N" Then
 
             Resume Next
         End If
+        If Base IsNot Nothing AndAlso Base.State <> ADODB.ObjectStateEnum.adStateClosed Then
+            Base.Close()
+        End If
+        Base = Nothing
+        IniziaStampa = False
         System.Windows.Forms.Cursor.Current = Cursors.Default
     End Function
 
