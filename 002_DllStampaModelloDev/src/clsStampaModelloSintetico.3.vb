@@ -349,7 +349,10 @@ Errl:
         ' The drawn text only reaches the page here. This must come before SalvaFile, which saves
         ' and closes DocPdf1.
         gr.AddToPageForeground(pg)
+        gr.Dispose()
+        FontData.Dispose()
         SalvaFile(DocPdf1)
+        DocPdf1.Dispose()
     End Sub
 
 
