@@ -27,7 +27,7 @@ Partial Public Class clsStampaModelloSintetico
         ' call.
         pdfProcessor.LoadDocument(PathModelli + "\2.pdf")
 
-        Dim gr As PdfGraphics = pdfProcessor.CreateGraphics()
+        Using gr As PdfGraphics = pdfProcessor.CreateGraphics()
 
         Dim pagine As IList(Of PdfPage) = pdfProcessor.Document.Pages
 
@@ -40,7 +40,7 @@ Partial Public Class clsStampaModelloSintetico
         ' A monospaced font gives every character the same width. Strings of the same length from
         ' FormattaADestra therefore take the same width and line up in the form's boxes. A
         ' proportional font would break that alignment.
-        Dim ft As New Font("Lucida Console", 8, FontStyle.Regular)
+        Using ft As New Font("Lucida Console", 8, FontStyle.Regular)
 
         Dim p As PointF = New PointF()
 
@@ -514,6 +514,9 @@ Partial Public Class clsStampaModelloSintetico
         ' Saving happens only after the foreground is added. Otherwise the saved file would
         ' contain the bare template.
         SalvaFile(pdfProcessor)
+
+        End Using
+        End Using
 
     End Sub
 
