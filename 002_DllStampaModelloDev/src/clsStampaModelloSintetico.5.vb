@@ -17,12 +17,15 @@ Partial Public Class clsStampaModelloSintetico
         Dim LL As Short
         Dim myPDFFileName As String
         Dim processor As PdfDocumentProcessor = New PdfDocumentProcessor()
+        Dim graphics As PdfGraphics = Nothing
+        Dim f1 As Font = Nothing
+        Try
 
         ' The template must exist in PathModelli as 3.pdf, or LoadDocument fails before anything
         ' is drawn.
         myPDFFileName = PathModelli & "\" & "3.pdf"
         processor.LoadDocument(myPDFFileName)
-        Dim graphics As PdfGraphics = processor.CreateGraphics()
+        graphics = processor.CreateGraphics()
 
 
         Dim pages As IList(Of PdfPage) = processor.Document.Pages
@@ -33,7 +36,7 @@ Partial Public Class clsStampaModelloSintetico
         Dim myBrush As SolidBrush = Brushes.Black
         ' Lucida Console is monospaced, so a string's width depends only on its length. The fixed
         ' x offsets of the formatted columns rely on that.
-        Dim f1 As New Font("Lucida Console", 8, FontStyle.Regular)
+        f1 = New Font("Lucida Console", 8, FontStyle.Regular)
         Dim PuntoWord As PointF = New PointF
         Dim punto As PointF = New PointF
 
@@ -403,6 +406,12 @@ Partial Public Class clsStampaModelloSintetico
         ' SalvaFile receives the processor only after the page foreground has been added, so the
         ' saved document includes all drawn fields.
         SalvaFile(processor)
+
+        Finally
+            If graphics IsNot Nothing Then graphics.Dispose()
+            If f1 IsNot Nothing Then f1.Dispose()
+            processor.Dispose()
+        End Try
 
     End Sub
 
