@@ -20,11 +20,11 @@ Partial Public Class clsStampaModelloSintetico
         Dim Modulo2 As String = ""
         Dim I As Integer
         '------------------------------------------ 
-        Dim pdfProcessor As PdfDocumentProcessor = New PdfDocumentProcessor()
+        Using pdfProcessor As PdfDocumentProcessor = New PdfDocumentProcessor()
         ' The template path is PathModelli plus "\4.pdf". PathModelli should not end with a
         ' backslash, or the path will contain a doubled separator.
         pdfProcessor.LoadDocument(PathModelli & "\4.pdf")
-        Dim pdfGraphics As DevExpress.Pdf.PdfGraphics = pdfProcessor.CreateGraphics()
+        Using pdfGraphics As DevExpress.Pdf.PdfGraphics = pdfProcessor.CreateGraphics()
         ' All drawing goes to the last page of the template. A template with no pages gives index
         ' -1 here and throws before anything is drawn.
         Dim pdfPage As DevExpress.Pdf.PdfPage = pdfProcessor.Document.Pages(pdfProcessor.Document.Pages.Count - 1)
@@ -34,7 +34,7 @@ Partial Public Class clsStampaModelloSintetico
         ' The variable name does not match the font. It is Lucida Console, 8 point, regular.
         ' Lucida Console is fixed-pitch, so every character has the same width and a field's
         ' printed width depends only on its character count.
-        Dim fontTimesRoman10LightItalic As New System.Drawing.Font("Lucida Console", 8, System.Drawing.FontStyle.Regular)
+        Using fontTimesRoman10LightItalic As New System.Drawing.Font("Lucida Console", 8, System.Drawing.FontStyle.Regular)
         '------------------------------------------
         Dim pointCP As System.Drawing.PointF = New System.Drawing.PointF
         Dim rectCP As System.Drawing.PointF = New System.Drawing.PointF
@@ -622,6 +622,9 @@ Partial Public Class clsStampaModelloSintetico
         ' SalvaFile must run after AddToPageForeground. Until that call the drawing exists only in
         ' pdfGraphics, and a file saved earlier would hold the blank template.
         SalvaFile(pdfProcessor)
+        End Using
+        End Using
+        End Using
     End Sub
 
 #End Region
