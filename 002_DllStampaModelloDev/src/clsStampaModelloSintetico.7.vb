@@ -38,13 +38,12 @@ Partial Public Class clsStampaModelloSintetico
         c1 = ""
         c2 = ""
 
-        Dim pr As New PdfDocumentProcessor
+        Using pr As New PdfDocumentProcessor
         ' The template for this page must be named 5.pdf inside PathModelli. A missing file stops
         ' the method here, before anything is drawn.
         pr.LoadDocument(PathModelli & "\" & "5" & ".pdf")
 
-        Dim ff As PdfGraphics
-        ff = pr.CreateGraphics
+        Using ff As PdfGraphics = pr.CreateGraphics
 
 
         Dim page As PdfPage
@@ -58,10 +57,9 @@ Partial Public Class clsStampaModelloSintetico
         Dim Brush1 As SolidBrush
         ' Brushes.Black is a shared system brush, so it must not be disposed here.
         Brush1 = Brushes.Black
-        Dim f8 As Font
         ' Lucida Console is monospaced, so each character takes the same width and multi-character
         ' values keep their place against the fixed positions and the 14-unit grid spacing.
-        f8 = New Font("Lucida Console", 8, FontStyle.Regular)
+        Using f8 As Font = New Font("Lucida Console", 8, FontStyle.Regular)
 
 
         Dim loc1 As PointF
@@ -460,6 +458,9 @@ Partial Public Class clsStampaModelloSintetico
         ' The document is handed to SalvaFile only after the drawn text has been added to the
         ' page.
         SalvaFile(pr)
+        End Using
+        End Using
+        End Using
     End Sub
 
 End Class
