@@ -25,14 +25,14 @@ Partial Public Class clsStampaModelloSintetico
         ' The template name is appended with its own leading backslash, so PathModelli is the
         ' folder path without one.
         MyPdfProcessor.LoadDocument(PathModelli & "\6.pdf")
-        Dim Graphics As PdfGraphics = MyPdfProcessor.CreateGraphics()
+        Using Graphics As PdfGraphics = MyPdfProcessor.CreateGraphics()
 
         'prendo l'ultima pagina del documento
         Dim page As PdfPage = MyPdfProcessor.Document.Pages(MyPdfProcessor.Document.Pages.Count - 1)
         ' Brushes.Black is a shared system brush, so it must not be disposed here.
         Dim blackBrush As SolidBrush = CType(Brushes.Black, SolidBrush)
         ' Lucida Console is monospaced, so every character takes the same width in the boxes.
-        Dim redFont As Font = New Font("Lucida Console", 8, FontStyle.Regular)
+        Using redFont As Font = New Font("Lucida Console", 8, FontStyle.Regular)
         Dim j As PointF
         j = New PointF()
         Dim k As PointF
@@ -372,6 +372,8 @@ Partial Public Class clsStampaModelloSintetico
         ' call, so it must come before saving, or the saved file has no text.
         Graphics.AddToPageForeground(page)
         SalvaFile(MyPdfProcessor)
+        End Using
+        End Using
 
     End Sub
 
