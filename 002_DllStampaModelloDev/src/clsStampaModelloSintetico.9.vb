@@ -520,6 +520,9 @@ Partial Public Class clsStampaModelloSintetico
         ' every DrawString and come before SalvaFile, or the saved file will lack the text.
         gr7.AddToPageForeground(page7)
         SalvaFile(docProcessor7)
+        gr7.Dispose()
+        font7.Dispose()
+        docProcessor7.Dispose()
         ' Keeps the normal path from running into the error handler below.
         Exit Sub
 
@@ -530,5 +533,8 @@ Err_:
         ' This is reached only when the handler answers "N". The method then ends here, so nothing
         ' after the failing statement is drawn or saved.
         Cursor.Current = Cursors.Default
+        If gr7 IsNot Nothing Then gr7.Dispose()
+        If font7 IsNot Nothing Then font7.Dispose()
+        If docProcessor7 IsNot Nothing Then docProcessor7.Dispose()
     End Sub
 End Class
