@@ -393,11 +393,11 @@ errHandler:
         bs.DataSource = frmModello.dsH
         bs.DataMember = "H"
         bs.Filter = "PROGRESSIVO =" & ProgressivoCU & ""
+        bs.Sort = "MODULO"
 
         Dim riga As DataRowView
 
-        ' MODULO is renumbered 1..n in table order, since no Sort is set; pages 1, 2, 3 with 2
-        ' deleted become 1 and 2.
+        ' MODULO is renumbered 1..n in page order; pages 1, 2, 3 with 2 deleted become 1 and 2.
         For i = 0 To bs.Count - 1
             riga = bs(i)
             riga.BeginEdit()
@@ -463,6 +463,7 @@ errHandler:
         bs.DataSource = frmModello.dsL
         bs.DataMember = "L"
         bs.Filter = "PROGRESSIVO =" & ProgressivoCU & ""
+        bs.Sort = "MODULO"
 
         Dim riga As DataRowView
 
