@@ -54,7 +54,7 @@ Public Class AziendeTests
                End Sub
     End Function
 
-    ' J1: the list holds AB_AZIENDE by CF; the buttons that need a company follow whether there is one.
+    ' The list holds AB_AZIENDE by CF; the buttons that need a company follow whether there is one.
     <Fact>
     Public Sub ElencoAziende_RigheEPulsanti()
         Dim Lista As New frmInputAzienda
@@ -76,7 +76,7 @@ Public Class AziendeTests
         Lista.Dispose()
     End Sub
 
-    ' J2: with the single-company licence and one company stored the click does nothing; on an empty
+    ' With the single-company licence and one company stored the click does nothing; on an empty
     ' archive it opens an empty frmGestioneModello and closes the list.
     <Fact>
     Public Sub CreaNuova_BloccataDallaLicenzaConUnaAzienda()
@@ -94,7 +94,7 @@ Public Class AziendeTests
         Assert.Equal("", CStr(Membro(Aperta(Of frmGestioneModello), "txtCF").Text))
     End Sub
 
-    ' J3: a double-click on a row, or "Gestione comunicazione", opens frmGestioneModello filled from AB_AZIENDE.
+    ' A double-click on a row, or "Gestione comunicazione", opens frmGestioneModello filled from AB_AZIENDE.
     <Theory>
     <InlineData("GridControlAziende_DoubleClick")>
     <InlineData("cmdGestioneModello_Click")>
@@ -113,7 +113,7 @@ Public Class AziendeTests
         Assert.Equal("ROMA", CStr(Membro(Scheda, "txtCOMUNE").Text))
     End Sub
 
-    ' J5: "Elenco Aziende" on a new company asks, checks and inserts it, then shows the list with it; on an
+    ' "Elenco Aziende" on a new company asks, checks and inserts it, then shows the list with it; on an
     ' open company it updates the row without asking, blanking the representative without a tax code.
     <Fact>
     Public Sub SalvaDichiarante_NuovoEPoiAggiornato()
@@ -143,7 +143,7 @@ Public Class AziendeTests
         Assert.Equal("", Valore("SELECT RCOGNOME FROM AB_AZIENDE WHERE CodiceAz='CU00001'"))
     End Sub
 
-    ' J5 checks: each wrong field gives its message and stops the save; a forced code goes on to the next check.
+    ' The company checks: each wrong field gives its message and stops the save; a forced code goes on to the next check.
     <Theory>
     <InlineData("", True, "ROSSI", "MARIO", "", "", "", "No", "Campo codice fiscale obbligatorio.")>
     <InlineData("RSSMRA80A01H501X", True, "ROSSI", "MARIO", "", "", "", "No", "Campo 'codice fiscale' formalmente errato. Forzatura?")>
@@ -172,7 +172,7 @@ Public Class AziendeTests
         Scheda.Dispose()
     End Sub
 
-    ' J5 checks: right data passes with no message and keeps only the chosen kind of name.
+    ' The company checks: right data passes with no message and keeps only the chosen kind of name.
     <Fact>
     Public Sub ControllaDati_DatiGiusti()
         Dim Scheda As New frmGestioneModello
@@ -189,7 +189,7 @@ Public Class AziendeTests
         Scheda.Dispose()
     End Sub
 
-    ' J6: the button in the activity-code field looks the code up in _CODICEATTIVITA and writes it without dots.
+    ' The button in the activity-code field looks the code up in _CODICEATTIVITA and writes it without dots.
     <Fact>
     Public Sub CodiceAttivita_DallaRicerca()
         Dim Scheda As New frmGestioneModello
@@ -200,7 +200,7 @@ Public Class AziendeTests
         Scheda.Dispose()
     End Sub
 
-    ' J7: "Modello" saves the declarant and opens frmModello: on a new ordinary model when there is none,
+    ' "Modello" saves the declarant and opens frmModello: on a new ordinary model when there is none,
     ' on the model picked through frmSceltaModello and frmRicerca when there is one.
     <Fact>
     Public Sub Modello_NuovoEdEsistente()
@@ -225,7 +225,7 @@ Public Class AziendeTests
         Assert.Equal(ID, CStr(Membro(Aperta(Of frmModello), "lblID").Text))
     End Sub
 
-    ' J4: after its prompt (No keeps everything) the company's rows go from every table of its models;
+    ' Deleting a company: after its prompt (No keeps everything) the company's rows go from every table of its models;
     ' another company's rows stay.
     <Fact>
     Public Sub EliminaAzienda_RigheDiOgniTabella()
@@ -252,7 +252,7 @@ Public Class AziendeTests
         Assert.False(CBool(Membro(Lista, "cmdEliminaAzienda").Enabled))
     End Sub
 
-    ' J30: the list refuses the CSV import without the multi-company licence; the form itself rejects a file
+    ' The list refuses the CSV import without the multi-company licence; the form itself rejects a file
     ' without 17 columns and stores each row of one that has them (the program's own sample header first).
     <Fact>
     Public Sub ImportaAziendeDaCSV_17Colonne()
@@ -294,7 +294,7 @@ Public Class AziendeTests
         Lista.Dispose()
     End Sub
 
-    ' J31: with the Abaco folder set, an empty list offers the import; the form lists the Abaco companies
+    ' With the Abaco folder set, an empty list offers the import; the form lists the Abaco companies
     ' (not BASE), imports none when the licence would be needed for more than one, else the ticked one.
     <Fact>
     Public Sub ImportaAziendeDaAbaco()
@@ -340,7 +340,7 @@ Public Class AziendeTests
         End Try
     End Sub
 
-    ' J33: the instructions PDF beside the archive and the three web pages go to the desktop's opener, xdg-open.
+    ' The instructions PDF beside the archive and the three web pages go to the desktop's opener, xdg-open.
     <Fact>
     Public Sub Aiuto_ApertiConXdgOpen()
         Dim Cartella As String = Path.Combine(Path.GetTempPath(), "CU2024_Apri_" & Guid.NewGuid().ToString("N"))

@@ -63,7 +63,7 @@ Public Class ModelloTests
         m.Dispose()
     End Sub
 
-    ' J8 load, J9 save, J13 delete of a payee: the save deletes the model's rows by ID and writes the live ones
+    ' Load, save and delete of a payee: the save deletes the model's rows by ID and writes the live ones
     ' again, so saving twice does not double them and another model's rows are left alone.
     <Fact>
     Public Sub Salva_RiscriveLeRigheDelModelloPerID_ERichiamaLeRilegge()
@@ -106,7 +106,7 @@ Public Class ModelloTests
         Assert.Single(Valori("SELECT ID FROM H WHERE ID=" & Altro))
     End Sub
 
-    ' J9: "Salva" checks the dates and section CT first.
+    ' "Salva" checks the dates and section CT first.
     <Fact>
     Public Sub Salva_DataFirmaOCTErrati_MessaggioENienteSalvato()
         Dim m As frmModello = ApriModello(0)
@@ -161,7 +161,7 @@ Public Class ModelloTests
         End Using
     End Sub
 
-    ' J10-J12: a new payee in frmCU with two H modules, added while another payee is selected; the wrong tax
+    ' A new payee in frmCU with two H modules, added while another payee is selected; the wrong tax
     ' code is first refused ("No"), then accepted, which marks the payee anomalous.
     <Fact>
     Public Sub FrmCU_NuovoPercipienteConDueModuliH_EntraNelModello()
@@ -232,7 +232,7 @@ Public Class ModelloTests
         Assert.Equal({"1:100", "2:300"}, Vive(m.dsG1).Select(Function(r) r("MODULO") & ":" & CDec(r("DB001001"))))
     End Sub
 
-    ' J13 clear the list, J14 delete the model: every table of the model, G3 and G4 too, loses its rows.
+    ' Clearing the list and deleting the model: every table of the model, G3 and G4 too, loses its rows.
     <Fact>
     Public Sub CancellaElencoEdEliminaModello()
         Dim m As frmModello = ApriModello(0)
@@ -323,7 +323,7 @@ Public Class ModelloTests
             ".mono/registry/CurrentUser/software/vb and vba program settings/cu2024/run/values.xml")))
     End Sub
 
-    ' J17: "Stampa elenco percipienti" shows a landscape preview of the rows.
+    ' "Stampa elenco percipienti" shows a landscape preview of the rows.
     <Fact>
     Public Sub StampaLista_AnteprimaOrizzontale()
         Dim m As frmModello = ApriModello(0)
@@ -341,7 +341,7 @@ Public Class ModelloTests
         Assert.True(Pagine(0).Width > Pagine(0).Height)
     End Sub
 
-    ' J18: the ticked payees of the ordinary models come into a replacement model as type "1", anomalous,
+    ' The ticked payees of the ordinary models come into a replacement model as type "1", anomalous,
     ' with their modules; the list prints too.
     <Fact>
     Public Sub RichiamaCertificazioni_CopianeIlTipo1Anomalo()
@@ -370,7 +370,7 @@ Public Class ModelloTests
         Assert.Equal(25000D, CDec(Vive(m.dsG1).Single()("DB001001")))
     End Sub
 
-    ' J20: section H from the accounting archive: the 2023 'R' movements that have their 'G' twin, per payee;
+    ' Section H from the accounting archive: the 2023 'R' movements that have their 'G' twin, per payee;
     ' two codes of sums not subject to withholding give two modules. Without the archive, a message.
     <Fact>
     Public Sub ImportaQuadroHDaAbaco_ModuliPerPercipiente()
@@ -413,7 +413,7 @@ Public Class ModelloTests
         Assert.Equal({0D, 300D, 700D}, H.Select(Function(r) CDec(r("AU001007"))))
     End Sub
 
-    ' J21: the payees of the company's ordinary model in last year's archive (setting Connessione) are added.
+    ' The payees of the company's ordinary model in last year's archive (setting Connessione) are added.
     <Fact>
     Public Sub ImportaAnagraficheDalCU2023()
         Dim Archivio As String = TestDb.CreateDatabase()
@@ -441,7 +441,7 @@ Public Class ModelloTests
         Assert.Equal("G273", Riga("CODICECOMUNE2024"))
     End Sub
 
-    ' J15/J16: both prints check and save the model, then stop at VersioneDemo (the licence refuses). What
+    ' Both prints check and save the model, then stop at VersioneDemo (the licence refuses). What
     ' follows is tried as frmModello.6 does it: the filter dialog, then the print library on the saved model.
     <Fact>
     Public Sub Stampe_SiFermanoAllaLicenza_DopoControlliESalvataggio()
@@ -496,7 +496,7 @@ Public Class ModelloTests
         End Try
     End Sub
 
-    ' J22/J23: the About box; "Torna alla scelta modello" asks to save and goes back to the model choice;
+    ' The About box; "Torna alla scelta modello" asks to save and goes back to the model choice;
     ' "Crea file" goes on to the telematic file.
     <Fact>
     Public Sub InformazioniETornaAllaSceltaOCreaFile()
