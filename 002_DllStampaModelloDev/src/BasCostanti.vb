@@ -76,7 +76,8 @@ Module BasCostanti
     End Function
 
     ''' <summary>
-    ''' Converts PDF points (1/72 inch, origin at bottom-left of the crop box) to top-down pixels.
+    ''' Converts PDF points (1/72 inch) to pixels: x from the crop box's left edge, y as the distance
+    ''' from its bottom edge, which is 0 on the templates, so the callers' y counts down from the top.
     ''' At 96 dpi, a point 72 pt right of the left edge gives x = 96.
     ''' </summary>
     Public Function ConvertCoordinates(ByVal src As PointF, ByVal page As DevExpress.Pdf.PdfPage, Optional ByVal dpiX As Single = 96, Optional ByVal dpiY As Single = 96) As PointF
