@@ -1,4 +1,0 @@
-Partial Public Class frmModello
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class
