@@ -1,6 +1,6 @@
 -- Stand-in for the archive of Abaco, the accounting program CU2024 imports companies and section H from
 -- (basModulo.ApriDBAbaco opens Abaco.db in the folder of the setting AbacoUI or AbaAziendale\Costanti\CartellaProgramma).
--- Only the tables and columns the code reads (frmImportAziendaAbaco, frmModello.14); types follow that use and the
+-- Only the tables and columns the code reads (frmImportAziendaAbaco, frmModello.ImportQuadroH_Da_Abaco); types follow that use and the
 -- ADODB stand-in: BIT -> Boolean, MONEY -> Decimal, DATETIME -> Date, TEXT -> String.
 -- Dates are written 'YYYY-MM-DD 00:00:00', as the ADODB stand-in turns the code's #MM/dd/yyyy# literals.
 

@@ -442,7 +442,7 @@ Public Class ModelloTests
     End Sub
 
     ' Both prints check and save the model, then stop at VersioneDemo (the licence refuses). What
-    ' follows is tried as frmModello.6 does it: the filter dialog, then the print library on the saved model.
+    ' follows is tried as frmModello.StampeEImport does it: the filter dialog, then the print library on the saved model.
     <Fact>
     Public Sub Stampe_SiFermanoAllaLicenza_DopoControlliESalvataggio()
         Dim m As frmModello = ApriModello(0)
