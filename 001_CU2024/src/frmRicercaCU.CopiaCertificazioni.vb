@@ -1131,7 +1131,7 @@ Errore:
     End Sub
 
     Private Sub ChiudiRecordset(rs As ADODB.Recordset)
-        If rs IsNot Nothing AndAlso (rs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then rs.Close()
+        If rs IsNot Nothing AndAlso rs.State <> ADODB.ObjectStateEnum.adStateClosed Then rs.Close()
     End Sub
 
 End Class
