@@ -134,6 +134,8 @@ Errore:
 
         frmModello.EliminaRecordG1(ProgressivoCU, udNModuliG.Value)
         frmModello.EliminaRecordG2(ProgressivoCU, udNModuliG.Value)
+        frmModello.EliminaRecordG3(ProgressivoCU, udNModuliG.Value)
+        frmModello.EliminaRecordG4(ProgressivoCU, udNModuliG.Value)
 
         Dim Bind1 As New BindingSource
         Bind1.DataSource = frmModello.dsG1
@@ -157,6 +159,30 @@ Errore:
         Bind2.Sort = "MODULO"
         For i = 0 To Bind2.Count - 1
             Dim r As DataRowView = Bind2(i)
+            r.BeginEdit()
+            r("MODULO") = i + 1
+            r.EndEdit()
+        Next
+        Dim Bind3 As New BindingSource
+        Bind3.DataSource = frmModello.dsG3
+        Bind3.DataMember = "G3"
+
+        Bind3.Filter = "PROGRESSIVO =" & ProgressivoCU & ""
+        Bind3.Sort = "MODULO"
+        For i = 0 To Bind3.Count - 1
+            Dim r As DataRowView = Bind3(i)
+            r.BeginEdit()
+            r("MODULO") = i + 1
+            r.EndEdit()
+        Next
+        Dim Bind4 As New BindingSource
+        Bind4.DataSource = frmModello.dsG4
+        Bind4.DataMember = "G4"
+
+        Bind4.Filter = "PROGRESSIVO =" & ProgressivoCU & ""
+        Bind4.Sort = "MODULO"
+        For i = 0 To Bind4.Count - 1
+            Dim r As DataRowView = Bind4(i)
             r.BeginEdit()
             r("MODULO") = i + 1
             r.EndEdit()

@@ -206,8 +206,8 @@ Public Class ModelloTests
         Assert.Equal({1, 1, 2}, Vive(m.dsH).Select(Function(r) CInt(r("MODULO"))))
     End Sub
 
-    ' frmCU's G pages: page 1 saved again goes to the end of G1; deleting page 2 then renumbers the
-    ' other pages in page order.
+    ' frmCU's G pages: page 1 saved again goes to the end of G1; deleting page 2 then drops its G1-G4
+    ' rows and renumbers the other pages in page order.
     <Fact>
     Public Sub FrmCU_EliminaModuloG_RinumeraInOrdineDiPagina()
         Dim m As frmModello = ApriModello(0)
@@ -230,6 +230,9 @@ Public Class ModelloTests
             Invoca(cu, "cmdEliminaModuloG_Click", cu, EventArgs.Empty)
         End Using
         Assert.Equal({"1:100", "2:300"}, Vive(m.dsG1).Select(Function(r) r("MODULO") & ":" & CDec(r("DB001001"))))
+        For Each ds In {m.dsG3, m.dsG4}
+            Assert.Equal({"1", "2"}, Vive(ds).Select(Function(r) CStr(r("MODULO"))))
+        Next
     End Sub
 
     ' Clearing the list and deleting the model: every table of the model, G3 and G4 too, loses its rows.
